@@ -1,0 +1,47 @@
+using System;
+using System.Runtime.InteropServices;
+
+namespace NORLETEC
+{
+    /// <summary>
+    /// Field codes run from 1 to 30 with no gaps. Add new fields at the end, because renumbering
+    /// breaks callers that pass the raw numbers.
+    /// </summary>
+    [Guid("4F7D9237-ED80-4897-A1B3-0BA57E25FE27")]
+    public enum EConsolidateItemsFields
+    {
+        CONSOLIDATEITEMS_fld_CONSOLIDATEITEMSID = 1,
+        CONSOLIDATEITEMS_fld_REQUISITIONNUMBER = 2,
+        CONSOLIDATEITEMS_fld_PRODUCTID = 3,
+        CONSOLIDATEITEMS_fld_QUANTITYORDERED = 4,
+        CONSOLIDATEITEMS_fld_VENDORID = 5,
+        CONSOLIDATEITEMS_fld_VENDORPARTNUMBER = 6,
+        CONSOLIDATEITEMS_fld_QUANTITYTOCONSOLIDATE = 7,
+        CONSOLIDATEITEMS_fld_CONSOLIDATE = 8,
+        CONSOLIDATEITEMS_fld_NEWPURCHASEORDER = 9,
+        CONSOLIDATEITEMS_fld_QUANTITY = 10,
+        CONSOLIDATEITEMS_fld_VENDORNAME = 11,
+        CONSOLIDATEITEMS_fld_PRODUCTNAME = 12,
+        CONSOLIDATEITEMS_fld_REQUISITIONLINEITEMID = 13,
+        CONSOLIDATEITEMS_fld_REQUISITIONLINEITEMNUMBER = 14,
+        CONSOLIDATEITEMS_fld_QUANTITYDECIMALS = 15,
+        CONSOLIDATEITEMS_fld_UNITPRICE = 16,
+        /// <summary>
+        /// The ER2 prefix is kept as written in the name.
+        /// </summary>
+        CONSOLIDATEITEMS_fld_ER2NONLISTEDPRODUCTSID = 17,
+        CONSOLIDATEITEMS_fld_REQUESTORID = 18,
+        CONSOLIDATEITEMS_fld_REQUESTOR = 19,
+        CONSOLIDATEITEMS_fld_PONUMBER = 20,
+        CONSOLIDATEITEMS_fld_POLINUMBER = 21,
+        CONSOLIDATEITEMS_fld_ATTENTION = 22,
+        CONSOLIDATEITEMS_fld_BUYER = 23,
+        CONSOLIDATEITEMS_fld_DEPARTMENT = 24,
+        CONSOLIDATEITEMS_fld_SHIPTO = 25,
+        CONSOLIDATEITEMS_fld_SHIPVIA = 26,
+        CONSOLIDATEITEMS_fld_FOB = 27,
+        CONSOLIDATEITEMS_fld_DATEREQUIRED = 28,
+        CONSOLIDATEITEMS_fld_DATEPROMISED = 29,
+        CONSOLIDATEITEMS_fld_SUGGESTEDVENDOR = 30
+    }
+}

@@ -1,0 +1,41 @@
+namespace NORLETEC
+{
+
+    using System;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Field numbers for a transaction distribution run 1 to 13; percent at 13 comes after sequence
+    /// at 12, so the numbering does not follow any grouping of amount and percent.
+    /// </summary>
+    [Guid("DDF01DC5-EAF8-400F-8A46-EDF35EF26BF3")]
+    public enum EPYTRANSACTIONDISTRIBUTIONSFields
+    {
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_PY7TRANSACTIONDISTRIBUTIONSID = 1,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_PY7DISTRIBUTIONSID = 2,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_AMOUNT = 3,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_GL7PROJECTSID = 4,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_TRANSACTIONCODE1 = 5,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_TRANSACTIONCODE2 = 6,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_TRANSACTIONCODE3 = 7,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_TRANSACTIONCODE4 = 8,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_TRANSACTIONCODE5 = 9,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_CLASS = 10,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_DUMMY = 11,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_SEQUENCE = 12,
+
+        PYTRANSACTIONDISTRIBUTIONS_fld_PERCENT = 13,
+    }
+}

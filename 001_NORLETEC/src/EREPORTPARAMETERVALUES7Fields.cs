@@ -1,0 +1,42 @@
+using System.Runtime.InteropServices;
+
+namespace NORLETEC
+{
+    /// <summary>
+    /// Field numbers for the values stored inside a parameter set. Each row links to its set
+    /// through REPORTPARAMETERNAMES7ID.
+    /// </summary>
+    [GuidAttribute("DDBF00F3-E3E1-11D3-9068-00C04F44F100")]
+    public enum EREPORTPARAMETERVALUES7Fields
+    {
+        REPORTPARAMETERVALUES_fld_REPORTPARAMETERVALUES7ID = 1,
+        REPORTPARAMETERVALUES_fld_REPORTPARAMETERNAMES7ID = 2,
+        /// <summary>
+        /// PROPERTYID, PROPERTYOFFSET and PROPERTYKEY together identify which property a row holds.
+        /// The typed columns that follow store that property's value.
+        /// </summary>
+        REPORTPARAMETERVALUES_fld_PROPERTYID = 3,
+        REPORTPARAMETERVALUES_fld_PROPERTYOFFSET = 4,
+        REPORTPARAMETERVALUES_fld_PROPERTYKEY = 5,
+        REPORTPARAMETERVALUES_fld_VALUENUMBER = 6,
+        REPORTPARAMETERVALUES_fld_VALUESET = 7,
+        REPORTPARAMETERVALUES_fld_SEQUENCE = 8,
+        REPORTPARAMETERVALUES_fld_BOOLEAN = 9,
+        REPORTPARAMETERVALUES_fld_CURRENCY = 10,
+        REPORTPARAMETERVALUES_fld_NUMBER = 11,
+        REPORTPARAMETERVALUES_fld_NUMBER2 = 12,
+        REPORTPARAMETERVALUES_fld_NUMBER3 = 13,
+        REPORTPARAMETERVALUES_fld_NUMBER4 = 14,
+        REPORTPARAMETERVALUES_fld_NUMBER5 = 15,
+        REPORTPARAMETERVALUES_fld_DATETIME = 16,
+        REPORTPARAMETERVALUES_fld_DATETIME2 = 17,
+        REPORTPARAMETERVALUES_fld_TEXT = 18,
+        REPORTPARAMETERVALUES_fld_TEXT2 = 19,
+        REPORTPARAMETERVALUES_fld_TEXT3 = 20,
+        REPORTPARAMETERVALUES_fld_TEXT4 = 21,
+        REPORTPARAMETERVALUES_fld_TEXT5 = 22,
+        REPORTPARAMETERVALUES_fld_Value = 23,
+        REPORTPARAMETERVALUES_fld_ACTUALNOTES = 24,
+        REPORTPARAMETERVALUES_fld_NOTES = 25,
+    }
+}

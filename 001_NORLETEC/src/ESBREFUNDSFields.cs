@@ -1,0 +1,41 @@
+using System.Runtime.InteropServices;
+namespace NORLETEC
+{
+
+	[GuidAttribute("5811DC6F-8B1C-44AD-A606-F1D2447258C7")]
+	public enum ESBREFUNDSFields
+	{
+		/// <summary>
+		/// Codes are not contiguous: 8, 10, 13, 16 to 22 and others are unused. Never give a new
+		/// field a code here that was used before, because stored references resolve by number.
+		/// </summary>
+		SBREFUNDS_fld_SB7CHARGESID = 1,
+		SBREFUNDS_fld_SB7RECORDSID = 2,
+		SBREFUNDS_fld_RECORDNAME = 3,
+		SBREFUNDS_fld_RECORDID = 4,
+		SBREFUNDS_fld_RECORDSSN = 5,
+		SBREFUNDS_fld_TRANSACTIONID = 6,
+		SBREFUNDS_fld_TRANDATE = 7,
+		SBREFUNDS_fld_TRANTYPE = 9,
+		SBREFUNDS_fld_POSTSTATUS = 11,
+		SBREFUNDS_fld_POSTDATE = 12,
+		SBREFUNDS_fld_BILLINGITEMSID = 14,
+		SBREFUNDS_fld_DESCRIPTION = 15,
+		SBREFUNDS_fld_EXTENDEDAMOUNT = 23,
+		SBREFUNDS_fld_STATUS = 24,
+		SBREFUNDS_fld_COMMENT = 25,
+		SBREFUNDS_fld_NOTES = 26,
+		SBREFUNDS_fld_UNPAIDBALANCE = 27,
+		SBREFUNDS_fld_DELETED = 28,
+		SBREFUNDS_fld_REVERSALPOSTSTATUS = 29,
+		SBREFUNDS_fld_REVERSALPOSTDATE = 30,
+		SBREFUNDS_fld_HIDEONSTATEMENTS = 38,
+		SBREFUNDS_fld_ADDEDBYID = 40,
+		SBREFUNDS_fld_DATEADDED = 41,
+		SBREFUNDS_fld_LASTCHANGEDBYID = 42,
+		SBREFUNDS_fld_DATECHANGED = 43,
+		SBREFUNDS_fld_IMPORTID = 44,
+		SBREFUNDS_fld_INTERFUNDSETS7ID = 45,
+		SBREFUNDS_fld_CHECKS7ID = 47,
+	}
+}

@@ -1,0 +1,30 @@
+using System.Runtime.InteropServices;
+namespace NORLETEC
+{
+
+	[GuidAttribute("BC98B15E-7048-4CD8-86A8-9437E6D274FB")]
+	public enum ESBTMSWizardFields
+	{
+		/// <summary>
+		/// Field 1 and the hidden ID field 12 are separate codes for the same service.
+		/// </summary>
+		SBTMSWIZARD_fld_TUITIONMANAGEMENTSERVICE = 1,
+		SBTMSWIZARD_fld_IMPORTFILE = 2,
+		SBTMSWIZARD_fld_BANKSID = 3,
+		SBTMSWIZARD_fld_PRINTCONTROLREPORT = 4,
+		SBTMSWIZARD_fld_PRINTERNAME = 5,
+		SBTMSWIZARD_fld_CREATEOUTPUTQUERYOFRECORDS = 6,
+		SBTMSWIZARD_fld_OUTPUTQUERY_NAME = 7,
+		SBTMSWIZARD_fld_OUTPUTQUERY_DESCRIPTION = 8,
+		SBTMSWIZARD_fld_OUTPUTQUERY_OTHERSCANRUN = 9,
+		SBTMSWIZARD_fld_OUTPUTQUERY_OTHERSCANMODIFY = 10,
+		SBTMSWIZARD_fld_OUTPUTQUERY_CATEGORY = 11,
+		/// <summary>
+		/// Hidden from type-library browsers by flag 0x40; code 12 is still valid.
+		/// </summary>
+		[TypeLibVarAttribute((short)0x40)]		SBTMSWIZARD_fld_TUITIONMANAGEMENTSERVICEID = 12,
+		SBTMSWIZARD_fld_MATCHRECORDSBY = 13,
+		SBTMSWIZARD_fld_SB7RESTRICTIONSID = 14,
+		SBTMSWIZARD_fld_SB7RESTRICTIONSID_NAME = 15,
+	}
+}

@@ -1,0 +1,715 @@
+using System;
+using System.Runtime.InteropServices;
+
+namespace NORLETEC
+{
+	//
+	// EA7MERGE Object
+	//
+	[Guid("96FF871E-5ECA-4DEC-987D-625D9AE50742")]
+	public enum EEAMergeChildren
+	{
+		/// <summary>
+		/// Values start at 1, so the default value 0 names no member and can mark "unset". Members
+		/// carry explicit numbers, so adding one means picking the next free number, never
+		/// renumbering existing ones.
+		/// </summary>
+		EAMERGE_child_FILTERVALUES=1,
+
+		EAMERGE_child_DUPCRITERIAAPPLICANTS=2,
+		EAMERGE_child_DUPCRITERIAFACULTY=3,
+		EAMERGE_child_DUPCRITERIAINDIVIDUALS=4,
+		EAMERGE_child_DUPCRITERIAORGANIZATIONS=5,
+		EAMERGE_child_DUPCRITERIASTUDENTS=6,
+		EAMERGE_child_PREVIEWRECORDS=7
+	}
+
+	/// <summary>
+	/// This GUID is fixed as the enum's identity in the exported COM type library. A changed GUID
+	/// makes a different type to COM clients built against the old one, so keep it when editing
+	/// members.
+	/// </summary>
+	[Guid("38AAA831-6EEF-43BC-BE26-6496B62FAFF1")]
+	public enum EEAMergeFields
+	{
+		/// <summary>
+		/// Every value here is part of the COM contract. Callers pass the raw integer, so a
+		/// renumbered member silently points old callers at a different field.
+		/// </summary>
+		EAMERGE_fld_EA7MERGESID=1,
+		EAMERGE_fld_NAME=2,
+		EAMERGE_fld_DESCRIPTION=3,
+
+		EAMERGE_fld_MERGEUSING=4,
+
+		EAMERGE_fld_INCLUDEAPPLICANTS=5,
+		EAMERGE_fld_INCLUDEFACULTY=6,
+		EAMERGE_fld_INCLUDEINDIVIDUALS=7,
+		EAMERGE_fld_INCLUDEORGANIZATIONS=8,
+		EAMERGE_fld_INCLUDESTUDENTS=9,
+
+		EAMERGE_fld_DUPCHECKINCLUDEAPPLICANTS=10,
+		EAMERGE_fld_DUPCHECKINCLUDEINDIVIDUALS=11,
+		EAMERGE_fld_DUPCHECKINCLUDESTUDENTS=12,
+
+		EAMERGE_fld_RESOLVECONFLICTUSING=13,
+		EAMERGE_fld_CREATEOUTPUTQUERY=14,
+
+		EAMERGE_fld_COMPAREADDRESSTYPE=15,
+		EAMERGE_fld_COMPAREADDRESSLINES=16,
+		EAMERGE_fld_COMPAREADDRESSCITY=17,
+		EAMERGE_fld_COMPAREADDRESSSTATE=18,
+		EAMERGE_fld_COMPAREADDRESSZIP=19,
+		EAMERGE_fld_COMPAREADDRESSNUMCHARS=20,
+
+		EAMERGE_fld_ADDEDBYID=21,
+		EAMERGE_fld_DATEADDED=22,
+		EAMERGE_fld_LASTCHANGEDBYID=23,
+		EAMERGE_fld_DATECHANGED=24,
+
+		EAMERGE_fld_EA7GENERALINFOID=25,
+
+		EAMERGE_fld_LASTRUNBYID=26,
+		EAMERGE_fld_LASTRUNON=27,
+
+		EAMERGE_fld_OTHERSCANEXECUTE=28,
+		EAMERGE_fld_OTHERSCANMODIFY=29,
+
+		/// <summary>
+		/// This belongs with the address-compare group above but takes the next free number, 30.
+		/// Its place in the list has no effect, only its value, so leave it at 30 even if the group
+		/// is reordered.
+		/// </summary>
+		EAMERGE_fld_COMPAREADDRESSZIPCHARS=30,
+
+		/// <summary>
+		/// These two follow the last assigned number, 30. A new field should take 33 so no existing
+		/// value moves.
+		/// </summary>
+		EAMERGE_fld_USEDUPCURRENTSTATUS=31,
+		EAMERGE_fld_USEDUPBILLINGSTATUS=32
+	}
+
+	[Guid("709D5140-008A-41E8-8443-89F58CFDFDDE")]
+	public enum EEAMergePreviewRules
+	{
+		/// <summary>
+		/// Preview rules have their own numbering from 1 and overlap the values in EEAMergeRules. A
+		/// rule number means something only together with its enum type.
+		/// </summary>
+		EAMergePreview_rul_PrimaryHasOneDuplicate=1,
+		EAMergePreview_rul_DuplicateMatchesPrimaryRecordtype=2,
+		EAMergePreview_rul_RecordSelectedOnce=3,
+		EAMergePreview_rul_RecordCanBeAccessed=4
+	}
+
+	[Guid("D3800FE2-36C0-4E58-A4FE-B6510A3EB409")]
+	public enum EEAMergeRules
+	{
+		EAMerge_rul_UniqueName=1,
+
+		EAMerge_rul_DupCritApplicantRequired=2,
+		EAMerge_rul_DupCritFacultyRequired=3,
+		EAMerge_rul_DupCritIndividualRequired=4,
+		EAMerge_rul_DupCritOrganizationRequired=5,
+		EAMerge_rul_DupCritStudentRequired=6,
+
+		EAMerge_rul_OneRecordTypeRequired=7
+	}
+
+	[Guid("13DF5040-F3E2-4484-A490-CCF6706EA71D")]
+	public enum EEAMergeRunWarningRules
+	{
+		/// <summary>
+		/// Warnings are numbered apart from the blocking rules, so value 1 here is a different
+		/// check from EAMerge_rul_UniqueName = 1.
+		/// </summary>
+		EAMergeRun_warning_CanConnectToSSM=1
+	}
+
+	[Guid("C241B6A6-97D9-49E1-8763-B409BF71BEC2")]
+	public enum EEAMergeSubobjects
+	{
+		EAMERGE_sub_FILTERTYPES=1
+	}
+
+	//
+	// EA7MERGEPREVIEW Object
+	//
+	[Guid("CD7D4518-381F-40A2-8261-E8B93435399E")]
+	public enum EEAMergePreviewFields {
+		EAMERGEPREVIEW_fld_EA7MERGEPREVIEWSID	=1,
+		/// <summary>
+		/// This holds the owning merge's ID. Its own value 2 is unrelated to
+		/// EAMERGE_fld_EA7MERGESID = 1 in EEAMergeFields, so the two numbers never mix.
+		/// </summary>
+		EAMERGEPREVIEW_fld_EA7MERGESID	  =2 ,
+		EAMERGEPREVIEW_fld_RECORDISSELECTED	=3,
+		EAMERGEPREVIEW_fld_RECORDISPRIMARY	=4,
+		EAMERGEPREVIEW_fld_EXPANDED	=5,
+		EAMERGEPREVIEW_fld_VISIBLE	=6,
+		/// <summary>
+		/// This is a second preview ID column, next to EA7MERGEPREVIEWSID = 1. The two must stay
+		/// distinct values so each can be addressed on its own.
+		/// </summary>
+		EAMERGEPREVIEW_fld_EA7MERGEPREVIEWSIDLINK	=7,
+
+		EAMERGEPREVIEW_fld_RECORDTYPE	=8,
+		EAMERGEPREVIEW_fld_RECORDTYPEFILTER	=9,
+		EAMERGEPREVIEW_fld_RECORDTYPEMERGING	=10,
+		EAMERGEPREVIEW_fld_EA7RECORDSID	=11,
+
+		//
+		//  Columns from the EA7RECORDS table we are
+		//  interested in previewing.
+		//
+
+		EAMERGEPREVIEW_fld_NAMEFORDISPLAY	=12,
+		/// <summary>
+		/// The values 12 to 46 follow one another without gaps. Code that loops over the preview
+		/// columns by range depends on that, so a new column goes after 49, not in between.
+		/// </summary>
+		EAMERGEPREVIEW_fld_NAMEFORSORT	=13,
+		EAMERGEPREVIEW_fld_USERDEFINEDID	=14,
+
+		EAMERGEPREVIEW_fld_PRIMARYADDRESS	=15,
+		EAMERGEPREVIEW_fld_ADDRESSLINES	=16,
+
+		EAMERGEPREVIEW_fld_BILLINGSTATUS	=17,
+		EAMERGEPREVIEW_fld_BIRTHDATE	=18,
+		EAMERGEPREVIEW_fld_CFDA	=19,
+		EAMERGEPREVIEW_fld_CITY	=20,
+		EAMERGEPREVIEW_fld_CLASSIFICATION	=21,
+		EAMERGEPREVIEW_fld_COUNTRY	=22,
+		EAMERGEPREVIEW_fld_DATEENTERED	=23,
+		EAMERGEPREVIEW_fld_FACULTYSTATUS	=24,
+		EAMERGEPREVIEW_fld_FIRSTNAME	=25,
+		EAMERGEPREVIEW_fld_GENDER	=26,
+		EAMERGEPREVIEW_fld_GRADEENTERED	=27,
+		EAMERGEPREVIEW_fld_GRADELEVEL	=28,
+		EAMERGEPREVIEW_fld_INDUSTRY	=29,
+		EAMERGEPREVIEW_fld_LASTORGNAME	=30,
+		EAMERGEPREVIEW_fld_MAIDENNAME	=31,
+		EAMERGEPREVIEW_fld_MARITALSTATUS	=32,
+		EAMERGEPREVIEW_fld_MIDDLENAME	=33,
+		EAMERGEPREVIEW_fld_NICKNAME	=34,
+		EAMERGEPREVIEW_fld_ORGANIZATIONTYPE	=35,
+		EAMERGEPREVIEW_fld_SSN	=36,
+		EAMERGEPREVIEW_fld_STATE	=37,
+		EAMERGEPREVIEW_fld_STUDENTSTATUS	=38,
+		EAMERGEPREVIEW_fld_SUFFIX1	=39,
+		EAMERGEPREVIEW_fld_SUFFIX2	=40,
+		EAMERGEPREVIEW_fld_TITLE1	=41,
+		EAMERGEPREVIEW_fld_TITLE2	=42,
+		EAMERGEPREVIEW_fld_ZIP	=43,
+		EAMERGEPREVIEW_fld_CONVERSIONATTRIB	=44,
+		EAMERGEPREVIEW_fld_DATELASTCHANGED	=45,
+
+		EAMERGEPREVIEW_fld_ACADEMYID	=46,
+
+		//
+		//  Duplication detection fields
+		//
+		EAMERGEPREVIEW_fld_DUPLICATESEQUENCE	=47,
+		/// <summary>
+		/// Numbers 47 and 48 sit after the record columns. SORTKEY takes 49, the highest value, so
+		/// a preview field added later starts at 50.
+		/// </summary>
+		EAMERGEPREVIEW_fld_NUMDUPLICATES	=48,
+
+		//
+		//  This is used to link the records in 
+		//  a Merge Preview group.
+		//
+		EAMERGEPREVIEW_fld_SORTKEY	=49
+	} ;
+
+
+	//
+	// EA7RELATIONSHIPS Object
+	//
+	[Guid("72ED20F1-A44A-444B-84E1-29856C7D4045")]
+	public enum EEARelationTypes 
+	{
+		/// <summary>
+		/// 0 is not a member. A relation type left at default(EEARelationTypes) matches neither a
+		/// person nor an organization.
+		/// </summary>
+		EARelationType_Person	= 1,
+		EARelationType_Organization	= 2
+	} ;
+
+
+	[Guid("2C38E835-8089-4931-A72F-7019C019C7DC")]
+	public enum EEARELATIONSHIPSFields 
+	{
+		EARELATIONSHIPS_fld_EA7RELATIONSHIPSID	=1,
+		EARELATIONSHIPS_fld_PARENTID	=2,
+		EARELATIONSHIPS_fld_PARENTIDTYPE	=3,
+		EARELATIONSHIPS_fld_RELATIONID	=4,
+		EARELATIONSHIPS_fld_RELATIONIDTYPE	=5,
+		EARELATIONSHIPS_fld_RELATIONTYPE	=6,
+		EARELATIONSHIPS_fld_RELATIONSHIPCODE	=7,
+		EARELATIONSHIPS_fld_RECIPROCALCODE	=8,
+		EARELATIONSHIPS_fld_SEQUENCE	=9,
+		EARELATIONSHIPS_fld_EMERGENCYCONTACT	=10,
+		EARELATIONSHIPS_fld_RECEIVESREPORTCARDS	=11,
+		EARELATIONSHIPS_fld_LIVESWITHSTUDENT	=12,
+		EARELATIONSHIPS_fld_PRINTRELATIONNAME	=13,
+		EARELATIONSHIPS_fld_ORGPOSITION	=14,
+		EARELATIONSHIPS_fld_ORGPOSITIONPRINT	=15,
+		EARELATIONSHIPS_fld_ORGDEPARTMENT	=16,
+		EARELATIONSHIPS_fld_ORGCONTACTTYPE	=17,
+		EARELATIONSHIPS_fld_ORGPRIMARY	=18,
+		EARELATIONSHIPS_fld_NOTES	=19,
+		EARELATIONSHIPS_fld_RELATIONNAME	=20,
+		EARELATIONSHIPS_fld_RECORDTYPE	=21,
+		EARELATIONSHIPS_fld_RELATIONISSPOUSE	=22,
+		EARELATIONSHIPS_fld_IMPORTID	=23,
+		/// <summary>
+		/// FHidden keeps this member out of type-library browsers, but COM callers can still pass
+		/// 24. Because of that, the value stays reserved and must not be reused.
+		/// </summary>
+		[TypeLibVar(TypeLibVarFlags.FHidden)]
+		EARELATIONSHIPS_fld_IsFaculty	=24,
+		EARELATIONSHIPS_fld_ACADEMYID	=25,
+		EARELATIONSHIPS_fld_ADDRESSLINKSID	=26,
+
+		// primary business flag
+		EARELATIONSHIPS_fld_PRIMARYBUSINESS	=27,
+		// contact info import integration
+		EARELATIONSHIPS_fld_INTEGRATIONID  =28,
+		/// <summary>
+		/// The two integration fields take 28 and 29 together. The member after them uses 30, and
+		/// the trailing comma allows a new one to be added without touching that line.
+		/// </summary>
+		EARELATIONSHIPS_fld_INTEGRATIONDATECHANGED  =29,
+		// netclassroom fields
+		EARELATIONSHIPS_fld_ALLOWNETCLASSROOMVIEW = 30,
+
+	} ;
+
+
+	[Guid("E4D64C86-9367-4D8C-A8F1-97EADEFA2437")]
+	public enum EEARelationshipRules 
+	{
+		/// <summary>
+		/// The checks are numbered from 1 in their own space. Compare a failed-rule number only
+		/// against this enum.
+		/// </summary>
+		EARelationship_rul_RelationNotSelf=1,
+		EARelationship_rul_SinglePrintOnTranscript=2,
+		EARelationship_rul_InvalidRecordTypeForRelationship=3,
+		EARelationship_rul_InvalidRecordTypeForSpouse=4
+	} ;
+
+	//
+	// EA7RECORDFINANCIALAID Object
+	//
+
+	[Guid("FFEBECF5-6E74-4C62-B71A-5D5B30FE2187")]
+	public enum EEARecordFinancialAidChildren 
+	{
+		EARECORDFINANCIALAID_child_ATTRIBUTES=1,
+		EARECORDFINANCIALAID_child_TYPES=2
+	} ;
+
+	/// <summary>
+	/// The child collections (attributes, types) are numbered in EEARecordFinancialAidChildren.
+	/// These field values index only the financial aid record itself.
+	/// </summary>
+	[Guid("50B094D9-9429-4C84-89B4-C240416155AE")]
+	public enum EEARECORDFINANCIALAIDFields 
+	{
+		EARECORDFINANCIALAID_fld_EA7RECORDFINANCIALAIDID	=1,
+		EARECORDFINANCIALAID_fld_EA7RECORDSID	=2,
+
+		EARECORDFINANCIALAID_fld_ACADEMICYEAR	=3,
+
+		EARECORDFINANCIALAID_fld_DESIRED	=4,
+		EARECORDFINANCIALAID_fld_FORMSENT	=5,
+		EARECORDFINANCIALAID_fld_DATEFORMSENT	=6,
+		EARECORDFINANCIALAID_fld_FORMRECEIVED	=7,
+		EARECORDFINANCIALAID_fld_DATEFORMRECEIVED	=8,
+		EARECORDFINANCIALAID_fld_FAMILYINCOME	=9,
+		EARECORDFINANCIALAID_fld_ADJUSTEDFAMILYINCOME	=10,
+		EARECORDFINANCIALAID_fld_ATTENDANCECOST	=11,
+		EARECORDFINANCIALAID_fld_REPORTEDCONTRIBUTION	=12,
+		EARECORDFINANCIALAID_fld_EXPECTEDCONTRIBUTION	=13,
+		EARECORDFINANCIALAID_fld_ANNUALQUALIFICATION	=14,
+		EARECORDFINANCIALAID_fld_LETTER	=15,
+		EARECORDFINANCIALAID_fld_LETTERSENT	=16,
+		EARECORDFINANCIALAID_fld_DATELETTERSENT	=17,
+		EARECORDFINANCIALAID_fld_NOTES	=18,
+		EARECORDFINANCIALAID_fld_IMPORTID	=19,
+		EARECORDFINANCIALAID_fld_LETTERSID	=20,
+
+		EARECORDFINANCIALAID_fld_WORDDOC	=21,
+		EARECORDFINANCIALAID_fld_WORDDOCTEXT	=22,
+		EARECORDFINANCIALAID_fld_WORDDOCNAME	=23
+	} ;
+
+
+	//
+	// EA7RECORDFINANCIALAIDTYPES Object
+	//
+	[Guid("A90EFA80-5DB9-4E1C-B726-CB4002BE3F2E")]
+	public enum EEARECORDFINANCIALAIDTYPESFields 
+	{
+		EARECORDFINANCIALAIDTYPES_fld_EA7RECORDFINANCIALAIDTYPESID	=1,
+		/// <summary>
+		/// This links each aid type row to its parent financial aid record, whose own ID field is
+		/// EARECORDFINANCIALAID_fld_EA7RECORDFINANCIALAIDID = 1 in the other enum.
+		/// </summary>
+		EARECORDFINANCIALAIDTYPES_fld_EA7RECORDFINANCIALAIDID	=2,
+		EARECORDFINANCIALAIDTYPES_fld_TYPE	=3,
+		EARECORDFINANCIALAIDTYPES_fld_CATEGORY	=4,
+		EARECORDFINANCIALAIDTYPES_fld_DATEQUALIFIED	=5,
+		EARECORDFINANCIALAIDTYPES_fld_AMOUNTQUALIFY	=6,
+		EARECORDFINANCIALAIDTYPES_fld_DATEGRANTED	=7,
+		EARECORDFINANCIALAIDTYPES_fld_AMOUNTGRANTED	=8,
+		EARECORDFINANCIALAIDTYPES_fld_ACCEPTED	=9,
+		EARECORDFINANCIALAIDTYPES_fld_COMMENTS	=10,
+		EARECORDFINANCIALAIDTYPES_fld_SB7FINANCIALAIDSID	=11
+	} ;
+
+	[Guid("43A20BDF-D261-4DBE-85E7-EB4C01FAE977")]
+	public enum EEARECORDFINANCIALAIDTYPEWarningRules
+	{
+		/// <summary>
+		/// This is a warning enum with a single member. A new warning takes 2 and keeps 1 as it is.
+		/// </summary>
+		EARECORDFINANCIALAIDTYPE_Warning_FinancialAidScheduled=1
+	};  
+
+
+	//
+	// EA7RECORDSALUTATION Object
+	//
+	[Guid("5FC3B401-E8AD-4E94-888B-17E64F782B56")]
+	public enum EEARECORDSSALUTATIONFields 
+	{
+		EARECORDSALUTATION_fld_EARECORDSALUTATIONSID	=1,
+		EARECORDSALUTATION_fld_EARECORDSID	=2,
+		EARECORDSALUTATION_fld_SALUTATIONSID	=3,
+		EARECORDSALUTATION_fld_SALUTATIONTYPE	=4,
+		EARECORDSALUTATION_fld_SALUTATION	=5,
+		EARECORDSALUTATION_fld_IMPORTID	=6
+
+	} ;
+
+
+	//
+	// EA7RESIDENCEHALLPREFERENCE Object
+	//
+	[Guid("CA3A514B-880F-4581-B863-73F23F4F87B0")]
+	public enum EEAResidenceHallPrefs
+	{
+		EAResidenceHallPrefs_DefaultTab=1	/* DefValue could be "H" or "A" for Hall Maintenance or Applicants tab*/
+	};
+
+	//
+	// EA7RESIDENCEPREFERENCES Object
+	//
+	[Guid("B058EF81-9E7D-4D11-8B7C-26C73B93BAEA")]
+	public enum EEAResidenceLifePrefs
+	{
+		/// <summary>
+		/// Both preferences hold Boolean values, so callers store and read them as true/false
+		/// rather than codes.
+		/// </summary>
+		EAResidenceLifePrefs_MealPlan=1,	/* Boolean*/
+		EAResidenceLifePrefs_PromptToSave=2 /* Boolean*/
+	};
+
+	//
+	// EA7SALUTATION Object
+	//
+
+	[Guid("5D709E77-3B20-492C-A44C-2B9D8DD0E4C8")]
+	public enum EEASALUTATIONRules 
+	{
+		EASALUTATION_rul_No_HardCond_Breaks=1,
+		EASALUTATION_rul_Valid_Salutation_ID=2,
+		EASALUTATION_rul_DuplicateTypes=3
+	} ;
+
+
+
+	//
+	// EA7STATUSCHECKLIST Object
+	//
+	[Guid("388BE2CF-2B32-41D2-87D4-A7617BAC0A37")]
+	public enum EEAStatusChecklistChildren 
+	{
+		EASTATUSWIZARDCHECKLISTS_child_ChecklistItems=1
+	} ;
+
+
+
+	//
+	// EA7STATUSEOYWIZARD Object
+	//
+	[Guid("24CBB65D-F28F-4ED4-980A-C4725A6BF043")]
+	public enum EEAStatusEOYWizardRules
+	{
+		EAStatusEOYWizard_rul_UniqueName=1
+	} ;
+
+	[Guid("AFCB19F3-F2FF-477B-A02A-639D6AC4748E")]
+	public enum EEAStatusEOYWizardsFields 
+	{
+		/// <summary>
+		/// The end-of-year and enrollment wizards share many field names but not their numbers. For
+		/// example, DELETETRACKS is 23 here and 33 in EEAStatusEnrollWizardsFields, so never cast a
+		/// value from one enum to the other.
+		/// </summary>
+		EASTATUSEOYWIZARDS_fld_EA7STATUSEOYWIZARDSID  =1,
+		EASTATUSEOYWIZARDS_fld_NAME	=2,
+		EASTATUSEOYWIZARDS_fld_DESCRIPTION	=3,
+		EASTATUSEOYWIZARDS_fld_PROMOTEFORYEAR	=4,
+		EASTATUSEOYWIZARDS_fld_STATUS	=5,
+		EASTATUSEOYWIZARDS_fld_STATUSDATETYPE	=6,
+		EASTATUSEOYWIZARDS_fld_STATUSDATE	=7,
+		EASTATUSEOYWIZARDS_fld_STATUSREASON	=8,
+		EASTATUSEOYWIZARDS_fld_CLEARDORMINFO	=9,
+		EASTATUSEOYWIZARDS_fld_CLEARLOCKERINFO	=10,
+		EASTATUSEOYWIZARDS_fld_PROCESSGRADUATINGSTUDENTS	=11,
+		EASTATUSEOYWIZARDS_fld_EA7PROMOTIONSCHEDULESID	=12,
+		EASTATUSEOYWIZARDS_fld_GRADUATESTATUS	=13,
+		EASTATUSEOYWIZARDS_fld_GRADUATESTATUSDATETYPE	=14,
+		EASTATUSEOYWIZARDS_fld_GRADUATESTATUSDATE	=15,
+		EASTATUSEOYWIZARDS_fld_GRADUATESTATUSREASON	=16,
+		EASTATUSEOYWIZARDS_fld_GRADUATIONDATETYPE	=17,
+		EASTATUSEOYWIZARDS_fld_GRADUATIONDATE	=18,
+		/// <summary>
+		/// Each "...TYPE" field sits directly before the value it qualifies (DATEENROLLEDTOTYPE =
+		/// 19, DATEENROLLEDTO = 20). Keep new pairs adjacent in the same way.
+		/// </summary>
+		EASTATUSEOYWIZARDS_fld_DATEENROLLEDTOTYPE	=19,
+		EASTATUSEOYWIZARDS_fld_DATEENROLLEDTO	=20,
+		EASTATUSEOYWIZARDS_fld_REASONLEFT	=21,
+		EASTATUSEOYWIZARDS_fld_UPDATEGRADELEFT	=22,
+		EASTATUSEOYWIZARDS_fld_DELETETRACKS	=23,
+		EASTATUSEOYWIZARDS_fld_TRACKTYPE	=24,
+		EASTATUSEOYWIZARDS_fld_TRACKDATE	=25,
+		EASTATUSEOYWIZARDS_fld_TRACK	=26,
+		EASTATUSEOYWIZARDS_fld_TRACKYEARTYPE	=27,
+		EASTATUSEOYWIZARDS_fld_TRACKYEAR	=28,
+		EASTATUSEOYWIZARDS_fld_DELETECHECKLISTS	=29,
+		EASTATUSEOYWIZARDS_fld_CHECKLISTTYPE	=30,
+		EASTATUSEOYWIZARDS_fld_CHECKLISTDATE	=31,
+		EASTATUSEOYWIZARDS_fld_CHECKLIST	=32,
+		EASTATUSEOYWIZARDS_fld_CHECKLISTYEARTYPE	=33,
+		EASTATUSEOYWIZARDS_fld_CHECKLISTYEAR	=34,
+		EASTATUSEOYWIZARDS_fld_ADDACTION	=35,
+		EASTATUSEOYWIZARDS_fld_PRINTCONTROLREPORT	=36,
+		EASTATUSEOYWIZARDS_fld_PRINTER	=37,
+		EASTATUSEOYWIZARDS_fld_CREATEOUTPUTQUERY	=38,
+		EASTATUSEOYWIZARDS_fld_CREATEEXCEPTIONQUERY	=39,
+		EASTATUSEOYWIZARDS_fld_ADDEDBYID	=40,
+		EASTATUSEOYWIZARDS_fld_DATEADDED	=41,
+		EASTATUSEOYWIZARDS_fld_LASTCHANGEDBYID	=42,
+		EASTATUSEOYWIZARDS_fld_DATECHANGED	=43,
+
+		EASTATUSEOYWIZARDS_fld_EA7GENERALINFOID	=44,
+
+		EASTATUSEOYWIZARDS_fld_LASTRUNBYID	=45,
+		EASTATUSEOYWIZARDS_fld_LASTRUNON	=46,
+
+		EASTATUSEOYWIZARDS_fld_OTHERSCANEXECUTE	=47,
+		EASTATUSEOYWIZARDS_fld_OTHERSCANMODIFY	=48
+	} ;
+
+	[Guid("915E7F84-53E0-46A4-8060-D8968B641703")]
+	public enum EEAStatusEOYWizardSubobjects
+	{
+		/// <summary>
+		/// Same value as the merge and enrollment FILTERTYPES subobjects. It is only distinct
+		/// through its enum type.
+		/// </summary>
+		EASTATUSEOYWIZARDS_sub_FILTERTYPES=1
+	} ;
+
+	[Guid("901D2167-34E4-4560-9EE4-7C6D22BACA2C")]
+	public enum EEAStatusEOYWizardChildren 
+	{
+		/// <summary>
+		/// Child numbering differs between the wizards: FILTERVALUES is 2 here, 4 in enrollment and
+		/// 1 in merge.
+		/// </summary>
+		EASTATUSEOYWIZARDS_child_ACTION=1,
+		EASTATUSEOYWIZARDS_child_FILTERVALUES=2
+	} ;
+
+	//
+	// EA7STATUSENROLLWIZARD Object
+	//
+
+	[Guid("C1F30AA8-54DB-4FFF-87F5-DA6CB2111FB4")]
+	public enum EEAStatusEnrollWizardRules
+	{
+		EAStatusEnrollWizard_rul_UniqueName=1
+	} ;
+
+	[Guid("9B8A3567-78F5-4CF3-BB00-76387D51F8E9")]
+	public enum EEAStatusEnrollWizardChildren 
+	{
+		EASTATUSENROLLWIZARDS_child_ACTION=1, 
+		EASTATUSENROLLWIZARDS_child_REPORTCARDRELATIONSHIPS=2, 
+		EASTATUSENROLLWIZARDS_child_TRANSCRIPTRELATIONSHIPS=3, 
+		EASTATUSENROLLWIZARDS_child_FILTERVALUES=4, 
+		EASTATUSENROLLWIZARDS_child_ATTRIBTYPES=5, 
+		EASTATUSENROLLWIZARDS_child_ATTRIBUTESRO=6, 
+		EASTATUSENROLLWIZARDS_child_ATTRIBUTESSB=7, 
+		EASTATUSENROLLWIZARDS_child_ADVISORS=8 
+	} ;
+
+
+	[Guid("DC6C3CE7-8251-49A6-891F-4F0A3409A12B")]
+	public enum EEAStatusEnrollWizardRelationshipsFields 
+	{
+		EASTATUSENROLLWIZARDRELATIONSHIPS_fld_EA7STATUSENROLLWIZARDRELATIONSHIPSID	=1,
+		EASTATUSENROLLWIZARDRELATIONSHIPS_fld_EA7STATUSENROLLWIZARDSID	=2,
+		EASTATUSENROLLWIZARDRELATIONSHIPS_fld_RELATIONSHIP	=3,
+		EASTATUSENROLLWIZARDRELATIONSHIPS_fld_RECORDFOR	=4
+
+	} ;
+
+	[Guid("CEF0E141-4502-45BD-B7F2-4EAA5A40BB42")]
+	public enum EEAStatusEnrollWizardsFields 
+	{
+		/// <summary>
+		/// Fields 59 to 64 follow the audit and permission block. A new enrollment wizard field
+		/// takes 65.
+		/// </summary>
+		EASTATUSENROLLWIZARDS_fld_EA7STATUSENROLLWIZARDSID =1,
+		EASTATUSENROLLWIZARDS_fld_NAME	=2,
+		EASTATUSENROLLWIZARDS_fld_DESCRIPTION	=3,
+		EASTATUSENROLLWIZARDS_fld_SCHOOLSID	=4,
+		EASTATUSENROLLWIZARDS_fld_STATUS	=5,
+		EASTATUSENROLLWIZARDS_fld_STATUSDATETYPE	=6,
+		EASTATUSENROLLWIZARDS_fld_STATUSDATE	=7,
+		EASTATUSENROLLWIZARDS_fld_STATUSREASON	=8,
+		EASTATUSENROLLWIZARDS_fld_SETCURRENTGRADEHOW	=9,
+		EASTATUSENROLLWIZARDS_fld_CURRENTGRADEPROMOTIONSCHEDULEID	=10,
+		EASTATUSENROLLWIZARDS_fld_CURRENTGRADEIFBLANKTYPE	=11,
+		EASTATUSENROLLWIZARDS_fld_CURRENTGRADEIFBLANK	=12,
+		EASTATUSENROLLWIZARDS_fld_CURRENTGRADETYPE	=13,
+		EASTATUSENROLLWIZARDS_fld_CURRENTGRADE	=14,
+		EASTATUSENROLLWIZARDS_fld_OVERWRITEEXISTINGCURRENTGRADE	=15,
+		EASTATUSENROLLWIZARDS_fld_STUDENTPROGRESSIONGRADETYPE	=16,
+		EASTATUSENROLLWIZARDS_fld_STUDENTPROGRESSIONGRADE	=17,
+		EASTATUSENROLLWIZARDS_fld_STUDENTPROGRESSIONYEARID	=18,
+		EASTATUSENROLLWIZARDS_fld_CHANGEAPPLICANTIDPREFIX	=19,
+		EASTATUSENROLLWIZARDS_fld_DATEENROLLEDFROMTYPE	=20,
+		EASTATUSENROLLWIZARDS_fld_DATEENROLLEDFROM	=21,
+		EASTATUSENROLLWIZARDS_fld_CLASSOF	=22,
+		EASTATUSENROLLWIZARDS_fld_GRADEENROLLEDTYPE	=23,
+		EASTATUSENROLLWIZARDS_fld_GRADEENROLLED	=24,
+		EASTATUSENROLLWIZARDS_fld_BOARDTYPE	=25,
+		EASTATUSENROLLWIZARDS_fld_HOMEROOMTEACHERID	=26,
+		EASTATUSENROLLWIZARDS_fld_EA7ROOMSID	=27,
+		EASTATUSENROLLWIZARDS_fld_ADVISORID	=28,
+		EASTATUSENROLLWIZARDS_fld_SETREPORTCARDRELATIONSHIPS	=29,
+		EASTATUSENROLLWIZARDS_fld_REPORTCARDRELATIONSLIVEWITHSTUDENT	=30,
+		EASTATUSENROLLWIZARDS_fld_SETTRANSCRIPTRELATIONSHIPS	=31,
+		EASTATUSENROLLWIZARDS_fld_TRANSCRIPTRELATIONSLIVEWITHSTUDENT	=32,
+		EASTATUSENROLLWIZARDS_fld_DELETETRACKS	=33,
+		EASTATUSENROLLWIZARDS_fld_TRACKTYPE	=34,
+		EASTATUSENROLLWIZARDS_fld_TRACKDATE	=35,
+		EASTATUSENROLLWIZARDS_fld_TRACK	=36,
+		EASTATUSENROLLWIZARDS_fld_TRACKYEARTYPE	=37,
+		EASTATUSENROLLWIZARDS_fld_TRACKYEAR	=38,
+		EASTATUSENROLLWIZARDS_fld_DELETECHECKLISTS	=39,
+		EASTATUSENROLLWIZARDS_fld_CHECKLISTTYPE	=40,
+		EASTATUSENROLLWIZARDS_fld_CHECKLISTDATE	=41,
+		EASTATUSENROLLWIZARDS_fld_CHECKLIST	=42,
+		EASTATUSENROLLWIZARDS_fld_CHECKLISTYEARTYPE	=43,
+		EASTATUSENROLLWIZARDS_fld_CHECKLISTYEAR	=44,
+		EASTATUSENROLLWIZARDS_fld_ADDACTION	=45,
+		EASTATUSENROLLWIZARDS_fld_PRINTCONTROLREPORT	=46,
+		EASTATUSENROLLWIZARDS_fld_PRINTER	=47,
+		EASTATUSENROLLWIZARDS_fld_CREATEOUTPUTQUERY	=48,
+		EASTATUSENROLLWIZARDS_fld_CREATEEXCEPTIONQUERY	=49,
+		EASTATUSENROLLWIZARDS_fld_ADDEDBYID	=50,
+		EASTATUSENROLLWIZARDS_fld_DATEADDED	=51,
+		EASTATUSENROLLWIZARDS_fld_LASTCHANGEDBYID	=52,
+		EASTATUSENROLLWIZARDS_fld_DATECHANGED	=53,
+
+		EASTATUSENROLLWIZARDS_fld_EA7GENERALINFOID	=54,
+
+		EASTATUSENROLLWIZARDS_fld_LASTRUNBYID =55,
+		EASTATUSENROLLWIZARDS_fld_LASTRUNON	=56,
+
+		EASTATUSENROLLWIZARDS_fld_OTHERSCANEXECUTE =57,
+		EASTATUSENROLLWIZARDS_fld_OTHERSCANMODIFY	=58,
+
+		EASTATUSENROLLWIZARDS_fld_SETDEGREEINFORMATION	=59,
+		EASTATUSENROLLWIZARDS_fld_DEGREE	=60,
+		EASTATUSENROLLWIZARDS_fld_DEGREEDECLAREDON	=61,
+		EASTATUSENROLLWIZARDS_fld_MAJOR	=62,
+		EASTATUSENROLLWIZARDS_fld_MAJORDECLAREDON	=63,
+
+		EASTATUSENROLLWIZARDS_fld_SESSIONID	=64
+	} ;
+
+	[Guid("7D4F650B-AFDE-4A94-911F-7ED7686EA888")]
+	public enum EEAStatusEnrollWizardSubobjects
+	{
+		EASTATUSENROLLWIZARDS_sub_FILTERTYPES=1
+	} ;
+
+
+
+	//
+	// EA7LOADSTUDENTS Object
+	//
+
+	[Guid("B332CFE5-71B2-4867-A6E9-078B29970DC8")]
+	public enum EEALoadStudentsFormFlags 
+	{
+		/// <summary>
+		/// These are bit flags meant to be OR-ed together. For example, AskTerm | AskPriority = 5
+		/// asks for term and priority but not teacher. A new flag must be the next power of two, 8,
+		/// or it would overlap an existing combination.
+		/// </summary>
+		EEALoadStudentFlag_AskTerm=1,
+		EEALoadStudentFlag_AskTeacher=2,
+		EEALoadStudentFlag_AskPriority=4	
+	} ;
+
+	[Guid("EA71B2A8-0028-45D9-9DDA-E6034CB728DD")]
+	public enum EEAGradesPrefStartClassSkillsViewIn
+	{
+		/// <summary>
+		/// 0 is not a member, so an unset preference matches neither the grades view nor the skills
+		/// view.
+		/// </summary>
+		EAGradesPrefStartClassSkillsViewIn_Grades=1,
+		EAGradesPrefStartClassSkillsViewIn_Skills=2
+	};
+
+
+	//
+	// EA7GRADES Object
+	//
+
+	[Guid("07DDE9D4-F3AE-4937-A180-9A1A8FBDF399")]
+	public enum EEAGradesColumns
+	{
+		/// <summary>
+		/// Column numbers start at 1 and run without gaps up to 9. A new column takes 10 so the
+		/// existing column numbers stay as they are.
+		/// </summary>
+		EAGradesColumn_Grade=1,
+		EAGradesColumn_AttemptedCredits=2,
+		EAGradesColumn_AwardedCredits=3,
+		EAGradesColumn_UseIncalculations=4,
+		EAGradesColumn_PrintGradeOnTranscripts=5,
+		EAGradesColumn_PrintGradeOnReportCards=6,
+		EAGradesColumn_Comment=7,
+		EAGradesColumn_PrintCommentOnTranscripts=8,
+		EAGradesColumn_PrintCommentOnReportCards=9
+	} ;
+}

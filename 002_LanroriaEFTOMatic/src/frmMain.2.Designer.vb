@@ -1,0 +1,59 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabPaymentSearch As System.Windows.Forms.TabPage
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cmdSettings As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblVersion As System.Windows.Forms.Label
+    Friend WithEvents lnkCyvoRo As System.Windows.Forms.LinkLabel
+    Friend WithEvents sfdMain As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ttpMain As System.Windows.Forms.ToolTip
+    Friend WithEvents tab1099 As System.Windows.Forms.TabPage
+    Friend WithEvents dgv1099Vendors As System.Windows.Forms.DataGridView
+    Friend WithEvents lblStatementReports As System.Windows.Forms.Label
+    Friend WithEvents lblQuery As System.Windows.Forms.Label
+    Friend WithEvents cboReportFormat As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdGetQueryResults As System.Windows.Forms.Button
+    Friend WithEvents cboQueriesRecipients As System.Windows.Forms.ComboBox
+    Friend WithEvents lnkSelectAllVendors As System.Windows.Forms.LinkLabel
+    Friend WithEvents btnSend1099s As System.Windows.Forms.Button
+    Friend WithEvents cbo1099EmailTemplate As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl1099EmailTemplate As System.Windows.Forms.Label
+    Friend WithEvents lnkDeselectAllVendors As System.Windows.Forms.LinkLabel
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents colName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colLastActionDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colEmailAddresses As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents rdoPurchaseOrders As System.Windows.Forms.RadioButton
+    Friend WithEvents rdo1099Forms As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlResults As System.Windows.Forms.Panel
+    Friend WithEvents grpEmailStatus As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEmailProgress As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cboEmailTemplates As System.Windows.Forms.ComboBox
+    Friend WithEvents lnkDeselectAllPayments As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkSelectAllPayments As System.Windows.Forms.LinkLabel
+    Friend WithEvents cmdSendNotifications As System.Windows.Forms.Button
+    Friend WithEvents dgvPayments As System.Windows.Forms.DataGridView
+    Friend WithEvents colCheckID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colProcess As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents colCheckNum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colAmount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colPayee As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colContactName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colEmail As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pnlSearch As System.Windows.Forms.Panel
+    Friend WithEvents radSearchByDateRange As System.Windows.Forms.RadioButton
+    Friend WithEvents lblDateRange1 As System.Windows.Forms.Label
+    Friend WithEvents cboQueriesAPPayments As System.Windows.Forms.ComboBox
+    Friend WithEvents dtpFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents radSearchByPYQuery As System.Windows.Forms.RadioButton
+    Friend WithEvents lblDateRange2 As System.Windows.Forms.Label
+    Friend WithEvents radSearchByAPQuery As System.Windows.Forms.RadioButton
+
+End Class

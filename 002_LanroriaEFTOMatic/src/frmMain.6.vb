@@ -1,0 +1,389 @@
+Imports Blackbaud.PIA.FE7.AFNLibB
+Imports Blackbaud.PIA.FE7.AFNInterfaces
+
+Imports System.IO
+Imports System.Xml.XPath
+Imports System.Xml.Serialization
+Imports System.Net.Mail
+Imports NORLETEC
+
+Imports Blackbaud.PIA.FE7.BBAFNAPI7
+
+Partial Public Class frmMain
+  Inherits System.Windows.Forms.Form
+
+
+#Region "Properties"
+
+#Region "Controls"
+
+#End Region
+
+#End Region
+
+#Region "Custom functions"
+
+  ''' <summary>
+  ''' Acceptance is tracked per user, so the dialog appears only until the current user accepts it;
+  ''' closing it any other way than OK returns False and records nothing.
+  ''' </summary>
+  Private Function EULAAccepted() As Boolean
+    Dim lCurrentUserID As Integer = moSC.CurrentUserID
+    If cEFTSettings.UserHasAcceptedEULA(lCurrentUserID) Then Return True
+
+    'show the EULA form
+    Dim fEULA As New frmEULA
+    fEULA.ShowDialog(Me)
+
+    If fEULA.DialogResult = Windows.Forms.DialogResult.OK Then
+      cEFTSettings.UserAcceptedEULA(lCurrentUserID)
+      Return True
+    Else
+      Return False
+    End If
+  End Function
+
+  Private Sub LoadMRUs()
+    With My.Settings
+      ' An empty or unknown saved search type falls back to the AP query search.
+      Select Case .MRU_SearchType
+        Case MRU_SearchType_Check_Num
+          Me.radSearchByNumber.Checked = True
+        Case MRU_SearchType_DATE_RANGE
+          Me.radSearchByDateRange.Checked = True
+        Case MRU_SearchType_Query_PY
+          Me.radSearchByPYQuery.Checked = True
+        Case MRU_SearchType_Query_AP
+          Me.radSearchByAPQuery.Checked = True
+        Case Else
+          Me.radSearchByAPQuery.Checked = True
+      End Select
+      ' Called after the radio button is set so the dependent controls match the restored search
+      ' type.
+      SetSearchType()
+
+
+    End With
+  End Sub
+
+  Private Sub SaveMRUs()
+    With My.Settings
+      ' The first checked radio button wins; if none is checked, the saved search type is left
+      ' unchanged.
+      Select Case True
+        Case Me.radSearchByDateRange.Checked
+          .MRU_SearchType = MRU_SearchType_DATE_RANGE
+        Case Me.radSearchByNumber.Checked
+          .MRU_SearchType = MRU_SearchType_Check_Num
+        Case Me.radSearchByAPQuery.Checked
+          .MRU_SearchType = MRU_SearchType_Query_AP
+        Case Me.radSearchByPYQuery.Checked
+          .MRU_SearchType = MRU_SearchType_Query_PY
+      End Select
+
+      If Me.radSearchByNumber.Checked Then
+        .MRU_System = CInt(Me.cboSystemForCheckRange.SelectedValue)
+      ElseIf Me.radSearchByDateRange.Checked Then
+        .MRU_System = CInt(Me.cboSystemForDateRange.SelectedValue)
+      ElseIf Me.radSearchByAPQuery.Checked Then
+        ' Query searches have no system picker, so the system is fixed by the search type.
+        .MRU_System = Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
+      ElseIf Me.radSearchByPYQuery.Checked Then
+        .MRU_System = Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_PAYROLL
+      End If
+
+      ' CInt turns an empty selection into 0, so nothing selected is saved as 0.
+      .MRU_BankID = CInt(Me.cboBanks.SelectedValue)
+      .MRU_APQueryID = CInt(Me.cboQueriesAPPayments.SelectedValue)
+      .MRU_PYQueryID = CInt(Me.cboQueriesPayrollPayments.SelectedValue)
+      .Save()
+    End With
+  End Sub
+
+  Private Sub InitializeVendorGrid()
+    'Load the grid context menu
+    Me.modgvVendorMenu = New Windows.Forms.ContextMenuStrip
+    With Me.modgvVendorMenu.Items
+      .Add("Open Vendor").Name = "mnuViewRecipient"
+      .Add("Open Purchase Order").Name = "mnuPurchaseOrder"
+      .Add("Preview Email").Name = "mnuPreview"
+      .Add("Preview 1099").Name = "mnuPreview1099"
+      With .Add("Export grid to Excel")
+        .Name = "mnuExport"
+        .ToolTipText = "Export this grid to an Excel file"
+      End With
+    End With
+    Me.dgv1099Vendors.Rows.Clear()
+    Me.dgv1099Vendors.AutoSizeColumnsMode = Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+
+  End Sub
+  Private Sub InitializeCheckGrid()
+    'Load the grid context menu
+    Me.moDGVMenu = New Windows.Forms.ContextMenuStrip
+
+    With Me.moDGVMenu.Items.Add("Set email address for contact")
+      .Name = "mnuSetEmail"
+      .ToolTipText = "Change the email address for this contact record. Note: this will affect all current and future checks for this contact."
+    End With
+    With Me.moDGVMenu.Items.Add("View check")
+      .Name = "mnuViewCheck"
+    End With
+    With Me.moDGVMenu.Items.Add("View vendor")
+      .Name = "mnuViewVendor"
+    End With
+    With Me.moDGVMenu.Items.Add("View employee")
+      .Name = "mnuViewEmployee"
+      ' Hidden by default.
+      .Visible = False
+    End With
+
+    Me.moDGVMenu.Items.Add("Preview email").Name = "mnuPreview"
+    With Me.moDGVMenu.Items.Add("Preview Check Stub")
+      .Name = "mnuCheckStub"
+    End With
+    With Me.moDGVMenu.Items.Add("Reset notification status")
+      .Name = "mnuResetStatus"
+      .ToolTipText = "Remove the 'Notice Sent' flag from this check so that notice may be sent again"
+    End With
+    With Me.moDGVMenu.Items.Add("Reset notification status for ALL rows")
+      .Name = "mnuResetStatusALL"
+      .ToolTipText = "Remove the 'Notice Sent' flag from all checks that have already been sent so that notices may be sent again"
+    End With
+    With Me.moDGVMenu.Items.Add("Export grid to Excel")
+      .Name = "mnuExport"
+      .ToolTipText = "Export this grid to an Excel file"
+    End With
+
+    Me.dgvPayments.ContextMenuStrip = Me.moDGVMenu
+    Me.dgvPayments.Rows.Clear()
+
+    ' These cell styles are created here, so rows that use them need this method to have run
+    ' first.
+    Me.moDGVNormalCellStyle = New DataGridViewCellStyle
+    Me.moDGVNormalCellStyle.BackColor = Color.White
+    Me.moDGVAlreadySentCellStyle = New DataGridViewCellStyle
+    Me.moDGVAlreadySentCellStyle.BackColor = Color.LightGray
+    Me.moDGVAlreadySentCellStyle.ForeColor = Color.DarkGray
+    Me.moDGVNoEmailCellStyle = New DataGridViewCellStyle
+    Me.moDGVNoEmailCellStyle.BackColor = Color.LightGray
+    Me.moDGVNoEmailCellStyle.ForeColor = Color.Red
+    Me.moDGVNoEmailCellStyle.SelectionForeColor = Color.Red
+
+  End Sub
+  Private Sub LoadEmailTemplateList(ByVal eSystem As Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems)
+    With Me.cboEmailTemplates
+      ' The binding is removed first because Items cannot be cleared while the list is bound to a
+      ' data source.
+      .DataSource = Nothing
+      .Items.Clear()
+      .DisplayMember = "Name"
+      .ValueMember = "TextStreamID"
+      Select Case eSystem
+        Case Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
+          .DataSource = cEFTSettings.EMAIL_AP_Templates
+        Case Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_PAYROLL
+          .DataSource = cEFTSettings.EMAIL_PY_Templates
+        ' Volunteers gets no templates, so the list stays empty for that system.
+        Case Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_VOLUNTEERS
+      End Select
+      .Refresh()
+    End With
+    With Me.cbo1099EmailTemplate
+      .DataSource = Nothing
+      .Items.Clear()
+      .DisplayMember = "Name"
+      .ValueMember = "TextStreamID"
+      ' The tax-form template list always uses the AP templates, whatever system is passed in.
+      .DataSource = cEFTSettings.EMAIL_AP_Templates
+      .Refresh()
+    End With
+  End Sub
+
+  Private Function GetEFTsForBank_PY(sWhere As String) As List(Of cEFTPayment)
+
+    Dim oCol As Blackbaud.PIA.FE7.BBAFNAPI7.CPYChecks = Nothing
+    Dim oC As Blackbaud.PIA.FE7.BBAFNAPI7.CPYCheck = Nothing
+    Dim tCol As List(Of cEFTPayment) = New List(Of cEFTPayment)
+    Try
+      ' The payroll object is created on first use and kept for the life of the form.
+      If Me.moPY Is Nothing Then
+        Me.moPY = New Blackbaud.PIA.FE7.AFNLibB.cPYClass
+        Me.moPY.Init(Me.moSC)
+      End If
+      oCol = New Blackbaud.PIA.FE7.BBAFNAPI7.CPYChecksClass
+      oCol.Init(Me.moSC, Blackbaud.PIA.FE7.BBAFNAPI7.EST_CheckTypes.EST_CheckRegistry,
+                Blackbaud.PIA.FE7.BBAFNAPI7.TopViewFilter_Check.ECHEK_EftChecks,
+                sWhere, True)
+
+      For Each oC In oCol
+        ' Regular checks are always included; bank drafts only when IncludeBankDrafts is set.
+        If oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_Check OrElse
+           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
+
+          tCol.Add(CreatePaymentFromCheck(oC))
+          ' Released only after CreatePaymentFromCheck has copied everything it needs from the
+          ' check.
+          cEFTCommon.CloseFEObject(oC)
+        End If
+      Next
+      oCol.CloseDown()
+
+    Catch ex As Exception
+      MsgBox("Error creating payroll check collection. Error: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
+      ' On any error the caller gets Nothing rather than a partial list, so callers must test for
+      ' Nothing before using the result.
+      tCol = Nothing
+    Finally
+      ' Runs on both the success and the error path, so the collection is released even when
+      ' loading a check fails.
+      cEFTCommon.CloseFEObject(oCol)
+    End Try
+    Return tCol
+
+  End Function
+
+  Private Function GetEFTsForBank_AP(ByVal sWhere As String) As List(Of cEFTPayment)
+
+    Dim oCol As Blackbaud.PIA.FE7.BBAFNAPI7.CAPChecks
+    Dim oC As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheck
+    Dim tCol As List(Of cEFTPayment) = New List(Of cEFTPayment)
+    oCol = Nothing
+    Try
+      oCol = New Blackbaud.PIA.FE7.BBAFNAPI7.CAPChecksClass
+      oCol.Init(Me.moSC, Blackbaud.PIA.FE7.BBAFNAPI7.EST_CheckTypes.EST_CheckRegistry,
+                Blackbaud.PIA.FE7.BBAFNAPI7.TopViewFilter_Check.ECHEK_EftChecks,
+                sWhere, True)
+
+      For Each oC In oCol
+        If oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_Check OrElse
+           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
+
+          tCol.Add(CreatePaymentFromCheck(oC))
+          cEFTCommon.CloseFEObject(oC)
+        End If
+      Next
+      oCol.CloseDown()
+
+
+    Catch ex As Exception
+      MsgBox("Error loading AP check collection. Error: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
+      ' On any error the caller gets Nothing rather than a partial list.
+      tCol = Nothing
+    Finally
+      cEFTCommon.CloseFEObject(oCol)
+    End Try
+    Return tCol
+  End Function
+
+  Private Function CreatePaymentFromCheck(ByVal oCheck As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheck) As cEFTPayment
+
+    Dim tPayment As New cEFTPayment
+
+    ' The shared common-code object and its GL are created once and reused by every later call.
+    If cEFTCommon.moCC Is Nothing Then
+      cEFTCommon.moCC = New Blackbaud.PIA.FE7.AFNLibB.CCommonCodeClass
+      cEFTCommon.moCC.Init(Me.moSC)
+      cEFTCommon.moGL = cEFTCommon.moCC.GL
+    End If
+
+    With oCheck
+      tPayment.Amount = .Fields(ECHECKSFields.ECHECKS_Fields_Amount)
+      tPayment.BankAccount = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_BankAccountNumber), True)
+      tPayment.BankDescription = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_BankIDs), True)
+      tPayment.CheckAmount = .Fields(ECHECKSFields.ECHECKS_Fields_CheckAmount)
+      tPayment.CheckDate = .Fields(ECHECKSFields.ECHECKS_Fields_CheckDate)
+      tPayment.CheckNotes = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_Note), True)
+      tPayment.CheckNumber = .Fields(ECHECKSFields.ECHECKS_Fields_CheckNumber)
+      tPayment.CheckType = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_CheckType), True)
+      tPayment.Description = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_Description), True)
+      tPayment.ID = .Fields(ECHECKSFields.ECHECKS_Fields_ID)
+
+      ' A check counts as already notified only when its EFT bank name field is non-empty and
+      ' contains the NOTICE_SENT marker; a null or empty field means not sent.
+      tPayment.NoticeSent = Not (String.IsNullOrEmpty(CStr(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankName))) OrElse
+                                Not CStr(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankName)).Contains(NOTICE_SENT))
+
+      ' PayeeCode comes from the EFT entry description field and TaxID from the EFT bank account
+      ' type field, not from fields of those names.
+      tPayment.PayeeCode = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_EFTEntryDescription), True)
+      tPayment.PayeeName = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_Payee), True)
+      ' TransactionNotes takes the whole EFT bank name field, including the NOTICE_SENT marker
+      ' when present.
+      tPayment.TransactionNotes = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankName), True)
+      tPayment.TaxID = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankAccountType), True)
+      tPayment.Unwritten = .Fields(ECHECKSFields.ECHECKS_Fields_Unwritten)
+
+      ' Without payment options, EFTEntryDescription and EFTFederalID keep their defaults.
+      If .PaymentOptions IsNot Nothing Then
+        With .PaymentOptions
+          tPayment.EFTEntryDescription = .Fields(EPAYMENTOPTIONSFields.EPAYMENTOPTIONS_Fields_RemittanceName)
+          tPayment.EFTFederalID = .Fields(EPAYMENTOPTIONSFields.EPAYMENTOPTIONS_Fields_RemittanceTaxID)
+        End With
+      End If
+
+    End With
+
+
+    Dim bFirstInvoice As Boolean = True
+    Dim sCheckTemplate As String = oCheck.Fields(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckNumber) & vbTab & oCheck.Fields(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckAmount) & vbTab & oCheck.Fields(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckDate)
+
+    'Get the details for invoices/vouchers
+    Dim oDeet As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheckDetailItem
+    Dim oXD As cEFTTransactionDetail
+    Dim oInv As Blackbaud.PIA.FE7.BBAFNAPI7.CAPInvoice
+    For Each oDeet In oCheck.TransactionDetails
+      oXD = New cEFTTransactionDetail
+      Select Case CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentType))
+        Case EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice
+          If bFirstInvoice Then
+            oInv = New Blackbaud.PIA.FE7.BBAFNAPI7.CAPInvoiceClass
+            oInv.Init(Me.moSC)
+            oInv.Load(CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentID)), True)
+            tPayment.VendorID = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_VendorID)
+            tPayment.ContactID = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_ContactID)
+            ' InvoiceAmount is set only for invoice details; voucher details leave it at its
+            ' default.
+            oXD.InvoiceAmount = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_InvoiceAmount)
+            oInv.CloseDown()
+            oInv = Nothing
+            tPayment.ContactEmail = cEFTCommon.GetContactEmails(tPayment.VendorID, tPayment.ContactID, tPayment.ContactName, tPayment.EFTBankName, tPayment.EFTBankAccountType, tPayment.EFTBankAccountNumber, tPayment.AddressBlock, tPayment.AddressCity, tPayment.AddressState, tPayment.AddressZIP, False, tPayment.PayeeLastName)
+          End If
+        Case EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Voucher
+        Case Else
+          ' An unknown parent type stops the loop, so this detail and all later ones are left out,
+          ' but the payment is still returned.
+          MsgBox("Unhandled check parent type. Type = '" & CStr(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentType)) & "'.")
+          Exit For
+      End Select
+
+      oXD.Amount = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_Amount)
+      oXD.Description = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_Description), True)
+      oXD.DetailDate = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_Date)
+      oXD.DiscountAmount = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_DiscountAmount)
+      oXD.ID = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ID)
+      oXD.TransactionNumber = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_TransactionNumber), True)
+      oXD.TransactionType = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_TransactionType), True)
+      oXD.ParentID = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentID)
+      ' The list is created on first use, so a check with no detail items leaves
+      ' TransactionDetails as Nothing.
+      If tPayment.TransactionDetails Is Nothing Then tPayment.TransactionDetails = New ArrayList
+      tPayment.TransactionDetails.Add(oXD)
+
+      ' Releases each detail's COM wrapper as soon as it has been copied rather than waiting for
+      ' garbage collection.
+      System.Runtime.InteropServices.Marshal.ReleaseComObject(oDeet)
+      oDeet = Nothing
+    Next
+    ' When no contact name was found, for example a check with only voucher details, the payee
+    ' name is shown instead.
+    If String.IsNullOrEmpty(tPayment.ContactName) Then tPayment.ContactName = tPayment.PayeeName
+
+    Return tPayment
+
+
+  End Function
+
+#End Region
+
+
+End Class
