@@ -1,6 +1,3 @@
-Imports Blackbaud.PIA.FE7
-Imports Blackbaud.PIA.FE7.AFNInterfaces
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 
 Module cEFTCommon
 
@@ -11,12 +8,12 @@ Module cEFTCommon
     Public mbEnableAP As Boolean = True
     Public mbEnablePY As Boolean = True
 
-    Public moSC As BBAFNAPI7.IBBSessionContext
-    Public Bank As BBAFNAPI7.cBank
-    Public meCurrentFESystem As BBAFNAPI7.EBlackbaudSystems
+    Public moSC As IBBSessionContext
+    Public Bank As cBank
+    Public meCurrentFESystem As EBlackbaudSystems
 
-    Friend moCC As Blackbaud.PIA.FE7.AFNLibB.CCommonCode
-    Friend moGL As Blackbaud.PIA.FE7.AFNLibB.CGl
+    Friend moCC As CCommonCode
+    Friend moGL As CGl
 
 #End Region
 
@@ -123,11 +120,11 @@ Module cEFTCommon
     ''' <returns>If a stream activity with the given name is found, the text contained in the CDBTextStreams object is returned; otherwise, an empty string is returned.</returns>
     Public Function GetFEDBTextStreamText(ByVal sDBStreamName As String) As String
 
-        Dim objTextStreams As BBAFNAPI7.CDBTextStreams
-        Dim objTextStream As BBAFNAPI7.CDBTextStream
+        Dim objTextStreams As CDBTextStreams
+        Dim objTextStream As CDBTextStream
         GetFEDBTextStreamText = ""
 
-        objTextStreams = New BBAFNAPI7.CDBTextStreamsClass
+        objTextStreams = New CDBTextStreamsClass
 
         objTextStream = Nothing
         Try
@@ -161,11 +158,11 @@ Module cEFTCommon
     ''' <remarks>CDBTextStreams only handles activities.</remarks>
     Public Sub SetFEDBTextStreamText(ByVal sDBStreamName As String, ByVal sValue As String)
 
-        Dim objTextStreams As BBAFNAPI7.CDBTextStreams
-        Dim objTextStream As BBAFNAPI7.CDBTextStream
+        Dim objTextStreams As CDBTextStreams
+        Dim objTextStream As CDBTextStream
         Dim sOK As String = ""
 
-        objTextStreams = New BBAFNAPI7.CDBTextStreamsClass
+        objTextStreams = New CDBTextStreamsClass
 
         objTextStream = Nothing
         Try
@@ -195,11 +192,11 @@ Module cEFTCommon
     ''' <remarks>CDBTextStreams only handles activities.</remarks>
     Public Sub DeleteFEDBTextStreamText(ByVal sDBStreamName As String)
 
-        Dim objTextStreams As BBAFNAPI7.CDBTextStreams
-        Dim objTextStream As BBAFNAPI7.CDBTextStream
+        Dim objTextStreams As CDBTextStreams
+        Dim objTextStream As CDBTextStream
         Dim sOK As String = ""
 
-        objTextStreams = New BBAFNAPI7.CDBTextStreamsClass
+        objTextStreams = New CDBTextStreamsClass
 
         objTextStream = Nothing
         Try
@@ -232,12 +229,12 @@ Module cEFTCommon
 
         If o Is Nothing Then Exit Sub
 
-        Dim iDataObject As BBAFNAPI7.IBBTopObject = Nothing
-        Try : iDataObject = TryCast(o, BBAFNAPI7.IBBTopObject) : If iDataObject IsNot Nothing Then iDataObject.CloseDown()
+        Dim iDataObject As IBBTopObject = Nothing
+        Try : iDataObject = TryCast(o, IBBTopObject) : If iDataObject IsNot Nothing Then iDataObject.CloseDown()
         Catch : Finally : iDataObject = Nothing : End Try
 
-        Dim iTopCollection As BBAFNAPI7.IBBTopCollection = Nothing
-        Try : iTopCollection = TryCast(o, BBAFNAPI7.IBBTopCollection) : If iTopCollection IsNot Nothing Then iTopCollection.CloseDown()
+        Dim iTopCollection As IBBTopCollection = Nothing
+        Try : iTopCollection = TryCast(o, IBBTopCollection) : If iTopCollection IsNot Nothing Then iTopCollection.CloseDown()
         Catch : Finally : iTopCollection = Nothing : End Try
 
         Try
@@ -339,20 +336,20 @@ Module cEFTCommon
     End Sub
 
 
-    Public Function ExportReportToPDF(ByVal iRecordsID As Long, iReportType As BBAFNAPI7.Ebbrep_ReportTypes, sReportName As String, bIsPreview As Boolean, Optional background_file As String = "") As String
+    Public Function ExportReportToPDF(ByVal iRecordsID As Long, iReportType As Ebbrep_ReportTypes, sReportName As String, bIsPreview As Boolean, Optional background_file As String = "") As String
         ExportReportToPDF = ""
         Dim sPreview As String = ""
         Dim sFileName As String = ""
-        Dim dob As BBAFNAPI7.IBBDataObject = Nothing
-        Dim eFilterType As BBAFNAPI7.bbFilterTypes = Nothing
+        Dim dob As IBBDataObject = Nothing
+        Dim eFilterType As bbFilterTypes = Nothing
         Dim bIsCorrected As Boolean = False
 
-        Dim oRI As BBAFNAPI7.IBBReportInstance
-        Dim oRM As BBAFNAPI7.IBBReportMetaData
+        Dim oRI As IBBReportInstance
+        Dim oRM As IBBReportMetaData
         Dim sFiscalYear As String = ""
         Dim sGroupType As String = ""
 
-        Dim FES As New BBAFNAPI7.FE_Services
+        Dim FES As New FE_Services
         FES.Init(moSC)
         If bIsPreview Then
             sPreview = "prev_"
@@ -361,12 +358,12 @@ Module cEFTCommon
         End If
 
 
-        Dim objReportInstances As BBAFNAPI7.IBBReportInstances
-        objReportInstances = CType(FES.CreateServiceObject(BBAFNAPI7.bbServiceObjects.bbServiceReportInstances), _
-                                   BBAFNAPI7.IBBReportInstances)
+        Dim objReportInstances As IBBReportInstances
+        objReportInstances = CType(FES.CreateServiceObject(bbServiceObjects.bbServiceReportInstances), _
+                                   IBBReportInstances)
         objReportInstances.Init(moSC, iReportType, False)
         For Each oRI In objReportInstances
-            If oRI.Property(BBAFNAPI7.EREPORTPARAMETERNAMES7Fields.ereportSelectionName) = sReportName Then
+            If oRI.Property(EREPORTPARAMETERNAMES7Fields.ereportSelectionName) = sReportName Then
                 'found it
                 oRM = oRI
 
@@ -374,37 +371,37 @@ Module cEFTCommon
                 oRM.RemovePropertyValues(8000, 2, (38))
 
 
-                If iReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
-                    eFilterType = BBAFNAPI7.bbFilterTypes.bbftAPTransactionFilter
+                If iReportType = Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
+                    eFilterType = bbFilterTypes.bbftAPTransactionFilter
                 Else
-                    eFilterType = BBAFNAPI7.bbFilterTypes.bbftAP7VendorFilter
+                    eFilterType = bbFilterTypes.bbftAP7VendorFilter
                 End If
                 dob = oRM.PropertyDataObject(8000, 2, 1, CStr(eFilterType), Nothing)
                 With dob
-                    .Fields(EDATAOBJECTFilterFields.eFilterIncludeOptions) = BBAFNAPI7.bbFilterIncludeOptions.bbfioIncludeItem
-                    .Fields(EDATAOBJECTFilterFields.eFilterAttributeActionFieldNumber) = CType(1, BBAFNAPI7.bbFilterAttributeActionTypes)
+                    .Fields(EDATAOBJECTFilterFields.eFilterIncludeOptions) = bbFilterIncludeOptions.bbfioIncludeItem
+                    .Fields(EDATAOBJECTFilterFields.eFilterAttributeActionFieldNumber) = CType(1, bbFilterAttributeActionTypes)
                     .Fields(EDATAOBJECTFilterFields.eCurrentKey) = iRecordsID
                 End With
                 dob = Nothing
                 oRM = Nothing
-                Dim ObjExportOptions As BBAFNAPI7.IBBCrystalExportOptions = oRI.ExportOptions
+                Dim ObjExportOptions As IBBCrystalExportOptions = oRI.ExportOptions
                 sFileName = System.Windows.Forms.Application.CommonAppDataPath & "\" & sPreview & Microsoft.VisualBasic.Right(Now.ToBinary, 4) & ".PDF"
                 ObjExportOptions.ExportFileName = sFileName
-                ObjExportOptions.ExportFormat = BBAFNAPI7.CrystalExportFormat.ebbcrystalPDF
+                ObjExportOptions.ExportFormat = CrystalExportFormat.ebbcrystalPDF
 
-                If iReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
+                If iReportType = Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
                     oRI.ParametersReportSpecific(14) = 3
                     oRI.ParametersReportSpecific(19) = 3
                     oRI.ParametersReportSpecific(13) = "Do not print"
                     sFiscalYear = oRI.ParametersReportSpecific(1)
                     bIsCorrected = oRI.ParametersReportSpecific(2)
-                ElseIf iReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbreptypePOForm Then
+                ElseIf iReportType = Ebbrep_ReportTypes.ebbreptypePOForm Then
                     sGroupType = oRI.ParametersReportSpecific(12)
                 End If
 
 
                 oRI.ShowProgressIndicator = False
-                oRI.Process(BBAFNAPI7.Ebbrep_ProcessOptions.ebbrepProcessOptionDisplay, True)
+                oRI.Process(Ebbrep_ProcessOptions.ebbrepProcessOptionDisplay, True)
 
 
                 oRI.CloseDown()
@@ -420,11 +417,11 @@ Module cEFTCommon
         FES.CloseDown()
         FES = Nothing
 
-        If iReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
+        If iReportType = Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
             AddFiscalYearText(sFileName, sFiscalYear, bIsCorrected)
-            AddPDFBackground(AFNInterfaces.EST_PaymentFormat.ePay1099_Misc, sFileName, "", False)
-        ElseIf iReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbreptypePOForm Then
-            AddPDFBackground(AFNInterfaces.EST_PaymentFormat.ePayBlankCheckVoucher89316, sFileName, "", False, sGroupType)
+            AddPDFBackground(EST_PaymentFormat.ePay1099_Misc, sFileName, "", False)
+        ElseIf iReportType = Ebbrep_ReportTypes.ebbreptypePOForm Then
+            AddPDFBackground(EST_PaymentFormat.ePayBlankCheckVoucher89316, sFileName, "", False, sGroupType)
         End If
 
         Return sFileName
@@ -480,16 +477,16 @@ Module cEFTCommon
     ''' </summary>
     ''' <param name="oV">A vendor object.<br /></param>
     ''' <param name="bConvertInvoicesToo">If set to TRUE then all associated invoices will be updated to EFT too.<br /></param>
-    Public Sub ConvertVendorToEFT(oV As BBAFNAPI7.cAPVendor, bConvertInvoicesToo As Boolean, Optional ByRef iVendorsConverted As Integer = 0, Optional ByRef iInvoicesConverted As Integer = 0)
+    Public Sub ConvertVendorToEFT(oV As cAPVendor, bConvertInvoicesToo As Boolean, Optional ByRef iVendorsConverted As Integer = 0, Optional ByRef iInvoicesConverted As Integer = 0)
         Dim iVendorID As Integer = 0
-        Dim oInvoice As BBAFNAPI7.CAPInvoice = Nothing
-        Dim oInvoices As BBAFNAPI7.CAPInvoices = Nothing
+        Dim oInvoice As CAPInvoice = Nothing
+        Dim oInvoices As CAPInvoices = Nothing
 
         Try
             iVendorID = CInt(oV.Fields(EAPVENDORSFields.eAPVendorsRecordNumber))
 
             'Change the vendor
-            oV.StaticEntryField(APVendorsStatic_Fields.DefaultPaymentMethod) = AFNInterfaces.EST_PaymentMethod.ePayMethodEFT
+            oV.StaticEntryField(APVendorsStatic_Fields.DefaultPaymentMethod) = EST_PaymentMethod.ePayMethodEFT
             oV.Save()
             iVendorsConverted += 1
             cEFTCommon.CloseFEObject(oV)
@@ -497,10 +494,10 @@ Module cEFTCommon
             If bConvertInvoicesToo Then
                 Dim sScope As String
                 sScope = "AP7VendorsID=" & iVendorID.ToString & " AND PaymentMethod=1 AND (STATUS<>5 AND STATUS<>4)"
-                oInvoices = New BBAFNAPI7.CAPInvoices
+                oInvoices = New CAPInvoices
                 oInvoices.Init(moSC, , sScope, False)
                 For Each oInvoice In oInvoices
-                    oInvoice.StaticEntryField(APInvoicesStatic_Fields.PaymentMethod) = AFNInterfaces.EST_PaymentMethod.ePayMethodEFT
+                    oInvoice.StaticEntryField(APInvoicesStatic_Fields.PaymentMethod) = EST_PaymentMethod.ePayMethodEFT
                     oInvoice.Save()
                     iInvoicesConverted += 1
                     cEFTCommon.CloseFEObject(oInvoice)
@@ -518,12 +515,12 @@ Module cEFTCommon
 
     Public Sub ConvertVendorsToEFT(bConvertInvoicesToo As Boolean, Optional ByRef iVendorsConverted As Integer = 0, Optional ByRef iInvoicesConverted As Integer = 0)
 
-        Dim oVendor As BBAFNAPI7.cAPVendor = Nothing
-        Dim oVendors As BBAFNAPI7.CAPVendors = Nothing
+        Dim oVendor As cAPVendor = Nothing
+        Dim oVendors As CAPVendors = Nothing
         Try
             iVendorsConverted = 0
             iInvoicesConverted = 0
-            oVendors = New BBAFNAPI7.CAPVendors
+            oVendors = New CAPVendors
             oVendors.Init(moSC, , "  DEFAULTPAYMENTMETHOD = 1 AND Status = 1 AND AP7VENDORSID IN(SELECT AP7VENDORSID FROM AP7VENDOREFTBANKS WHERE EFTSTatus = 1) ")
             For Each oVendor In oVendors
                 ConvertVendorToEFT(oVendor, bConvertInvoicesToo, iVendorsConverted, iInvoicesConverted)
@@ -675,17 +672,17 @@ Module cEFTCommon
         End If
 
         sLic = sLic.Trim
-        Dim oCheck As BBAFNAPI7.CAPChecks = Nothing
-        Dim oGen As Blackbaud.PIA.FE7.AFNLibB.CGeneralinfo = Nothing
+        Dim oCheck As CAPChecks = Nothing
+        Dim oGen As CGeneralinfo = Nothing
         Try
             sMasterLic = cEFTCommon.TripleDESDecrypt("")
 
             '******************************************
             '1) Check the Gen Info serial number
-            oGen = New Blackbaud.PIA.FE7.AFNLibB.CGeneralinfoClass
+            oGen = New CGeneralinfoClass
             oGen.Init(moSC)
             oGen.Load()
-            sDBSerialNum = Strings.Trim(UCase(oGen.Fields(AFNLibB.EGENERALINFO7Fields.eGENERALINFORecordNumber)))
+            sDBSerialNum = Strings.Trim(UCase(oGen.Fields(EGENERALINFO7Fields.eGENERALINFORecordNumber)))
             oGen.CloseDown()
             cEFTCommon.CloseFEObject(oGen)
             oGen = Nothing
@@ -731,7 +728,7 @@ Module cEFTCommon
                     Dim bFutureCheck As Boolean = False
                     If iDaysRemain > -1 Then
                         'Check for REALLY old system date
-                        oCheck = New BBAFNAPI7.CAPChecksClass
+                        oCheck = New CAPChecksClass
                         oCheck.Init(moSC, , , "CheckDate > '" & DateAdd(DateInterval.Day, 30, Date.Now()).ToString("yyyyMMdd") & "'", True)
                         bFutureCheck = oCheck.Count() > 0
                         oCheck.CloseDown()
@@ -760,7 +757,7 @@ Module cEFTCommon
 
     End Function
 
-    Public Function GetContactEmails(oV As BBAFNAPI7.cAPVendor, iContactID As Integer,
+    Public Function GetContactEmails(oV As cAPVendor, iContactID As Integer,
                                      Optional ByRef sContactName As String = "",
                                      Optional ByRef sEFTBankName As String = "",
                                      Optional ByRef sEFTBankAccountType As String = "",
@@ -780,16 +777,16 @@ Module cEFTCommon
             End If
         End If
 
-        Dim oPhone As BBAFNAPI7.IBBPhone
+        Dim oPhone As IBBPhone
         Dim sResult As Text.StringBuilder = New Text.StringBuilder
-        Dim oContact As BBAFNAPI7.cAPVendorContact = Nothing
+        Dim oContact As cAPVendorContact = Nothing
         sResult.Append(String.Empty)
         Try
             For Each oContact In oV.Contacts
                 'Get Contact Last Name for sorting!
                 If iContactID = CInt(oContact.Fields(EAPVENDORCONTACTSFields.eAPVendorContactsRecordNumber)) Then
-                    sContactName = CStr(oContact.NameObject.Fields(BBAFNAPI7.ENAMEFields.eNAMEPrintAs))
-                    sContactLastName = CStr(oContact.NameObject.Fields(BBAFNAPI7.ENAMEFields.eNAMELastName))
+                    sContactName = CStr(oContact.NameObject.Fields(ENAMEFields.eNAMEPrintAs))
+                    sContactLastName = CStr(oContact.NameObject.Fields(ENAMEFields.eNAMELastName))
                     With oContact
                         For Each oPhone In oContact.Phones
                             If oPhone.Fields(IPhoneFields.eADDRESSPHONEType).ToString.ToUpper = cEFTSettings.ContactPhoneType_Email.ToUpper Then
@@ -829,9 +826,9 @@ Module cEFTCommon
                                      Optional ByVal bForPreNote As Boolean = False,
                                      Optional ByRef sContactLastName As String = "") As String
         If iVendorID < 1 Or iContactID < 1 Then Return ""
-        Dim oVendor As BBAFNAPI7.cAPVendor = Nothing
+        Dim oVendor As cAPVendor = Nothing
         Try
-            oVendor = New BBAFNAPI7.cAPVendorClass
+            oVendor = New cAPVendorClass
             oVendor.Init(moSC)
             oVendor.Load(iVendorID)
             Return cEFTCommon.GetContactEmails(oVendor, iContactID, sContactName, sEFTBankName, sEFTBankAccountType,
@@ -848,7 +845,7 @@ Module cEFTCommon
         'Returns a comma separated list of email addresses
         Dim oEmp_ As New NORLETEC.CPYEmployee
         Dim sResults As New Text.StringBuilder
-        Dim oPhone As BBAFNAPI7.IBBPhone
+        Dim oPhone As IBBPhone
         oEmp_.Init(moSC)
         oEmp_.Load(oPayment.VendorID)
         For Each oPhone In oEmp_.AddressHeaders.GetAddress(NORLETEC.EAddressOptions_AddressTypes.EADDHEADTYPEDirectDeposit).Phones
@@ -866,8 +863,8 @@ Module cEFTCommon
         GetEmployeeEmails = sResults.ToString
     End Function
 
-    Private Function GetEFTAccountInfoByStatus(oBanks As BBAFNAPI7.cAPVendorEFTBanks, sStatus As String, ByRef sEFTBankName As String, ByRef sEFTBankAccountType As String, ByRef sEFTBankAccountNumber As String) As Boolean
-        Dim oVendorBank As BBAFNAPI7.CAPVendorEFTBank
+    Private Function GetEFTAccountInfoByStatus(oBanks As cAPVendorEFTBanks, sStatus As String, ByRef sEFTBankName As String, ByRef sEFTBankAccountType As String, ByRef sEFTBankAccountNumber As String) As Boolean
+        Dim oVendorBank As CAPVendorEFTBank
         Dim bReturn = False
         With oBanks
             For Each oVendorBank In oBanks
@@ -901,7 +898,7 @@ Module cEFTCommon
     End Function
 
 
-    Public Sub AddPDFBackground(ePaymentFormat As AFNInterfaces.EST_PaymentFormat, input_file As String, sPassword As String, Optional ByVal bPassword As Boolean = True, Optional ByVal sFormat As String = "")
+    Public Sub AddPDFBackground(ePaymentFormat As EST_PaymentFormat, input_file As String, sPassword As String, Optional ByVal bPassword As Boolean = True, Optional ByVal sFormat As String = "")
 
         Dim bIsFilled = False
 
@@ -914,7 +911,7 @@ Module cEFTCommon
             document.SecuritySettings.UserPassword = sPassword
         End If
         Select Case ePaymentFormat
-            Case AFNInterfaces.EST_PaymentFormat.ePayPreprintedStockLazerCheck
+            Case EST_PaymentFormat.ePayPreprintedStockLazerCheck
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LPP001.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LPP001.pdf")
                 Else
@@ -922,14 +919,14 @@ Module cEFTCommon
                     my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
                 End If
                 bIsFilled = True
-            Case AFNInterfaces.EST_PaymentFormat.ePayPlainPaperLazerCheck
+            Case EST_PaymentFormat.ePayPlainPaperLazerCheck
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LBP003.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LBP003.pdf")
                     bIsFilled = True
                 Else
                     bIsFilled = False
                 End If
-            Case AFNInterfaces.EST_PaymentFormat.ePayBlankStockLazerCheck
+            Case EST_PaymentFormat.ePayBlankStockLazerCheck
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LPP002.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LPP002.pdf")
                 Else
@@ -937,14 +934,14 @@ Module cEFTCommon
                     my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
                 End If
                 bIsFilled = True
-            Case AFNInterfaces.EST_PaymentFormat.ePayDeluxeLazerCheck, AFNInterfaces.EST_PaymentFormat.ePayPrintedOnPrePrinted, AFNInterfaces.EST_PaymentFormat.ePayStandard
+            Case EST_PaymentFormat.ePayDeluxeLazerCheck, EST_PaymentFormat.ePayPrintedOnPrePrinted, EST_PaymentFormat.ePayStandard
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LBP003.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LBP003.pdf")
                     bIsFilled = True
                 Else
                     bIsFilled = False
                 End If
-            Case AFNInterfaces.EST_PaymentFormat.ePay1099_Misc
+            Case EST_PaymentFormat.ePay1099_Misc
                 If System.IO.File.Exists(sPath & "\1099MISC.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\1099MISC.pdf")
                 Else
@@ -952,7 +949,7 @@ Module cEFTCommon
                     my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
                 End If
                 bIsFilled = True
-            Case AFNInterfaces.EST_PaymentFormat.ePayBlankCheckVoucher89316
+            Case EST_PaymentFormat.ePayBlankCheckVoucher89316
                 If sFormat = "PURPOUSO0LPP001" Then
                     If System.IO.File.Exists(sPath & "\PURCHASEORDER.pdf") Then
                         my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\PURCHASEORDER.pdf")
@@ -982,30 +979,30 @@ Module cEFTCommon
 
         CreatePayStub = ""
 
-        Dim oChecks As New BBAFNAPI7.CPYChecks()
+        Dim oChecks As New CPYChecks()
         Dim oOverFlowRpt As Object = Nothing
-        Dim oPayCheck As New BBAFNAPI7.CPYCheck()
+        Dim oPayCheck As New CPYCheck()
         Dim ePrintFormat As Integer = 0
         Dim oReportMeta As Object = Nothing
         Dim sFile As String
-        Dim oPaths As New Blackbaud.PIA.FE7.AFNLibA.CPaths
+        Dim oPaths As New CPaths
         Dim sAreaCode As String = "CPS 01"
         Try
             Threading.Thread.Sleep(2000)
 
-            oChecks.Init(moSC, BBAFNAPI7.EST_CheckTypes.eCheckPayroll, BBAFNAPI7.TopViewFilter_Check.TVFC_ProcessChecks, )
+            oChecks.Init(moSC, EST_CheckTypes.eCheckPayroll, TopViewFilter_Check.TVFC_ProcessChecks, )
             oPayCheck.Init(moSC)
             oPayCheck.Load(oPayment.ID)
             sAreaCode = "CPS 01.1"
-            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.eRecordNumber)) <> CDbl(Val(oPayCheck.Fields(CType(3, BBAFNAPI7.ECHECKSFields)))) Then
+            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.eRecordNumber)) <> CDbl(Val(oPayCheck.Fields(CType(3, ECHECKSFields)))) Then
                 If Bank IsNot Nothing Then
                     Bank.CloseDown()
                     cEFTCommon.CloseFEObject(Bank)
                 End If
                 sAreaCode = "CPS 01.2"
-                Bank = New BBAFNAPI7.cBankClass
+                Bank = New cBankClass
                 Bank.Init(moSC)
-                Bank.Load(CInt(Val(oPayCheck.Fields(CType(3, BBAFNAPI7.ECHECKSFields)))), True)
+                Bank.Load(CInt(Val(oPayCheck.Fields(CType(3, ECHECKSFields)))), True)
             End If
             sAreaCode = "CPS 01.3"
             Try
@@ -1015,7 +1012,7 @@ Module cEFTCommon
             Catch ex As Exception
                 If InStr(ex.GetBaseException.Message, "Object variable or With block variable not set", CompareMethod.Text) >= 1 Then
                     oPayCheck.CloseDown()
-                    oPayCheck = New BBAFNAPI7.CPYCheck()
+                    oPayCheck = New CPYCheck()
                     oPayCheck.Init(moSC)
                     oPayCheck.Load(oPayment.ID)
                 Else
@@ -1033,7 +1030,7 @@ Module cEFTCommon
             ePrintFormat = oPayCheck.StaticEntryField(PYChecksStatic_Fields.PrintFormat)
             If ePrintFormat = 29 Or ePrintFormat = 30 Then
                 'these formats can't be done, so print as a plain paper check
-                ePrintFormat = AFNInterfaces.EST_PaymentFormat.ePayPlainPaperLazerCheck
+                ePrintFormat = EST_PaymentFormat.ePayPlainPaperLazerCheck
             End If
 
             oReportMeta.Init(moSC, oChecks, ePrintFormat, False)
@@ -1042,7 +1039,7 @@ Module cEFTCommon
                 sAreaCode = "CPS 06"
                 .Init(moSC, oReportMeta)
                 .PrepareForCheckProcessing()
-                Dim oOver As BBAFNAPI7.IBBOverflowReportOptions
+                Dim oOver As IBBOverflowReportOptions
                 oOver = oOverFlowRpt
                 oOver.PaymentOptions = oPayCheck.PaymentOptions
                 oOver = Nothing
@@ -1058,37 +1055,37 @@ Module cEFTCommon
             sAreaCode = "CPS 08"
 
             sAreaCode = "CPS 09"
-            With CType(oReportMeta, BBAFNAPI7.IBBPYPayments)
-                .PaymentMethod = AFNInterfaces.EST_PaymentMethod.ePayMethodCheck
+            With CType(oReportMeta, IBBPYPayments)
+                .PaymentMethod = EST_PaymentMethod.ePayMethodCheck
                 sAreaCode = "CPS 09.5"
-                CType(oPayCheck.PaymentOptions, AFNInterfaces.IBBPYAttendanceTypes).ActiveSystemMask = AFNInterfaces.EBlackbaudSystems.eFESystemAP
+                CType(oPayCheck.PaymentOptions, IBBPYAttendanceTypes).ActiveSystemMask = EBlackbaudSystems.eFESystemAP
             End With
             sAreaCode = "CPS 10"
             With oReportMeta
                 sAreaCode = "CPS 10.1"
-                .PeriodEndDate = oPayCheck.Fields(CType(55, BBAFNAPI7.ECHECKSFields))
+                .PeriodEndDate = oPayCheck.Fields(CType(55, ECHECKSFields))
                 sAreaCode = "CPS 10.2"
-                .PrepareForCheckProcessing(ePrintFormat, CType(4, AFNInterfaces.Ebbrep_ProcessOptions))
+                .PrepareForCheckProcessing(ePrintFormat, CType(4, Ebbrep_ProcessOptions))
                 sAreaCode = "CPS 10.3"
                 .AddCheck(oPayCheck, oPayCheck.PaymentOptions, "", "", "")
             End With
             sAreaCode = "CPS 11"
 
             sAreaCode = "CPS 12"
-            Dim oMeta As BBAFNAPI7.IBBReportMetaData = oReportMeta
+            Dim oMeta As IBBReportMetaData = oReportMeta
 
 
             sAreaCode = "CPS 14"
 
             sAreaCode = "CPS 15"
-            Dim Ex_Opt As BBAFNAPI7.IBBCrystalExportOptions = oReportMeta.ExportOptions
+            Dim Ex_Opt As IBBCrystalExportOptions = oReportMeta.ExportOptions
             sFile = System.Windows.Forms.Application.CommonAppDataPath & "\" & oPayment.ID.ToString & ".PDF"
             Ex_Opt.ExportFileName = sFile
             Ex_Opt.ExportFormat = 31 'CrystalExportFormat.ebbcrystalPDF
 
             sAreaCode = "CPS 16"
             Try
-                oReportMeta.Process(AFNInterfaces.Ebbrep_ProcessOptions.ebbrepProcessOptionDisplay)
+                oReportMeta.Process(Ebbrep_ProcessOptions.ebbrepProcessOptionDisplay)
             Catch ex As Exception
                 If InStr(ex.GetBaseException.Message, "Error detected by export DLL:  (541)", CompareMethod.Text) >= 1 Then
                     'failed on a blank page but seems to have printed so we are ok??
@@ -1104,18 +1101,18 @@ Module cEFTCommon
             oCPYEmployee.Init(moSC)
             oCPYEmployee.Load(oPayment.VendorID)
             sAreaCode = "CPS 20"
-            Dim oCPYName As New Blackbaud.PIA.FE7.AFNLibB.CNameClass
+            Dim oCPYName As New CNameClass
             oCPYName.init(moSC, oCPYEmployee, 0)
             sAreaCode = "CPS 21"
             oCPYName.Load(oCPYEmployee.Fields(NORLETEC.EPYEMPLOYEESFields.ePYEMPLOYEESEmployeeRecordNumber))
             Dim sFYyear As String
-            If Not String.IsNullOrEmpty(oCPYName.Fields(CType(16, AFNInterfaces.ENAMEFields))) Then
-                sFYyear = CDate(oCPYName.Fields(CType(16, AFNInterfaces.ENAMEFields))).Year
+            If Not String.IsNullOrEmpty(oCPYName.Fields(CType(16, ENAMEFields))) Then
+                sFYyear = CDate(oCPYName.Fields(CType(16, ENAMEFields))).Year
             Else
                 sFYyear = "####"
             End If
-            If Not String.IsNullOrEmpty(oCPYName.Fields(CType(13, AFNInterfaces.ENAMEFields))) Then
-                sFYyear = sFYyear & Microsoft.VisualBasic.Right(oCPYName.Fields(CType(13, AFNInterfaces.ENAMEFields)).ToString, 4)
+            If Not String.IsNullOrEmpty(oCPYName.Fields(CType(13, ENAMEFields))) Then
+                sFYyear = sFYyear & Microsoft.VisualBasic.Right(oCPYName.Fields(CType(13, ENAMEFields)).ToString, 4)
             Else
                 sFYyear = sFYyear & "####"
             End If
@@ -1140,25 +1137,25 @@ Module cEFTCommon
     End Function
 
     Public Sub GetEmployeeCount(ByRef iMonthOne As Integer, ByRef iMonthTwo As Integer)
-        Dim oChecks As New BBAFNAPI7.CPYChecks()
+        Dim oChecks As New CPYChecks()
         Dim sSearch As String
-        Dim oCheck As BBAFNAPI7.CPYCheck
+        Dim oCheck As CPYCheck
         Dim arList As New ArrayList
         Dim arList2 As New ArrayList
         sSearch = "CHECKDATE > '" & DateAdd(DateInterval.Month, -2, Date.Now).Month & "/1/" & DateAdd(DateInterval.Month, -2, Date.Now).Year & "'"
-        oChecks.Init(moSC, BBAFNAPI7.EST_CheckTypes.eCheckPayroll, CType(2, BBAFNAPI7.TopViewFilter_Check), sSearch, True)
+        oChecks.Init(moSC, EST_CheckTypes.eCheckPayroll, CType(2, TopViewFilter_Check), sSearch, True)
         For Each oCheck In oChecks
             With oCheck
-                Select Case DateDiff(DateInterval.Month, CDate(oCheck.Fields(BBAFNAPI7.ECHECKSFields.eCHECKSCheckDate)), Date.Now)
+                Select Case DateDiff(DateInterval.Month, CDate(oCheck.Fields(ECHECKSFields.eCHECKSCheckDate)), Date.Now)
                     Case 1
                         'last month
-                        If Not arList.Contains(CInt(oCheck.Fields(BBAFNAPI7.ECHECKSFields.eCHECKSRecordNumber))) Then
-                            arList.Add(CInt(oCheck.Fields(BBAFNAPI7.ECHECKSFields.eCHECKSRecordNumber)))
+                        If Not arList.Contains(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber))) Then
+                            arList.Add(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber)))
                         End If
                     Case 2
                         'two months ago
-                        If Not arList2.Contains(CInt(oCheck.Fields(BBAFNAPI7.ECHECKSFields.eCHECKSRecordNumber))) Then
-                            arList2.Add(CInt(oCheck.Fields(BBAFNAPI7.ECHECKSFields.eCHECKSRecordNumber)))
+                        If Not arList2.Contains(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber))) Then
+                            arList2.Add(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber)))
                         End If
                 End Select
             End With

@@ -1,8 +1,6 @@
 Option Explicit On
 Option Strict Off
 
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
-Imports Blackbaud.PIA.FE7.AFNLibB
 
 Public Module cEFTCommonUI
 

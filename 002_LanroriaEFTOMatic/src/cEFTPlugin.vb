@@ -1,5 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 ''' <summary>
 ''' The Guid and ProgId register this class with COM for the host. Changing either leaves existing
 ''' registrations pointing at nothing. PROG_ID repeats the ProgId value.
@@ -45,13 +44,13 @@ Public Class cEFTPlugin
   ''' When True, each header property shows its value in a message box before returning it.
   ''' </summary>
   Dim mbInDebugMode As Boolean = False
-  Public Sub OnClosedown() Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedPlugin.OnClosedown
+  Public Sub OnClosedown() Implements IBBHostedPlugin.OnClosedown
     ' After this moSC is Nothing, so nothing may use the session once the host closes the add-in.
     System.Runtime.InteropServices.Marshal.ReleaseComObject(moSC)
     moSC = Nothing
   End Sub
 
-  Public Sub OnInit(ByVal oApp As Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedApp) Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedPlugin.OnInit
+  Public Sub OnInit(ByVal oApp As IBBHostedApp) Implements IBBHostedPlugin.OnInit
     Dim oEx As Exception
     Try
       ' Session Context.
@@ -62,14 +61,14 @@ Public Class cEFTPlugin
 
     End Try
   End Sub
-  Public Sub OnLoad(ByVal oDoc As Object) Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedPlugin.OnLoad
+  Public Sub OnLoad(ByVal oDoc As Object) Implements IBBHostedPlugin.OnLoad
   End Sub
 
-  Public Sub OnQueryUnload(ByRef bCancel As Boolean, ByVal bHostIsUnloading As Boolean) Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedPlugin.OnQueryUnload
+  Public Sub OnQueryUnload(ByRef bCancel As Boolean, ByVal bHostIsUnloading As Boolean) Implements IBBHostedPlugin.OnQueryUnload
 
   End Sub
 
-  ReadOnly Property ProgID() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedPlugin.ProgID
+  ReadOnly Property ProgID() As String Implements IBBHostedPlugin.ProgID
     Get
       Dim sAssemblyVersion As String = ""
       MsgBox("In ProgID - EFTOMatic.cEFTPlugin")
@@ -79,7 +78,7 @@ Public Class cEFTPlugin
   ''' <summary>
   ''' Reading URL is what opens the tool; each read shows another frmMain.
   ''' </summary>
-  ReadOnly Property URL() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHostedPlugin.URL
+  ReadOnly Property URL() As String Implements IBBHostedPlugin.URL
     Get
       LaunchApp()
       Return ""
@@ -103,28 +102,28 @@ Public Class cEFTPlugin
 
   End Sub
 
-  ReadOnly Property Caption() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHeaderInfo.Caption
+  ReadOnly Property Caption() As String Implements IBBHeaderInfo.Caption
     Get
       If mbInDebugMode Then MsgBox("IBBHeaderInfo.Caption: '" & HEADER_CAPTION & "'")
       Return HEADER_CAPTION
     End Get
   End Property
 
-  ReadOnly Property Description() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHeaderInfo.Description
+  ReadOnly Property Description() As String Implements IBBHeaderInfo.Description
     Get
       If mbInDebugMode Then MsgBox("IBBHeaderInfo.Description: '" & PLUGIN_DESCRIPTION & "'")
       Return PLUGIN_DESCRIPTION
     End Get
   End Property
 
-  ReadOnly Property Group() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHeaderInfo.Group
+  ReadOnly Property Group() As String Implements IBBHeaderInfo.Group
     Get
       If mbInDebugMode Then MsgBox("IBBHeaderInfo.Group: '" & PLUGIN_GROUP & "'")
       Return PLUGIN_GROUP
     End Get
   End Property
 
-  ReadOnly Property Image() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHeaderInfo.Image
+  ReadOnly Property Image() As String Implements IBBHeaderInfo.Image
     Get
       Dim sPath As String = ""
       Dim sFileName As String = SHELL_IMAGE_RESOURCE
@@ -138,7 +137,7 @@ Public Class cEFTPlugin
     End Get
   End Property
 
-  ReadOnly Property Name() As String Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHeaderInfo.Name
+  ReadOnly Property Name() As String Implements IBBHeaderInfo.Name
     Get
       If mbInDebugMode Then MsgBox("IBBHeaderInfo.Name: '" & PLUGIN_NAME & "'")
       Return PLUGIN_NAME
@@ -148,7 +147,7 @@ Public Class cEFTPlugin
   ''' <summary>
   ''' Always True, so the add-in is offered in every system state.
   ''' </summary>
-  ReadOnly Property ValidForSystemState() As Boolean Implements Blackbaud.PIA.FE7.BBAFNAPI7.IBBHeaderInfoEX.ValidForSystemState
+  ReadOnly Property ValidForSystemState() As Boolean Implements IBBHeaderInfoEX.ValidForSystemState
     Get
       Return True
     End Get

@@ -1,4 +1,3 @@
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 Imports System.IO
 Imports System.Xml.Serialization
 
@@ -95,22 +94,22 @@ Public Class cEmailTemplate
     ''' Returns the lowest unused slot key, so gaps left by deleted templates are reused first.
     ''' Nothing is reserved: two calls before a stream is written return the same key.
     ''' </summary>
-    Public Shared Function GetFreeTextStreamID(ByVal iSystem As Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems) As String
+    Public Shared Function GetFreeTextStreamID(ByVal iSystem As EBlackbaudSystems) As String
         Dim moTexts As CDBTextStreams = Nothing
         Dim sPrefix As String = ""
         Dim sName As String = String.Empty
         Try
             Select Case iSystem
-                Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.ciSystemPayroll
+                Case EBlackbaudSystems.ciSystemPayroll
                     sPrefix = EMAIL_TEMPLATE_PREFIX_PY
                     sName = "payroll"
-                Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.ciSystemAP
+                Case EBlackbaudSystems.ciSystemAP
                     sPrefix = EMAIL_TEMPLATE_PREFIX_AP
                     sName = "accounts payable"
-                Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.ciSystemSB
+                Case EBlackbaudSystems.ciSystemSB
                     sPrefix = EMAIL_TEMPLATE_PREFIX_SB
                     sName = "student billing"
-                Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.ciSystemShared
+                Case EBlackbaudSystems.ciSystemShared
                 Case Else
                     Throw New Exception("Email templates are not supported for the specified system: '" + iSystem.ToString + "'.")
             End Select
@@ -187,11 +186,11 @@ Public Class cEmailTemplate
         End Set
     End Property
 
-    Public Property System() As Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems
+    Public Property System() As EBlackbaudSystems
         Get  ' Get the field value.
             Return _System
         End Get
-        Set(ByVal Value As Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems)
+        Set(ByVal Value As EBlackbaudSystems)
             _System = Value
         End Set
     End Property
@@ -207,7 +206,7 @@ Public Class cEmailTemplate
 
     Private _Name As String = String.Empty
     Private _TextStreamID As String = String.Empty
-    Private _System As Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems
+    Private _System As EBlackbaudSystems
     Private _HTMLFormat As Boolean = True
     Private _Subject As String = String.Empty
     Private _Body As String = String.Empty

@@ -1,5 +1,4 @@
 Imports System.Text
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 ''' <summary>
 ''' Holds one payment and its line items. TransactionDetails must contain only cEFTTransactionDetail
 ''' objects, because InvoiceList loops over it with that type and any other item raises an

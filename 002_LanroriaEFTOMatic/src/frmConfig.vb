@@ -1,4 +1,3 @@
-Imports Blackbaud.PIA.FE7.AFNInterfaces
 
 ''' <summary>
 ''' This is the settings dialog. It returns OK only after the settings have been saved without
@@ -23,7 +22,7 @@ Public Class frmConfig
         cEFTCommonUI.LoadListControlWithFETableValues(Me.cboActionType_Employee, 117, cEFTSettings.EmployeeActionTypeID, False, True, False)
         cEFTCommonUI.LoadListControlWithFETableValues(Me.cbo1099Action, 134, cEFTSettings.Vendor1099ActionTypeID, False, True, False)
         cEFTCommonUI.LoadListControlWithFETableValues(Me.cboPOAction, 134, cEFTSettings.VendorPOActionTypeID, False, True, False)
-        cEFTCommonUI.LoadListControlWithFEQueries(Me.cboPreNoteVendorQuery, CType(4, Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems), CType(36, Blackbaud.PIA.FE7.BBAFNAPI7.bbQueryTypes), Int32.MinValue, False)
+        cEFTCommonUI.LoadListControlWithFEQueries(Me.cboPreNoteVendorQuery, CType(4, EBlackbaudSystems), CType(36, bbQueryTypes), Int32.MinValue, False)
 
         Me.chkExcludeAlreadyNotified.Checked = cEFTSettings.ExcludeAlreadyAnnouncedPayments
         Me.chkIncludeBankDrafts.Checked = cEFTSettings.IncludeBankDrafts

@@ -1,7 +1,5 @@
 Imports System.Linq
 Imports Microsoft.VisualBasic.FileIO
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
-Imports Blackbaud.PIA.FE7.AFNLibA
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports Blackbaud.PIA.FE7
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
@@ -66,11 +65,11 @@ Partial Public Class frmMain
                 ' meCurrentFESystem is set before fetching because the menu setup and the template
                 ' list below read it. If neither system matches, EFTs stays Nothing and the grid
                 ' keeps its earlier rows.
-                If cboSystemForDateRange.SelectedValue = BBAFNAPI7.EBlackbaudSystems.elicReceivables Then
-                    cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicReceivables
+                If cboSystemForDateRange.SelectedValue = EBlackbaudSystems.elicReceivables Then
+                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicReceivables
                     EFTs = GetEFTsForBank_AP(lsSQL)
-                ElseIf cboSystemForDateRange.SelectedValue = BBAFNAPI7.EBlackbaudSystems.elicPayroll Then
-                    cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicPayroll
+                ElseIf cboSystemForDateRange.SelectedValue = EBlackbaudSystems.elicPayroll Then
+                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll
                     EFTs = GetEFTsForBank_PY(lsSQL)
                 End If
 
@@ -120,16 +119,16 @@ Partial Public Class frmMain
                 If cEFTSettings.ExcludeAlreadyAnnouncedPayments = True Then
                     lsSQL = lsSQL & " AND (TRANSACTIONNOTES NOT LIKE '%°°°NOTICE SENT°°°%' OR TRANSACTIONNOTES IS Null) "
                 End If
-                If cboSystemForCheckRange.SelectedValue = BBAFNAPI7.EBlackbaudSystems.elicReceivables Then
-                    cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicReceivables
+                If cboSystemForCheckRange.SelectedValue = EBlackbaudSystems.elicReceivables Then
+                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicReceivables
                     EFTs = GetEFTsForBank_AP(lsSQL)
-                ElseIf cboSystemForCheckRange.SelectedValue = BBAFNAPI7.EBlackbaudSystems.elicPayroll Then
-                    cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicPayroll
+                ElseIf cboSystemForCheckRange.SelectedValue = EBlackbaudSystems.elicPayroll Then
+                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll
                     EFTs = GetEFTsForBank_PY(lsSQL)
                 End If
 
             ElseIf radSearchByAPQuery.Checked = True Then
-                cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicReceivables
+                cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicReceivables
                 If IsNumeric(cboQueriesAPPayments.SelectedValue) = True Then
                     EFTs = GetEFTsForBank_AP(CInt(cboQueriesAPPayments.SelectedValue))
                 Else
@@ -139,7 +138,7 @@ Partial Public Class frmMain
                 End If
 
             ElseIf radSearchByPYQuery.Checked = True Then
-                cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicPayroll
+                cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll
                 If IsNumeric(cboQueriesPayrollPayments.SelectedValue) = True Then
                     EFTs = GetEFTsForBank_PY(CInt(cboQueriesPayrollPayments.SelectedValue))
                 Else
@@ -151,7 +150,7 @@ Partial Public Class frmMain
 
             ' This runs even when no payments came back, so the menu items follow
             ' meCurrentFESystem rather than the grid contents.
-            If cEFTCommon.meCurrentFESystem = BBAFNAPI7.EBlackbaudSystems.elicPayroll Then
+            If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll Then
                 moDGVMenu.Items("mnuViewEmployee").Visible = True
                 moDGVMenu.Items("mnuViewVendor").Visible = False
                 moDGVMenu.Items("mnuCheckStub").Visible = True
@@ -296,11 +295,11 @@ Partial Public Class frmMain
         If TabControl1.SelectedTab Is tab1099 Then
             cEFTCommon.Is1099Forms = True
             If rdo1099Forms.Checked Then
-                miReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbrep_rt_User_DataForms
+                miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_DataForms
                 cEFTCommon.Is1099Forms = True
                 cEFTCommon.IsPOForms = False
             Else
-                miReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbrep_rt_User_POForms
+                miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_POForms
                 cEFTCommon.Is1099Forms = False
                 cEFTCommon.IsPOForms = True
             End If
@@ -321,7 +320,7 @@ Partial Public Class frmMain
         Dim lsReportInstanceKey As String = ""
         Dim laDeleteThese As New ArrayList
         Dim liQueryID As Integer
-        Dim loNewReport As BBAFNAPI7.IBBReportInstance
+        Dim loNewReport As IBBReportInstance
         Dim lsFormatOptionID As String
 
         If cboReportFormat.SelectedIndex = -1 Then Exit Sub
@@ -330,18 +329,18 @@ Partial Public Class frmMain
         ' The selected format is kept so it can be selected again after the lists are reloaded
         ' below.
         lsFormatOptionID = cboReportFormat.SelectedValue
-        Dim moFEServices As New BBAFNAPI7.FE_Services
+        Dim moFEServices As New FE_Services
         moFEServices.Init(moSC)
-        Dim moReports As BBAFNAPI7.IBBReportInstances = CType( _
-                                moFEServices.CreateServiceObject(BBAFNAPI7.bbServiceObjects.ebbsrv_Reports), _
-                                BBAFNAPI7.IBBReportInstances)
+        Dim moReports As IBBReportInstances = CType( _
+                                moFEServices.CreateServiceObject(bbServiceObjects.ebbsrv_Reports), _
+                                IBBReportInstances)
 
         moReports.Init(moSC, miReportType, False, False)
         For Each loNewReport In moReports
             ' Reports are matched by option name against the combo text. Only the first match is
             ' previewed, and if nothing matches, nothing is shown.
-            If loNewReport.Property(BBAFNAPI7.EREPORTPARAMETERNAMES7Fields.ebbrep_prm_Option) = cboReportFormat.Text Then
-                loNewReport.Process(BBAFNAPI7.Ebbrep_ProcessOptions.ebbrep_LoadPreviewRp, True, Nothing)
+            If loNewReport.Property(EREPORTPARAMETERNAMES7Fields.ebbrep_prm_Option) = cboReportFormat.Text Then
+                loNewReport.Process(Ebbrep_ProcessOptions.ebbrep_LoadPreviewRp, True, Nothing)
                 loNewReport.CloseDown()
                 Exit For
             End If
@@ -354,12 +353,12 @@ Partial Public Class frmMain
 
         ' Both lists are reloaded for the current report type. Only the data-forms and PO-forms
         ' types reload anything.
-        If miReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbrep_rt_User_DataForms Then
-            LoadListControlWithReports(cboReportFormat, BBAFNAPI7.Ebbrep_ReportTypes.ebbrep_rt_User_DataForms, , True)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, BBAFNAPI7.EBlackbaudSystems.elicReceivables, BBAFNAPI7.bbQueryTypes.ebbSelectionExpressions, , False)
-        ElseIf miReportType = BBAFNAPI7.Ebbrep_ReportTypes.ebbrep_rt_User_POForms Then
-            LoadListControlWithReports(cboReportFormat, BBAFNAPI7.Ebbrep_ReportTypes.ebbrep_rt_User_POForms, , True)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, BBAFNAPI7.EBlackbaudSystems.elicReceivables, BBAFNAPI7.bbQueryTypes.ebbSelectionExpressions7, , False)
+        If miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_DataForms Then
+            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.ebbrep_rt_User_DataForms, , True)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.elicReceivables, bbQueryTypes.ebbSelectionExpressions, , False)
+        ElseIf miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_POForms Then
+            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.ebbrep_rt_User_POForms, , True)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.elicReceivables, bbQueryTypes.ebbSelectionExpressions7, , False)
         End If
 
         cboReportFormat.SelectedValue = lsFormatOptionID

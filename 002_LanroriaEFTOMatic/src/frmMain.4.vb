@@ -1,4 +1,3 @@
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 
 Partial Public Class frmMain
   Inherits System.Windows.Forms.Form
@@ -382,10 +381,10 @@ Partial Public Class frmMain
   ''' same ID. Any rename or change made there shows without losing the selection.
   ''' </summary>
   Private Sub moCBOQueriesMenu_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles moCBOQueriesMenu.ItemClicked
-    Dim moQS As Blackbaud.PIA.FE7.AFNQUEX.CQueryServer
+    Dim moQS As CQueryServer
     Dim iSelectedID As Integer
 
-    moQS = New Blackbaud.PIA.FE7.AFNQUEX.CQueryServer
+    moQS = New CQueryServer
     moQS.Init(moSC, 0)
 
     ' The first true Case wins, so 1099 or purchase-order mode takes precedence over the payment
@@ -499,7 +498,7 @@ Partial Public Class frmMain
   ''' Init must run before any query or send action. It shares the session context with cEFTCommon,
   ''' which uses it in its own calls.
   ''' </summary>
-  Public Sub Init(ByVal oSC As Blackbaud.PIA.FE7.BBAFNAPI7.IBBSessionContext)
+  Public Sub Init(ByVal oSC As IBBSessionContext)
     moSC = oSC
     cEFTCommon.moSC = moSC
   End Sub

@@ -1,5 +1,3 @@
-Imports Blackbaud.PIA.FE7.AFNLibB
-Imports Blackbaud.PIA.FE7.AFNInterfaces
 
 Imports System.IO
 Imports System.Xml.XPath
@@ -7,7 +5,6 @@ Imports System.Xml.Serialization
 Imports System.Net.Mail
 Imports NORLETEC
 
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 
 Partial Public Class frmMain
   Inherits System.Windows.Forms.Form
@@ -87,9 +84,9 @@ Partial Public Class frmMain
         .MRU_System = CInt(Me.cboSystemForDateRange.SelectedValue)
       ElseIf Me.radSearchByAPQuery.Checked Then
         ' Query searches have no system picker, so the system is fixed by the search type.
-        .MRU_System = Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
+        .MRU_System = EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
       ElseIf Me.radSearchByPYQuery.Checked Then
-        .MRU_System = Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_PAYROLL
+        .MRU_System = EBlackbaudSystems.EBBASYS_PAYROLL
       End If
 
       ' CInt turns an empty selection into 0, so nothing selected is saved as 0.
@@ -170,7 +167,7 @@ Partial Public Class frmMain
     Me.moDGVNoEmailCellStyle.SelectionForeColor = Color.Red
 
   End Sub
-  Private Sub LoadEmailTemplateList(ByVal eSystem As Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems)
+  Private Sub LoadEmailTemplateList(ByVal eSystem As EBlackbaudSystems)
     With Me.cboEmailTemplates
       ' The binding is removed first because Items cannot be cleared while the list is bound to a
       ' data source.
@@ -179,12 +176,12 @@ Partial Public Class frmMain
       .DisplayMember = "Name"
       .ValueMember = "TextStreamID"
       Select Case eSystem
-        Case Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
+        Case EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
           .DataSource = cEFTSettings.EMAIL_AP_Templates
-        Case Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_PAYROLL
+        Case EBlackbaudSystems.EBBASYS_PAYROLL
           .DataSource = cEFTSettings.EMAIL_PY_Templates
         ' Volunteers gets no templates, so the list stays empty for that system.
-        Case Blackbaud.PIA.FE7.BBAFNAPI7.EBlackbaudSystems.EBBASYS_VOLUNTEERS
+        Case EBlackbaudSystems.EBBASYS_VOLUNTEERS
       End Select
       .Refresh()
     End With
@@ -201,24 +198,24 @@ Partial Public Class frmMain
 
   Private Function GetEFTsForBank_PY(sWhere As String) As List(Of cEFTPayment)
 
-    Dim oCol As Blackbaud.PIA.FE7.BBAFNAPI7.CPYChecks = Nothing
-    Dim oC As Blackbaud.PIA.FE7.BBAFNAPI7.CPYCheck = Nothing
+    Dim oCol As CPYChecks = Nothing
+    Dim oC As CPYCheck = Nothing
     Dim tCol As List(Of cEFTPayment) = New List(Of cEFTPayment)
     Try
       ' The payroll object is created on first use and kept for the life of the form.
       If Me.moPY Is Nothing Then
-        Me.moPY = New Blackbaud.PIA.FE7.AFNLibB.cPYClass
+        Me.moPY = New cPYClass
         Me.moPY.Init(Me.moSC)
       End If
-      oCol = New Blackbaud.PIA.FE7.BBAFNAPI7.CPYChecksClass
-      oCol.Init(Me.moSC, Blackbaud.PIA.FE7.BBAFNAPI7.EST_CheckTypes.EST_CheckRegistry,
-                Blackbaud.PIA.FE7.BBAFNAPI7.TopViewFilter_Check.ECHEK_EftChecks,
+      oCol = New CPYChecksClass
+      oCol.Init(Me.moSC, EST_CheckTypes.EST_CheckRegistry,
+                TopViewFilter_Check.ECHEK_EftChecks,
                 sWhere, True)
 
       For Each oC In oCol
         ' Regular checks are always included; bank drafts only when IncludeBankDrafts is set.
-        If oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_Check OrElse
-           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
+        If oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_Check OrElse
+           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
 
           tCol.Add(CreatePaymentFromCheck(oC))
           ' Released only after CreatePaymentFromCheck has copied everything it needs from the
@@ -244,19 +241,19 @@ Partial Public Class frmMain
 
   Private Function GetEFTsForBank_AP(ByVal sWhere As String) As List(Of cEFTPayment)
 
-    Dim oCol As Blackbaud.PIA.FE7.BBAFNAPI7.CAPChecks
-    Dim oC As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheck
+    Dim oCol As CAPChecks
+    Dim oC As CAPCheck
     Dim tCol As List(Of cEFTPayment) = New List(Of cEFTPayment)
     oCol = Nothing
     Try
-      oCol = New Blackbaud.PIA.FE7.BBAFNAPI7.CAPChecksClass
-      oCol.Init(Me.moSC, Blackbaud.PIA.FE7.BBAFNAPI7.EST_CheckTypes.EST_CheckRegistry,
-                Blackbaud.PIA.FE7.BBAFNAPI7.TopViewFilter_Check.ECHEK_EftChecks,
+      oCol = New CAPChecksClass
+      oCol.Init(Me.moSC, EST_CheckTypes.EST_CheckRegistry,
+                TopViewFilter_Check.ECHEK_EftChecks,
                 sWhere, True)
 
       For Each oC In oCol
-        If oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_Check OrElse
-           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckType) = Blackbaud.PIA.FE7.BBAFNAPI7.EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
+        If oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_Check OrElse
+           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
 
           tCol.Add(CreatePaymentFromCheck(oC))
           cEFTCommon.CloseFEObject(oC)
@@ -275,13 +272,13 @@ Partial Public Class frmMain
     Return tCol
   End Function
 
-  Private Function CreatePaymentFromCheck(ByVal oCheck As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheck) As cEFTPayment
+  Private Function CreatePaymentFromCheck(ByVal oCheck As CAPCheck) As cEFTPayment
 
     Dim tPayment As New cEFTPayment
 
     ' The shared common-code object and its GL are created once and reused by every later call.
     If cEFTCommon.moCC Is Nothing Then
-      cEFTCommon.moCC = New Blackbaud.PIA.FE7.AFNLibB.CCommonCodeClass
+      cEFTCommon.moCC = New CCommonCodeClass
       cEFTCommon.moCC.Init(Me.moSC)
       cEFTCommon.moGL = cEFTCommon.moCC.GL
     End If
@@ -325,18 +322,18 @@ Partial Public Class frmMain
 
 
     Dim bFirstInvoice As Boolean = True
-    Dim sCheckTemplate As String = oCheck.Fields(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckNumber) & vbTab & oCheck.Fields(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckAmount) & vbTab & oCheck.Fields(Blackbaud.PIA.FE7.BBAFNAPI7.ECHECKSFields.ECHECKS_Fields_CheckDate)
+    Dim sCheckTemplate As String = oCheck.Fields(ECHECKSFields.ECHECKS_Fields_CheckNumber) & vbTab & oCheck.Fields(ECHECKSFields.ECHECKS_Fields_CheckAmount) & vbTab & oCheck.Fields(ECHECKSFields.ECHECKS_Fields_CheckDate)
 
     'Get the details for invoices/vouchers
-    Dim oDeet As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheckDetailItem
+    Dim oDeet As CAPCheckDetailItem
     Dim oXD As cEFTTransactionDetail
-    Dim oInv As Blackbaud.PIA.FE7.BBAFNAPI7.CAPInvoice
+    Dim oInv As CAPInvoice
     For Each oDeet In oCheck.TransactionDetails
       oXD = New cEFTTransactionDetail
       Select Case CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentType))
         Case EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice
           If bFirstInvoice Then
-            oInv = New Blackbaud.PIA.FE7.BBAFNAPI7.CAPInvoiceClass
+            oInv = New CAPInvoiceClass
             oInv.Init(Me.moSC)
             oInv.Load(CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentID)), True)
             tPayment.VendorID = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_VendorID)

@@ -1,4 +1,3 @@
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form

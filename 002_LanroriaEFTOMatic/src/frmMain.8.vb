@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
@@ -59,8 +58,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub UnmarkPaymentAsNotified(ByVal iPaymentID As Integer)
-        Dim oAPPayChk As Blackbaud.PIA.FE7.BBAFNAPI7.CAPCheck = Nothing
-        Dim oPYPayChk As Blackbaud.PIA.FE7.BBAFNAPI7.CPYCheck = Nothing
+        Dim oAPPayChk As CAPCheck = Nothing
+        Dim oPYPayChk As CPYCheck = Nothing
         Dim sNotes As String = String.Empty
 
         Try
@@ -430,16 +429,16 @@ Partial Public Class frmMain
 #End Region
 
     Public Sub LoadListControlWithReports(ByVal oLST As ListControl, ByVal iReportType As Ebbrep_ReportTypes, Optional ByVal sSelectedValue As String = "", Optional ByVal bClear As Boolean = False)
-        Dim oRprt As Blackbaud.PIA.FE7.BBAFNAPI7.IBBReportInstance
-        Dim oRprts As Blackbaud.PIA.FE7.BBAFNAPI7.IBBReportInstances
+        Dim oRprt As IBBReportInstance
+        Dim oRprts As IBBReportInstances
 
-        Dim oSrvc As Blackbaud.PIA.FE7.BBAFNAPI7.FE_Services = New FE_Services
+        Dim oSrvc As FE_Services = New FE_Services
         Call oSrvc.Init(moSC)
         Dim sPath As String = ""
 
         Dim oList As New ArrayList
 
-        oRprts = DirectCast(oSrvc.CreateServiceObject(bbServiceObjects.bbSVCO_ReportInstances), Blackbaud.PIA.FE7.BBAFNAPI7.IBBReportInstances)
+        oRprts = DirectCast(oSrvc.CreateServiceObject(bbServiceObjects.bbSVCO_ReportInstances), IBBReportInstances)
         Call oRprts.Init(moSC, iReportType, False, False)
 
         For Each oRprt In oRprts

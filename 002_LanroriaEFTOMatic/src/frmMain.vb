@@ -1,7 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMain
@@ -48,7 +47,7 @@ Partial Public Class frmMain
     Friend WithEvents lnkSearchParams As System.Windows.Forms.LinkLabel
 
     'Members
-    Private moSC As Blackbaud.PIA.FE7.BBAFNAPI7.IBBSessionContext
+    Private moSC As IBBSessionContext
 
 #Region " Most Recently Used - Payment search types and queries "
     ''' <summary>

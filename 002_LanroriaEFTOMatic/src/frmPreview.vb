@@ -1,4 +1,3 @@
-Imports Blackbaud.PIA.FE7.AFNInterfaces
 
 Public Class frmPreview
 

@@ -53,12 +53,12 @@ Public Class frmTemplateHelp
     ''' </summary>
     Public SelectedFieldName As String = ""
 
-    Public Sub New(ByVal eSystem As Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems)
+    Public Sub New(ByVal eSystem As EBlackbaudSystems)
         Me.InitializeComponent()
         Dim SystemText As String = String.Empty
         Dim SystemArray() As String = Nothing
         Select Case eSystem
-            Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.AccountsPayable
+            Case EBlackbaudSystems.AccountsPayable
                 SystemText = "Accounts Payable EFT Mail Merge"
                 ' Under Accounts Payable, the 1099 and purchase order forms get their own field
                 ' list instead of the EFT one.
@@ -69,10 +69,10 @@ Public Class frmTemplateHelp
                 Else
                     SystemArray = AP_Text.Split(ControlChars.Cr)
                 End If
-            Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.Payroll
+            Case EBlackbaudSystems.Payroll
                 SystemText = "Payroll EFT Mail Merge"
                 SystemArray = PY_Text.Split(ControlChars.Cr)
-            Case Blackbaud.PIA.FE7.AFNInterfaces.EBlackbaudSystems.StudentBilling
+            Case EBlackbaudSystems.StudentBilling
                 SystemText = "Student Billing EFT Mail Merge"
                 SystemArray = SB_Text.Split(ControlChars.Cr)
                 MsgBox("Student billing Mail Merge is not yet implemented.")

@@ -1,5 +1,3 @@
-Imports Blackbaud.PIA.FE7.BBAFNAPI7
-Imports Blackbaud.PIA.FE7.AFNInterfaces
 
 Public Class frmVendorPreNotes
 
