@@ -1,0 +1,7 @@
+// Stand-in for the MSHTML type library's DispHTMLDocument interface; declarations only.
+namespace mshtml
+{
+    public interface DispHTMLDocument
+    {
+    }
+}
