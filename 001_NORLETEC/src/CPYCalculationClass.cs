@@ -604,5 +604,6 @@ namespace NORLETEC
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void LoadReadOnly([In] int lID);
+        extern object CPYCalculation.this[[In] EPYCALCULATIONSFields lFieldConstant] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
     }
 }

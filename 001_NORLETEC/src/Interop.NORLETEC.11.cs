@@ -622,5 +622,6 @@ namespace NORLETEC
 
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void RollbackFieldsTransaction();
+		extern object CPYEmployeeAction.this[[In] EACTIONSFields lFieldConstant] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
 	}
 }

@@ -434,5 +434,7 @@ namespace NORLETEC
         /// value, so the COM side chooses the date.
         /// </summary>
         public virtual extern void UpdateCompensationSchedulesEx([In] int lScheduleID, [In, Optional, MarshalAs(UnmanagedType.BStr)] string AsOfDate);
+        extern object CPYEmployee.this[[In] EPYEMPLOYEESFields lFieldConstant] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
+        extern IBBAddressHeaders CPYEmployee.AddressHeaders { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

@@ -1,10 +1,11 @@
 namespace NORLETEC
 {
+    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
     // The default (class) interfaces _X of coclasses whose XClass lists _X but nobody declared it.
-    // Each is empty: the classes implement their members publicly, and no caller reaches a member
-    // through _X. Fresh Guids; the coclass interface X carries the same one.
+    // Each is empty (the classes implement their members publicly) except where the plug-in calls
+    // a member through X. Fresh Guids; the coclass interface X carries the same one.
 
     [ComImport, Guid("43A9DFF8-92C0-4A37-A31F-D356B85D818B"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     public interface _CPYAllocation
@@ -144,6 +145,10 @@ namespace NORLETEC
     [ComImport, Guid("6BD91F60-114A-4AEE-AD0D-3DCB96239A72"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     public interface _CPYEmployeeAction
     {
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        void Init([In, Out, MarshalAs(UnmanagedType.Interface)] ref IBBSessionContext oSessionContext);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        void Save();
     }
 
     [ComImport, Guid("24C12FE0-D891-4E5C-A216-90E8DCE7B245"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]

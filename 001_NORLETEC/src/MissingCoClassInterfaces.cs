@@ -1,5 +1,6 @@
 namespace NORLETEC
 {
+    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
     // The coclass interfaces X that the declarations of this folder name but nobody declared. As
@@ -185,6 +186,11 @@ namespace NORLETEC
     [ComImport, Guid("56E2D3DE-D035-4C67-A1C9-E748C12F6E76"), CoClass(typeof(CPYCalculationClass))]
     public interface CPYCalculation : _CPYCalculation
     {
+        /// <summary>
+        /// The record's field values (the plug-in reads and writes them as .Fields(constant)).
+        /// </summary>
+        [IndexerName("Fields")]
+        object this[[In] EPYCALCULATIONSFields lFieldConstant] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
     }
 
     [ComImport, Guid("BD765803-3DEB-4817-AAFA-F052CBC4C083"), CoClass(typeof(CPYComptypeslocalcodeClass))]
@@ -315,11 +321,25 @@ namespace NORLETEC
     [ComImport, Guid("CD904DC7-E254-4EFB-8E41-D9ED1EBD690E"), CoClass(typeof(CPYEmployeeClass))]
     public interface CPYEmployee : _CPYEmployee
     {
+        /// <summary>
+        /// The record's field values (the plug-in reads and writes them as .Fields(constant)).
+        /// </summary>
+        [IndexerName("Fields")]
+        object this[[In] EPYEMPLOYEESFields lFieldConstant] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
+        /// <summary>
+        /// The employee's addresses, each with its phones (e-mail addresses are phones of an e-mail type).
+        /// </summary>
+        IBBAddressHeaders AddressHeaders { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 
     [ComImport, Guid("6BD91F60-114A-4AEE-AD0D-3DCB96239A72"), CoClass(typeof(CPYEmployeeActionClass))]
     public interface CPYEmployeeAction : _CPYEmployeeAction
     {
+        /// <summary>
+        /// The record's field values (the plug-in reads and writes them as .Fields(constant)).
+        /// </summary>
+        [IndexerName("Fields")]
+        object this[[In] EACTIONSFields lFieldConstant] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
     }
 
     [ComImport, Guid("24C12FE0-D891-4E5C-A216-90E8DCE7B245"), CoClass(typeof(CPYEmployeeContactClass))]
