@@ -35,8 +35,9 @@ namespace NORLETEC
             _ = hosted.URL; // reading URL opens the plug-in's main window
             Application.Run(new OpenFormsContext());
 
+            // The plug-in releases the session with Marshal.ReleaseComObject, which Mono refuses for a managed object.
             try { hosted.OnClosedown(); }
-            catch (ArgumentException e) { Console.WriteLine("OnClosedown: " + e.Message); }
+            catch (ArgumentException e) { Console.WriteLine("OnClosedown: " + e.Message.Split('\n')[0]); }
             return 0;
         }
 
