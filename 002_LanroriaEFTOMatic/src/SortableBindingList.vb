@@ -40,7 +40,7 @@ Public Class SortableBindingList(Of T)
             Dim sPropertyName As String = prop.Name
             ' These column names are sorted by PayeeLastName instead. T must therefore expose a
             ' public PayeeLastName property whenever such a column is sorted.
-            If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.ciSystemPayroll Then
+            If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
                 If sPropertyName = "PayeeName" Then sPropertyName = "PayeeLastName"
             Else
                 If sPropertyName = "ContactName" Then sPropertyName = "PayeeLastName"

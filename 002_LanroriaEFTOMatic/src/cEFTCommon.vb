@@ -10,7 +10,7 @@ Module cEFTCommon
 
     Public moSC As IBBSessionContext
     Public Bank As cBank
-    Public meCurrentFESystem As EBlackbaudSystems
+    Public meCurrentFESystem As EEltelixSystems
 
     Friend moCC As CCommonCode
     Friend moGL As CGl
@@ -359,11 +359,11 @@ Module cEFTCommon
 
 
         Dim objReportInstances As IBBReportInstances
-        objReportInstances = CType(FES.CreateServiceObject(bbServiceObjects.bbServiceReportInstances), _
+        objReportInstances = CType(FES.CreateServiceObject(bbUtilityServiceObjects.bbUtilObjReportInstances), _
                                    IBBReportInstances)
         objReportInstances.Init(moSC, iReportType, False)
         For Each oRI In objReportInstances
-            If oRI.Property(EREPORTPARAMETERNAMES7Fields.ereportSelectionName) = sReportName Then
+            If oRI.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME) = sReportName Then
                 'found it
                 oRM = oRI
 
@@ -371,14 +371,14 @@ Module cEFTCommon
                 oRM.RemovePropertyValues(8000, 2, (38))
 
 
-                If iReportType = Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
+                If iReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
                     eFilterType = bbFilterTypes.bbftAPTransactionFilter
                 Else
                     eFilterType = bbFilterTypes.bbftAP7VendorFilter
                 End If
                 dob = oRM.PropertyDataObject(8000, 2, 1, CStr(eFilterType), Nothing)
                 With dob
-                    .Fields(EDATAOBJECTFilterFields.eFilterIncludeOptions) = bbFilterIncludeOptions.bbfioIncludeItem
+                    .Fields(EDATAOBJECTFilterFields.eFilterIncludeOptions) = bbFilterIncludeOptions.bbFilterIncludeOption_Selected
                     .Fields(EDATAOBJECTFilterFields.eFilterAttributeActionFieldNumber) = CType(1, bbFilterAttributeActionTypes)
                     .Fields(EDATAOBJECTFilterFields.eCurrentKey) = iRecordsID
                 End With
@@ -387,21 +387,21 @@ Module cEFTCommon
                 Dim ObjExportOptions As IBBCrystalExportOptions = oRI.ExportOptions
                 sFileName = System.Windows.Forms.Application.CommonAppDataPath & "\" & sPreview & Microsoft.VisualBasic.Right(Now.ToBinary, 4) & ".PDF"
                 ObjExportOptions.ExportFileName = sFileName
-                ObjExportOptions.ExportFormat = CrystalExportFormat.ebbcrystalPDF
+                ObjExportOptions.ExportFormat = CrystalExportFormat.PDFFormat
 
-                If iReportType = Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
-                    oRI.ParametersReportSpecific(14) = 3
-                    oRI.ParametersReportSpecific(19) = 3
-                    oRI.ParametersReportSpecific(13) = "Do not print"
-                    sFiscalYear = oRI.ParametersReportSpecific(1)
-                    bIsCorrected = oRI.ParametersReportSpecific(2)
-                ElseIf iReportType = Ebbrep_ReportTypes.ebbreptypePOForm Then
-                    sGroupType = oRI.ParametersReportSpecific(12)
+                If iReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
+                    oRI.set_ParametersReportSpecific(14, 3)
+                    oRI.set_ParametersReportSpecific(19, 3)
+                    oRI.set_ParametersReportSpecific(13, "Do not print")
+                    sFiscalYear = oRI.get_ParametersReportSpecific(1)
+                    bIsCorrected = oRI.get_ParametersReportSpecific(2)
+                ElseIf iReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
+                    sGroupType = oRI.get_ParametersReportSpecific(12)
                 End If
 
 
                 oRI.ShowProgressIndicator = False
-                oRI.Process(Ebbrep_ProcessOptions.ebbrepProcessOptionDisplay, True)
+                oRI.Process(Ebbrep_ProcessOptions.gartadex_ProcessOption_Export, True)
 
 
                 oRI.CloseDown()
@@ -417,10 +417,10 @@ Module cEFTCommon
         FES.CloseDown()
         FES = Nothing
 
-        If iReportType = Ebbrep_ReportTypes.ebbreptypeAPForm1099 Then
+        If iReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
             AddFiscalYearText(sFileName, sFiscalYear, bIsCorrected)
             AddPDFBackground(EST_PaymentFormat.ePay1099_Misc, sFileName, "", False)
-        ElseIf iReportType = Ebbrep_ReportTypes.ebbreptypePOForm Then
+        ElseIf iReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
             AddPDFBackground(EST_PaymentFormat.ePayBlankCheckVoucher89316, sFileName, "", False, sGroupType)
         End If
 
@@ -435,7 +435,7 @@ Module cEFTCommon
         For Each page_ As PdfSharp.Pdf.PdfPage In document.Pages
             Dim g = PdfSharp.Drawing.XGraphics.FromPdfPage(page_, PdfSharp.Drawing.XGraphicsPdfPageOptions.Append)
             g.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 430, 60, 30, 40)
-            g.DrawString(sYear, New PdfSharp.Drawing.XFont("Aerial", 22, PdfSharp.Drawing.XFontStyle.Bold), PdfSharp.Drawing.XBrushes.Black, New PdfSharp.Drawing.XPoint(423, 95), PdfSharp.Drawing.XStringFormats.BottomCenter)
+            g.DrawString(sYear, New PdfSharp.Drawing.XFont("Aerial", 22, PdfSharp.Drawing.XFontStyleEx.Bold), PdfSharp.Drawing.XBrushes.Black, New PdfSharp.Drawing.XPoint(423, 95), PdfSharp.Drawing.XStringFormats.BottomCenter)
             g.Dispose()
         Next
         document.Save(input_file)
@@ -483,10 +483,10 @@ Module cEFTCommon
         Dim oInvoices As CAPInvoices = Nothing
 
         Try
-            iVendorID = CInt(oV.Fields(EAPVENDORSFields.eAPVendorsRecordNumber))
+            iVendorID = CInt(oV.Fields(EAPVENDORSFields.APVENDORS_fld_AP7VENDORSID))
 
             'Change the vendor
-            oV.StaticEntryField(APVendorsStatic_Fields.DefaultPaymentMethod) = EST_PaymentMethod.ePayMethodEFT
+            oV.StaticEntryField(APVendorsStatic_Fields.DefaultPaymentMethod) = EST_APPaymentMethod.staticentry_APPaymentMethod_EFT
             oV.Save()
             iVendorsConverted += 1
             cEFTCommon.CloseFEObject(oV)
@@ -497,7 +497,7 @@ Module cEFTCommon
                 oInvoices = New CAPInvoices
                 oInvoices.Init(moSC, , sScope, False)
                 For Each oInvoice In oInvoices
-                    oInvoice.StaticEntryField(APInvoicesStatic_Fields.PaymentMethod) = EST_PaymentMethod.ePayMethodEFT
+                    oInvoice.StaticEntryField(APInvoicesStatic_Fields.PaymentMethod) = EST_APPaymentMethod.staticentry_APPaymentMethod_EFT
                     oInvoice.Save()
                     iInvoicesConverted += 1
                     cEFTCommon.CloseFEObject(oInvoice)
@@ -598,7 +598,7 @@ Module cEFTCommon
             sInvoiceList = "{%INVOICE_LIST_DIST_MISC%}"
         End If
         If bIsTransaction Then
-            sTemplate = sTemplate.Replace(sInvoiceList, oP.ToTransactionStringBlock(bHTML, bIsDistribution, bIsMisc))
+            sTemplate = sTemplate.Replace(sInvoiceList, oP.InvoiceList(bHTML, bIsDistribution, bIsMisc))
         End If
 
         Return sTemplate
@@ -784,17 +784,17 @@ Module cEFTCommon
         Try
             For Each oContact In oV.Contacts
                 'Get Contact Last Name for sorting!
-                If iContactID = CInt(oContact.Fields(EAPVENDORCONTACTSFields.eAPVendorContactsRecordNumber)) Then
-                    sContactName = CStr(oContact.NameObject.Fields(ENAMEFields.eNAMEPrintAs))
-                    sContactLastName = CStr(oContact.NameObject.Fields(ENAMEFields.eNAMELastName))
+                If iContactID = CInt(oContact.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_AP7VENDORCONTACTSID)) Then
+                    sContactName = CStr(oContact.NameObject.Fields(ENAMEFields.NAME_fld_FULLNAME))
+                    sContactLastName = CStr(oContact.NameObject.Fields(ENAMEFields.NAME_fld_KEYNAME))
                     With oContact
                         For Each oPhone In oContact.Phones
-                            If oPhone.Fields(IPhoneFields.eADDRESSPHONEType).ToString.ToUpper = cEFTSettings.ContactPhoneType_Email.ToUpper Then
-                                If Not oPhone.Fields(IPhoneFields.eADDRESSPHONENumber) Is Nothing Then
+                            If oPhone.Fields(EPhonesFields.Phone_fld_PhoneType).ToString.ToUpper = cEFTSettings.ContactPhoneType_Email.ToUpper Then
+                                If Not oPhone.Fields(EPhonesFields.Phone_fld_Num) Is Nothing Then
                                     If sResult.Length = 0 Then
-                                        sResult.Append(CNTS(oPhone.Fields(IPhoneFields.eADDRESSPHONENumber), True))
+                                        sResult.Append(CNTS(oPhone.Fields(EPhonesFields.Phone_fld_Num), True))
                                     Else
-                                        sResult.Append(", " & CNTS(oPhone.Fields(IPhoneFields.eADDRESSPHONENumber), True))
+                                        sResult.Append(", " & CNTS(oPhone.Fields(EPhonesFields.Phone_fld_Num), True))
                                     End If
                                 End If
                             End If
@@ -848,14 +848,14 @@ Module cEFTCommon
         Dim oPhone As IBBPhone
         oEmp_.Init(moSC)
         oEmp_.Load(oPayment.VendorID)
-        For Each oPhone In oEmp_.AddressHeaders.GetAddress(NORLETEC.EAddressOptions_AddressTypes.EADDHEADTYPEDirectDeposit).Phones
-            If oPhone.Fields(IPhoneFields.eADDRESSPHONEType).ToString.ToUpper = cEFTSettings.ContactPhoneType_Email.ToUpper Then
+        For Each oPhone In oEmp_.AddressHeaders.GetAddress(NORLETEC.EAddressOptions_AddressTypes.AddressType_PY_Primary).Phones
+            If oPhone.Fields(EPhonesFields.Phone_fld_PhoneType).ToString.ToUpper = cEFTSettings.ContactPhoneType_Email.ToUpper Then
                 If sResults.Length > 0 Then sResults.Append(",")
-                sResults.Append(CNTS(oPhone.Fields(IPhoneFields.eADDRESSPHONENumber), True))
+                sResults.Append(CNTS(oPhone.Fields(EPhonesFields.Phone_fld_Num), True))
             End If
         Next
-        sName = CStr(oEmp_.Fields(NORLETEC.EPYEMPLOYEESFields.ePYEMPLOYEESEmployeeName))
-        sEmpLastName = CStr(oEmp_.Fields(NORLETEC.EPYEMPLOYEESFields.ePYEMPLOYEESLastName))
+        sName = CStr(oEmp_.Fields(NORLETEC.EPYEMPLOYEESFields.PYEMPLOYEES_fld_EMPLOYEESNAME))
+        sEmpLastName = CStr(oEmp_.Fields(NORLETEC.EPYEMPLOYEESFields.PYEMPLOYEES_fld_SEARCHKEY))
         If oEmp_ IsNot Nothing Then
             oEmp_.CloseDown()
             cEFTCommon.CloseFEObject(oEmp_)
@@ -869,10 +869,10 @@ Module cEFTCommon
         With oBanks
             For Each oVendorBank In oBanks
                 With oVendorBank
-                    If CNTS(oVendorBank.Fields(EAPVENDOREFTBANKSFields.eAPVendorEFTBankStatus), True).ToUpper = sStatus.ToUpper Then
-                        sEFTBankName = CNTS(oVendorBank.Fields(EAPVENDOREFTBANKSFields.eAPVendorEFTBankName), True)
-                        sEFTBankAccountNumber = CNTS(oVendorBank.Fields(EAPVENDOREFTBANKSFields.eAPVendorEFTBankAcctNumber), True)
-                        sEFTBankAccountType = CNTS(oVendorBank.Fields(EAPVENDOREFTBANKSFields.eAPVendorEFTBankAcctChecking), True).ToString.ToLower
+                    If CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_EFTSTATUS), True).ToUpper = sStatus.ToUpper Then
+                        sEFTBankName = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_BANKNAME), True)
+                        sEFTBankAccountNumber = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTNUMBER), True)
+                        sEFTBankAccountType = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTTYPE), True).ToString.ToLower
                         bReturn = True
                     End If
                 End With
@@ -911,7 +911,7 @@ Module cEFTCommon
             document.SecuritySettings.UserPassword = sPassword
         End If
         Select Case ePaymentFormat
-            Case EST_PaymentFormat.ePayPreprintedStockLazerCheck
+            Case EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LPP001
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LPP001.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LPP001.pdf")
                 Else
@@ -919,14 +919,14 @@ Module cEFTCommon
                     my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
                 End If
                 bIsFilled = True
-            Case EST_PaymentFormat.ePayPlainPaperLazerCheck
+            Case EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LBP003
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LBP003.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LBP003.pdf")
                     bIsFilled = True
                 Else
                     bIsFilled = False
                 End If
-            Case EST_PaymentFormat.ePayBlankStockLazerCheck
+            Case EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LPP002
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LPP002.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LPP002.pdf")
                 Else
@@ -934,7 +934,7 @@ Module cEFTCommon
                     my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
                 End If
                 bIsFilled = True
-            Case EST_PaymentFormat.ePayDeluxeLazerCheck, EST_PaymentFormat.ePayPrintedOnPrePrinted, EST_PaymentFormat.ePayStandard
+            Case EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LAF001, EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LAF002, EST_PaymentFormat.staticentry_PaymentFormat_CHKPYUS1LBP003
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LBP003.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LBP003.pdf")
                     bIsFilled = True
@@ -990,11 +990,11 @@ Module cEFTCommon
         Try
             Threading.Thread.Sleep(2000)
 
-            oChecks.Init(moSC, EST_CheckTypes.eCheckPayroll, TopViewFilter_Check.TVFC_ProcessChecks, )
+            oChecks.Init(moSC, EST_CheckTypes.eCheckPayroll, TopViewFilter_Check.tvf_Check_All, )
             oPayCheck.Init(moSC)
             oPayCheck.Load(oPayment.ID)
             sAreaCode = "CPS 01.1"
-            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.eRecordNumber)) <> CDbl(Val(oPayCheck.Fields(CType(3, ECHECKSFields)))) Then
+            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.BANKS_fld_BANKSID)) <> CDbl(Val(oPayCheck.Fields(CType(3, ECHECKSFields)))) Then
                 If Bank IsNot Nothing Then
                     Bank.CloseDown()
                     cEFTCommon.CloseFEObject(Bank)
@@ -1030,7 +1030,7 @@ Module cEFTCommon
             ePrintFormat = oPayCheck.StaticEntryField(PYChecksStatic_Fields.PrintFormat)
             If ePrintFormat = 29 Or ePrintFormat = 30 Then
                 'these formats can't be done, so print as a plain paper check
-                ePrintFormat = EST_PaymentFormat.ePayPlainPaperLazerCheck
+                ePrintFormat = EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LBP003
             End If
 
             oReportMeta.Init(moSC, oChecks, ePrintFormat, False)
@@ -1047,8 +1047,8 @@ Module cEFTCommon
             sAreaCode = "CPS 07"
 
             With oReportMeta
-                .BankName = Bank.Fields(EBANKSFields.eBankName)
-                .BankAddress = Bank.Address.Fields(EADDRESSFields.eADDRESSAddressBlock)
+                .BankName = Bank.Fields(EBANKSFields.BANKS_fld_BANKNAME)
+                .BankAddress = Bank.Address.Fields(EADDRESSFields.ADDRESS_fld_ADDRESSBLOCK)
                 .PrintPaymentNumber = True
             End With
 
@@ -1056,9 +1056,9 @@ Module cEFTCommon
 
             sAreaCode = "CPS 09"
             With CType(oReportMeta, IBBPYPayments)
-                .PaymentMethod = EST_PaymentMethod.ePayMethodCheck
+                .PaymentMethod = EST_APPaymentMethod.staticentry_APPaymentMethod_Check
                 sAreaCode = "CPS 09.5"
-                CType(oPayCheck.PaymentOptions, IBBPYAttendanceTypes).ActiveSystemMask = EBlackbaudSystems.eFESystemAP
+                CType(oPayCheck.PaymentOptions, IBBPYAttendanceTypes).ActiveSystemMask = EEltelixSystems.bbEltelix_AP_System
             End With
             sAreaCode = "CPS 10"
             With oReportMeta
@@ -1081,11 +1081,11 @@ Module cEFTCommon
             Dim Ex_Opt As IBBCrystalExportOptions = oReportMeta.ExportOptions
             sFile = System.Windows.Forms.Application.CommonAppDataPath & "\" & oPayment.ID.ToString & ".PDF"
             Ex_Opt.ExportFileName = sFile
-            Ex_Opt.ExportFormat = 31 'CrystalExportFormat.ebbcrystalPDF
+            Ex_Opt.ExportFormat = 31 'CrystalExportFormat.PDFFormat
 
             sAreaCode = "CPS 16"
             Try
-                oReportMeta.Process(Ebbrep_ProcessOptions.ebbrepProcessOptionDisplay)
+                oReportMeta.Process(Ebbrep_ProcessOptions.gartadex_ProcessOption_Export)
             Catch ex As Exception
                 If InStr(ex.GetBaseException.Message, "Error detected by export DLL:  (541)", CompareMethod.Text) >= 1 Then
                     'failed on a blank page but seems to have printed so we are ok??
@@ -1104,7 +1104,7 @@ Module cEFTCommon
             Dim oCPYName As New CNameClass
             oCPYName.init(moSC, oCPYEmployee, 0)
             sAreaCode = "CPS 21"
-            oCPYName.Load(oCPYEmployee.Fields(NORLETEC.EPYEMPLOYEESFields.ePYEMPLOYEESEmployeeRecordNumber))
+            oCPYName.Load(oCPYEmployee.Fields(NORLETEC.EPYEMPLOYEESFields.PYEMPLOYEES_fld_EMPLOYEESNAMEID))
             Dim sFYyear As String
             If Not String.IsNullOrEmpty(oCPYName.Fields(CType(16, ENAMEFields))) Then
                 sFYyear = CDate(oCPYName.Fields(CType(16, ENAMEFields))).Year
@@ -1146,16 +1146,16 @@ Module cEFTCommon
         oChecks.Init(moSC, EST_CheckTypes.eCheckPayroll, CType(2, TopViewFilter_Check), sSearch, True)
         For Each oCheck In oChecks
             With oCheck
-                Select Case DateDiff(DateInterval.Month, CDate(oCheck.Fields(ECHECKSFields.eCHECKSCheckDate)), Date.Now)
+                Select Case DateDiff(DateInterval.Month, CDate(oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKDATE)), Date.Now)
                     Case 1
                         'last month
-                        If Not arList.Contains(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber))) Then
-                            arList.Add(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber)))
+                        If Not arList.Contains(CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_PARENTID))) Then
+                            arList.Add(CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_PARENTID)))
                         End If
                     Case 2
                         'two months ago
-                        If Not arList2.Contains(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber))) Then
-                            arList2.Add(CInt(oCheck.Fields(ECHECKSFields.eCHECKSRecordNumber)))
+                        If Not arList2.Contains(CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_PARENTID))) Then
+                            arList2.Add(CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_PARENTID)))
                         End If
                 End Select
             End With

@@ -9,7 +9,7 @@ Public Module cEFTCommonUI
     ''' Integer.MinValue means no preselection.
     ''' </summary>
     Public Sub LoadListControlWithFEQueries(ByVal oLST As System.Windows.Forms.ListControl, _
-                                            ByVal iSystem As EBlackbaudSystems, _
+                                            ByVal iSystem As EEltelixSystems, _
                                             ByVal iQueryType As bbQueryTypes, _
                                             Optional ByVal iSelectedValue As Integer = Integer.MinValue, _
                                             Optional ByVal bShowHidden As Boolean = False)
@@ -22,16 +22,16 @@ Public Module cEFTCommonUI
         Try
             oQueries = New CQueryObjects
             With oQueries
-                .SortField = EQUERIESFields.eQU_sName
-                .SortOrder = bbSortOrders.bbSORTORDERAscending
+                .SortField = eQUERIESFields.QUERIES_fld_NAME
+                .SortOrder = bbSortOrders.Ascending
                 .Init(moSC, iSystem)
                 For Each oQuery In oQueries
                     ' Queries flagged as outside the module are skipped unless bShowHidden is
                     ' True; Or evaluates both sides.
-                    If Not CBool(oQuery.Fields(EQUERIESFields.eQU_bOutsideModule)) Or _
+                    If Not CBool(oQuery.Fields(eQUERIESFields.QUERIES_fld_HIDDEN)) Or _
                        bShowHidden Then
-                        If oQuery.Fields(EQUERIESFields.eQU_iType) = iQueryType Then
-                            aList.Add(New KeyValuePair(Of Integer, String)(oQuery.Fields(EQUERIESFields.eQU_iQueryId), oQuery.Fields(EQUERIESFields.eQU_sName).ToString))
+                        If oQuery.Fields(eQUERIESFields.QUERIES_fld_TYPE) = iQueryType Then
+                            aList.Add(New KeyValuePair(Of Integer, String)(oQuery.Fields(eQUERIESFields.QUERIES_fld_QUERIES7ID), oQuery.Fields(eQUERIESFields.QUERIES_fld_NAME).ToString))
                         End If
                     End If
                     ' Every query is closed, including those filtered out.
@@ -89,17 +89,17 @@ Public Module cEFTCommonUI
         End With
     End Sub
 
-    Public Sub LoadListControlWithFESystems(ByVal oListControl As System.Windows.Forms.ListControl, Optional ByVal eSelectedSystem As EBlackbaudSystems = EBlackbaudSystems.eBBAASAcctsPayable)
+    Public Sub LoadListControlWithFESystems(ByVal oListControl As System.Windows.Forms.ListControl, Optional ByVal eSelectedSystem As EEltelixSystems = EEltelixSystems.bbEltelix_AP_System)
         'code to load \ bind values to a list '
         Dim aList As New ArrayList
 
         ' An entry is added only when the module is installed and its enable flag is set;
         ' FEModuleInstalled is evaluated first and opens its own CCommonCode.
-        If FEModuleInstalled(EBlackbaudSystems.eBBAASAcctsPayable) AndAlso mbEnableAP Then
-            aList.Add(New KeyValuePair(Of EBlackbaudSystems, String)(EBlackbaudSystems.eBBAASAcctsPayable, "Accounts Payable"))
+        If FEModuleInstalled(EEltelixSystems.bbEltelix_AP_System) AndAlso mbEnableAP Then
+            aList.Add(New KeyValuePair(Of EEltelixSystems, String)(EEltelixSystems.bbEltelix_AP_System, "Accounts Payable"))
         End If
-        If FEModuleInstalled(EBlackbaudSystems.eBBAASPayroll) AndAlso mbEnablePY Then
-            aList.Add(New KeyValuePair(Of EBlackbaudSystems, String)(EBlackbaudSystems.eBBAASPayroll, "Payroll"))
+        If FEModuleInstalled(EEltelixSystems.bbEltelix_PY_System) AndAlso mbEnablePY Then
+            aList.Add(New KeyValuePair(Of EEltelixSystems, String)(EEltelixSystems.bbEltelix_PY_System, "Payroll"))
         End If
 
         'populate the list control and bind '
@@ -122,7 +122,7 @@ Public Module cEFTCommonUI
     ''' <summary>
     ''' Opens and closes a separate CCommonCode on every call.
     ''' </summary>
-    Public Function FEModuleInstalled(ByVal iModule As EBlackbaudSystems) As Boolean
+    Public Function FEModuleInstalled(ByVal iModule As EEltelixSystems) As Boolean
         Dim bReturn As Boolean = False
         Dim oCommonCode As CCommonCode
 
@@ -149,7 +149,7 @@ Public Module cEFTCommonUI
             For Each oBank In oBanks
                 ' Display text is name, " - ", description, e.g. "Operating" and "Main checking"
                 ' give "Operating - Main checking".
-                aList.Add(New KeyValuePair(Of Integer, String)(oBank.Fields(EBANKSFields.eBNK_ID), oBank.Fields(EBANKSFields.eBNK_sName).ToString + " - " + oBank.Fields(EBANKSFields.eBNK_sDescription).ToString))
+                aList.Add(New KeyValuePair(Of Integer, String)(oBank.Fields(EBANKSFields.BANKS_fld_BANKSID), oBank.Fields(EBANKSFields.BANKS_fld_ACCOUNTNAME).ToString + " - " + oBank.Fields(EBANKSFields.BANKS_fld_DESCRIPTION).ToString))
                 oBank.CloseDown()
             Next
             .CloseDown()
@@ -241,11 +241,11 @@ Public Module cEFTCommonUI
             For Each oTableEnt In oColl
                 ' Or evaluates both sides; the active flag is converted to Boolean implicitly
                 ' under Option Strict Off.
-                If bIncludeInactive Or oTableEnt.Fields(ETableEntryFields.eTE_bIsActive) Then
+                If bIncludeInactive Or oTableEnt.Fields(ETableEntryFields.TableEntry_fld_ACTIVE) Then
                     If bUseShort = False Then
-                        aList.Add(New KeyValuePair(Of String, String)(oTableEnt.Fields(ETableEntryFields.eTE_lID), oTableEnt.Fields(ETableEntryFields.eTE_sValue)))
+                        aList.Add(New KeyValuePair(Of String, String)(oTableEnt.Fields(ETableEntryFields.TableEntry_fld_TABLEENTRIESID), oTableEnt.Fields(ETableEntryFields.TableEntry_fld_LONGDESCRIPTION)))
                     Else
-                        aList.Add(New KeyValuePair(Of String, String)(oTableEnt.Fields(ETableEntryFields.eTE_lID), oTableEnt.Fields(ETableEntryFields.eTE_sReportCode)))
+                        aList.Add(New KeyValuePair(Of String, String)(oTableEnt.Fields(ETableEntryFields.TableEntry_fld_TABLEENTRIESID), oTableEnt.Fields(ETableEntryFields.TableEntry_fld_SHORTDESCRIPTION)))
                     End If
 
                 End If

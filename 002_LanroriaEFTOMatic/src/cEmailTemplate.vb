@@ -94,22 +94,22 @@ Public Class cEmailTemplate
     ''' Returns the lowest unused slot key, so gaps left by deleted templates are reused first.
     ''' Nothing is reserved: two calls before a stream is written return the same key.
     ''' </summary>
-    Public Shared Function GetFreeTextStreamID(ByVal iSystem As EBlackbaudSystems) As String
+    Public Shared Function GetFreeTextStreamID(ByVal iSystem As EEltelixSystems) As String
         Dim moTexts As CDBTextStreams = Nothing
         Dim sPrefix As String = ""
         Dim sName As String = String.Empty
         Try
             Select Case iSystem
-                Case EBlackbaudSystems.ciSystemPayroll
+                Case EEltelixSystems.bbEltelix_PY_System
                     sPrefix = EMAIL_TEMPLATE_PREFIX_PY
                     sName = "payroll"
-                Case EBlackbaudSystems.ciSystemAP
+                Case EEltelixSystems.bbEltelix_AP_System
                     sPrefix = EMAIL_TEMPLATE_PREFIX_AP
                     sName = "accounts payable"
-                Case EBlackbaudSystems.ciSystemSB
+                Case EEltelixSystems.bbEltelix_SB_System
                     sPrefix = EMAIL_TEMPLATE_PREFIX_SB
                     sName = "student billing"
-                Case EBlackbaudSystems.ciSystemShared
+                Case EEltelixSystems.bbEltelix_Shared_System
                 Case Else
                     Throw New Exception("Email templates are not supported for the specified system: '" + iSystem.ToString + "'.")
             End Select
@@ -186,11 +186,11 @@ Public Class cEmailTemplate
         End Set
     End Property
 
-    Public Property System() As EBlackbaudSystems
+    Public Property System() As EEltelixSystems
         Get  ' Get the field value.
             Return _System
         End Get
-        Set(ByVal Value As EBlackbaudSystems)
+        Set(ByVal Value As EEltelixSystems)
             _System = Value
         End Set
     End Property
@@ -206,7 +206,7 @@ Public Class cEmailTemplate
 
     Private _Name As String = String.Empty
     Private _TextStreamID As String = String.Empty
-    Private _System As EBlackbaudSystems
+    Private _System As EEltelixSystems
     Private _HTMLFormat As Boolean = True
     Private _Subject As String = String.Empty
     Private _Body As String = String.Empty

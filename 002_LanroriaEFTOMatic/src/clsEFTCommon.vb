@@ -403,7 +403,7 @@ Public Class cEFTPayment
                   sInvoiceDetail.Append("<U>Details</U><BR>")
                   bFirst = False
                 End If
-                sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poDist.Fields(EBBDistributionsFields.Amount)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poDist.Fields(EBBDistributionsFields.DRAcct))), "<BR>"))
+                sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poDist.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_AMOUNT)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poDist.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_DEBITACCTNUM))), "<BR>"))
               Next poDist
               sInvoiceDetail.Append("</TD>")
               sInvoiceDetail.Append("</TR>")
@@ -418,7 +418,7 @@ Public Class cEFTPayment
                 bFirst = False
               End If
               For Each poMisc In oDR.MiscellaneousEntries
-                sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poMisc.Fields(EBBDistributionsFields.Amount)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poMisc.Fields(EBBDistributionsFields.DRAcct))), " credited to ", moGL.GetAccountDescription((poMisc.Fields(EBBDistributionsFields.CRAcct))), "<BR>"))
+                sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_AMOUNT)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_DEBITACCTNUM))), " credited to ", moGL.GetAccountDescription((poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_CREDITACCTNUM))), "<BR>"))
               Next
               sInvoiceDetail.Append("</TD>")
               sInvoiceDetail.Append("</TR>")
@@ -436,7 +436,7 @@ Public Class cEFTPayment
             oInv.Init(cEFTCommon.moSC)
             oInv.Load(oTrans.ParentID)
             For Each poDist In oInv.Distribution
-              sInvoiceDetail.Append(String.Concat(FormatCurrency(CDec(poDist.Fields(EBBDistributionsFields.Amount)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poDist.Fields(EBBDistributionsFields.DRAcct))), vbNewLine))
+              sInvoiceDetail.Append(String.Concat(FormatCurrency(CDec(poDist.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_AMOUNT)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poDist.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_DEBITACCTNUM))), vbNewLine))
             Next
             CloseFEObject(oInv)
             oInv = Nothing

@@ -56,7 +56,7 @@ Partial Public Class frmMain
 
             'Load EFT Queries
             liApp = IIf(My.Settings.MRU_APQueryID > 0, My.Settings.MRU_APQueryID, Integer.MinValue)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EBlackbaudSystems.bbAccountsPayable, bbQueryTypes.bbqtPayment, liApp, False)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPAYMENT, liApp, False)
             ' liApp keeps the payroll MRU query ID until the payroll query list is filled below,
             ' so the steps in between must not reassign it.
             liApp = IIf(My.Settings.MRU_PYQueryID > 0, My.Settings.MRU_PYQueryID, Integer.MinValue)
@@ -71,13 +71,13 @@ Partial Public Class frmMain
             'Load the report selections
             cboReportFormat.Enabled = True
             miReportType = 0
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.bbAccountsPayable, bbQueryTypes.bbqtPayable, Integer.MinValue, False)
-            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.bbRTUD1099, "", True)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, Integer.MinValue, False)
+            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_1099Forms, "", True)
             moCBOFormatMenu = New ContextMenuStrip
             moCBOFormatMenu.Items.Add("View Report Parameters").Name = "mnuViewParameters"
             cboReportFormat.Enabled = False
 
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EBlackbaudSystems.bbPayroll, bbQueryTypes.bbqtPayrollPaymentsByAccount, liApp, False)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EEltelixSystems.bbEltelix_PY_System, bbQueryTypes.QTYPE_PY7PAYMENT, liApp, False)
             LoadMRUs()
             InitializeCheckGrid()
             InitializeVendorGrid()

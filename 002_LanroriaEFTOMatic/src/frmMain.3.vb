@@ -36,8 +36,8 @@ Partial Public Class frmMain
                 End If
                 ' DateSerial drops the time part of each picker value, so the search works on
                 ' whole days whatever time the pickers hold.
-                loFromDate = DateSerial(Year(loFromDate), Month(loFromDate), Day(loFromDate))
-                loToDate = DateSerial(Year(loToDate), Month(loToDate), Day(loToDate))
+                loFromDate = DateSerial(Year(loFromDate), Month(loFromDate), DateAndTime.Day(loFromDate))
+                loToDate = DateSerial(Year(loToDate), Month(loToDate), DateAndTime.Day(loToDate))
                 loToDate = DateAdd("d", 1.0R, loToDate)
                 ' BanksID comes from the bank list and the dates are formatted by the code, so no
                 ' typed text reaches this filter. The range runs from the start of the first day
@@ -65,11 +65,11 @@ Partial Public Class frmMain
                 ' meCurrentFESystem is set before fetching because the menu setup and the template
                 ' list below read it. If neither system matches, EFTs stays Nothing and the grid
                 ' keeps its earlier rows.
-                If cboSystemForDateRange.SelectedValue = EBlackbaudSystems.elicReceivables Then
-                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicReceivables
+                If cboSystemForDateRange.SelectedValue = EEltelixSystems.bbEltelix_AP_System Then
+                    cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System
                     EFTs = GetEFTsForBank_AP(lsSQL)
-                ElseIf cboSystemForDateRange.SelectedValue = EBlackbaudSystems.elicPayroll Then
-                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll
+                ElseIf cboSystemForDateRange.SelectedValue = EEltelixSystems.bbEltelix_PY_System Then
+                    cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System
                     EFTs = GetEFTsForBank_PY(lsSQL)
                 End If
 
@@ -119,16 +119,16 @@ Partial Public Class frmMain
                 If cEFTSettings.ExcludeAlreadyAnnouncedPayments = True Then
                     lsSQL = lsSQL & " AND (TRANSACTIONNOTES NOT LIKE '%°°°NOTICE SENT°°°%' OR TRANSACTIONNOTES IS Null) "
                 End If
-                If cboSystemForCheckRange.SelectedValue = EBlackbaudSystems.elicReceivables Then
-                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicReceivables
+                If cboSystemForCheckRange.SelectedValue = EEltelixSystems.bbEltelix_AP_System Then
+                    cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System
                     EFTs = GetEFTsForBank_AP(lsSQL)
-                ElseIf cboSystemForCheckRange.SelectedValue = EBlackbaudSystems.elicPayroll Then
-                    cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll
+                ElseIf cboSystemForCheckRange.SelectedValue = EEltelixSystems.bbEltelix_PY_System Then
+                    cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System
                     EFTs = GetEFTsForBank_PY(lsSQL)
                 End If
 
             ElseIf radSearchByAPQuery.Checked = True Then
-                cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicReceivables
+                cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System
                 If IsNumeric(cboQueriesAPPayments.SelectedValue) = True Then
                     EFTs = GetEFTsForBank_AP(CInt(cboQueriesAPPayments.SelectedValue))
                 Else
@@ -138,7 +138,7 @@ Partial Public Class frmMain
                 End If
 
             ElseIf radSearchByPYQuery.Checked = True Then
-                cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll
+                cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System
                 If IsNumeric(cboQueriesPayrollPayments.SelectedValue) = True Then
                     EFTs = GetEFTsForBank_PY(CInt(cboQueriesPayrollPayments.SelectedValue))
                 Else
@@ -150,7 +150,7 @@ Partial Public Class frmMain
 
             ' This runs even when no payments came back, so the menu items follow
             ' meCurrentFESystem rather than the grid contents.
-            If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.elicPayroll Then
+            If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
                 moDGVMenu.Items("mnuViewEmployee").Visible = True
                 moDGVMenu.Items("mnuViewVendor").Visible = False
                 moDGVMenu.Items("mnuCheckStub").Visible = True
@@ -295,11 +295,11 @@ Partial Public Class frmMain
         If TabControl1.SelectedTab Is tab1099 Then
             cEFTCommon.Is1099Forms = True
             If rdo1099Forms.Checked Then
-                miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_DataForms
+                miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms
                 cEFTCommon.Is1099Forms = True
                 cEFTCommon.IsPOForms = False
             Else
-                miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_POForms
+                miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders
                 cEFTCommon.Is1099Forms = False
                 cEFTCommon.IsPOForms = True
             End If
@@ -332,15 +332,15 @@ Partial Public Class frmMain
         Dim moFEServices As New FE_Services
         moFEServices.Init(moSC)
         Dim moReports As IBBReportInstances = CType( _
-                                moFEServices.CreateServiceObject(bbServiceObjects.ebbsrv_Reports), _
+                                moFEServices.CreateServiceObject(bbUtilityServiceObjects.bbUtilObjReportInstances), _
                                 IBBReportInstances)
 
         moReports.Init(moSC, miReportType, False, False)
         For Each loNewReport In moReports
             ' Reports are matched by option name against the combo text. Only the first match is
             ' previewed, and if nothing matches, nothing is shown.
-            If loNewReport.Property(EREPORTPARAMETERNAMES7Fields.ebbrep_prm_Option) = cboReportFormat.Text Then
-                loNewReport.Process(Ebbrep_ProcessOptions.ebbrep_LoadPreviewRp, True, Nothing)
+            If loNewReport.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME) = cboReportFormat.Text Then
+                loNewReport.Process(Ebbrep_ProcessOptions.gartadex_ProcessOption_ShowParameterForm, True, Nothing)
                 loNewReport.CloseDown()
                 Exit For
             End If
@@ -353,12 +353,12 @@ Partial Public Class frmMain
 
         ' Both lists are reloaded for the current report type. Only the data-forms and PO-forms
         ' types reload anything.
-        If miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_DataForms Then
-            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.ebbrep_rt_User_DataForms, , True)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.elicReceivables, bbQueryTypes.ebbSelectionExpressions, , False)
-        ElseIf miReportType = Ebbrep_ReportTypes.ebbrep_rt_User_POForms Then
-            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.ebbrep_rt_User_POForms, , True)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.elicReceivables, bbQueryTypes.ebbSelectionExpressions7, , False)
+        If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
+            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_1099Forms, , True)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, , False)
+        ElseIf miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
+            LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders, , True)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPURCHASEORDER, , False)
         End If
 
         cboReportFormat.SelectedValue = lsFormatOptionID

@@ -36,7 +36,7 @@ Partial Public Class frmMain
       Return
     End If
 
-    If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysAP Then
+    If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
       If cEFTSettings.EMAIL_SMTPServer.Length = 0 Then
         MsgBox("Please enter AP email server and account settings.", MsgBoxStyle.Information, "Information Required")
         ' miTabToSelect must be set before cmdSettings_Click runs, so the settings screen opens on
@@ -57,7 +57,7 @@ Partial Public Class frmMain
     ' In test mode every email goes to the sender's own From address and no payment is marked as
     ' sent.
     If cEFTSettings.TEST_MODE Then
-      If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysAP Then
+      If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
         sQuestion = "You are currently in TEST MODE. You are about to send EFT notifications for " & iSelectedRows.ToString() & _
           " transactions to '" & cEFTSettings.EMAIL_FromAddress & "'. Transactions will not be marked as sent."
       Else
@@ -99,7 +99,7 @@ Partial Public Class frmMain
       ' One flag, EMAIL_BCCSender, governs both systems; only the copied address follows the
       ' current system.
       If cEFTSettings.EMAIL_BCCSender Then
-        If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysAP Then
+        If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
           sCC = cEFTSettings.EMAIL_FromAddress
         Else
           sCC = cEFTSettings.PYEMAIL_FromAddress
@@ -164,7 +164,7 @@ Partial Public Class frmMain
             ' the message.
             sEmailTo = oPayment.ContactEmail
             If cEFTSettings.TEST_MODE Then
-              If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysAP Then
+              If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
                 sEmailTo = cEFTSettings.EMAIL_FromAddress
               Else
                 sEmailTo = cEFTSettings.PYEMAIL_FromAddress
@@ -173,9 +173,9 @@ Partial Public Class frmMain
 
             ' The body stays empty when the current system is neither AP nor payroll.
             sBody = String.Empty
-            If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysAP Then
+            If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
               sBody = cEFTCommon.CreateEmailBody_AP(oPayment, oTemplate.Body, oTemplate.HTMLFormat)
-            ElseIf cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysPayroll Then
+            ElseIf cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
               sBody = cEFTCommon.CreateEmailBody_PY(oPayment, oTemplate.Body, oTemplate.HTMLFormat)
             End If
 
@@ -189,7 +189,7 @@ Partial Public Class frmMain
                 ' also run here, in the middle of the loop.
                 Application.DoEvents()
 
-                If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysPayroll Then
+                If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
                   'Generate the Paystub.
                   sPayStubLocation = cEFTCommon.CreatePayStub(oPayment, True)
                   cEFTCommon.SendEmail(cEFTSettings.PYEMAIL_FromAddress, cEFTSettings.PYEMAIL_FromName, sEmailTo, String.Empty, sCC, sEmailSubject, sBody, _
@@ -226,7 +226,7 @@ Partial Public Class frmMain
             ElseIf (bMarkedNotified And Not fUnmark) And Not cEFTSettings.TEST_MODE Then
               'Add an action item to the vendor or employee record, if applicable.
               Try
-                If cEFTCommon.meCurrentFESystem = EBlackbaudSystems.bbsysAP Then
+                If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
                   ' Nothing is recorded when no vendor action type is configured.
                   If Not String.IsNullOrEmpty(msVendorActionType) Then
                     AddActionToVendor(oPayment, oTemplate.Name)
@@ -394,23 +394,23 @@ Partial Public Class frmMain
         If rdo1099Forms.Checked Then
           iSelectedID = CInt(cboQueriesRecipients.SelectedValue)
           moQS.OpenQuery(iSelectedID, Nothing, False)
-          cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.bbsysAP, bbQueryTypes.bbQueryType_1099_GroupReporting, Integer.MinValue, False)
+          cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, Integer.MinValue, False)
           cboQueriesRecipients.SelectedValue = iSelectedID
         Else
           iSelectedID = CInt(cboQueriesRecipients.SelectedValue)
           moQS.OpenQuery(iSelectedID, Nothing, False)
-          cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.bbsysAP, bbQueryTypes.bbQueryType_PO_Recipient, Integer.MinValue, False)
+          cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPURCHASEORDER, Integer.MinValue, False)
           cboQueriesRecipients.SelectedValue = iSelectedID
         End If
       Case radSearchByAPQuery.Checked
         iSelectedID = CInt(cboQueriesAPPayments.SelectedValue)
         moQS.OpenQuery(iSelectedID, Nothing, False)
-        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EBlackbaudSystems.bbsysAP, bbQueryTypes.bbQueryType_APCredits, Integer.MinValue, False)
+        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPAYMENT, Integer.MinValue, False)
         cboQueriesAPPayments.SelectedValue = iSelectedID
       Case radSearchByPYQuery.Checked
         iSelectedID = CInt(cboQueriesPayrollPayments.SelectedValue)
         moQS.OpenQuery(iSelectedID, Nothing, False)
-        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EBlackbaudSystems.bbsysPayroll, bbQueryTypes.bbQueryType_PayrollCheck, Integer.MinValue, False)
+        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EEltelixSystems.bbEltelix_PY_System, bbQueryTypes.QTYPE_PY7PAYMENT, Integer.MinValue, False)
         cboQueriesPayrollPayments.SelectedValue = iSelectedID
     End Select
 
@@ -476,13 +476,13 @@ Partial Public Class frmMain
         ' 1099 mode pairs the 1099 group report with 1099 queries. Otherwise the ACH remittance
         ' report is paired with purchase-order recipient queries, and miReportType records which
         ' pair is active.
-        LoadListControlWithReports(Me.cboReportFormat, Ebbrep_ReportTypes.bbreptyp_1099_GroupReporting, "", True)
-        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.bbsysAP, bbQueryTypes.bbQueryType_1099_GroupReporting, Integer.MinValue, False)
-        miReportType = Ebbrep_ReportTypes.bbreptyp_1099_GroupReporting
+        LoadListControlWithReports(Me.cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_1099Forms, "", True)
+        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, Integer.MinValue, False)
+        miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms
       Else
-        LoadListControlWithReports(Me.cboReportFormat, Ebbrep_ReportTypes.bbreptyp_ACH_Remittance_Report, "", True)
-        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EBlackbaudSystems.bbsysAP, bbQueryTypes.bbQueryType_PO_Recipient, Integer.MinValue, False)
-        miReportType = Ebbrep_ReportTypes.bbreptyp_ACH_Remittance_Report
+        LoadListControlWithReports(Me.cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders, "", True)
+        cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPURCHASEORDER, Integer.MinValue, False)
+        miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders
       End If
       ' The grid is cleared because its rows belong to the previous query type.
       dgv1099Vendors.DataSource = Nothing

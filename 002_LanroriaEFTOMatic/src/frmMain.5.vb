@@ -160,11 +160,11 @@ Partial Public Class frmMain
                 ' A failure in either the report export or the send counts the row as failed, and
                 ' the user can stop the batch.
                 Try
-                    If Me.miReportType = Ebbrep_ReportTypes.GARTADEX_VEND_1099FORM Then
-                        sFilePath = cEFTCommon.ExportReportToPDF(oRecip.VendorID, Ebbrep_ReportTypes.GARTADEX_VEND_1099FORM, sReportFormat, False, "")
+                    If Me.miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
+                        sFilePath = cEFTCommon.ExportReportToPDF(oRecip.VendorID, Ebbrep_ReportTypes.gartadex_AP_1099Forms, sReportFormat, False, "")
                         sActionType = "1099"
-                    ElseIf Me.miReportType = Ebbrep_ReportTypes.GARTADEX_PO Then
-                        sFilePath = cEFTCommon.ExportReportToPDF(oRecip.PurchaseOrderID, Ebbrep_ReportTypes.GARTADEX_PO, sReportFormat, False, "")
+                    ElseIf Me.miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
+                        sFilePath = cEFTCommon.ExportReportToPDF(oRecip.PurchaseOrderID, Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders, sReportFormat, False, "")
                         sActionType = "Purchase Order"
                     End If
 
@@ -248,16 +248,16 @@ Partial Public Class frmMain
             oAction.Init(moSC)
             With oAction
                 ' Date and time are stored as short strings in the current culture's format.
-                .Fields(EACTIONSFields.ACTIONS_VENDOR_ID) = oRecip.VendorID
-                .Fields(EACTIONSFields.CURRENT_DATE) = Now.ToShortDateString
-                .Fields(EACTIONSFields.CURRENT_TIME_24HRS) = Now.ToShortTimeString
-                .Fields(EACTIONSFields.ACTION_CODE) = msVendorActionType
-                .Fields(EACTIONSFields.Priority) = "Low"
-                .Fields(EACTIONSFields.EXPECT_DATE) = Now.ToShortDateString
-                .Fields(EACTIONSFields.RESOLVED) = True
+                .Fields(EACTIONSFields.ACTIONS_fld_PARENTID) = oRecip.VendorID
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONDATE) = Now.ToShortDateString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTIME) = Now.ToShortTimeString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTYPE) = msVendorActionType
+                .Fields(EACTIONSFields.ACTIONS_fld_PRIORITY) = "Low"
+                .Fields(EACTIONSFields.ACTIONS_fld_DATECOMPLETED) = Now.ToShortDateString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONCOMPLETED) = True
                 ' The text is cut to 255 characters. A long address list or template name is
                 ' truncated rather than rejected.
-                .Fields(EACTIONSFields.ACTION_TEXT) = Strings.Left(sType & " sent to:'" & oRecip.EmailAddresses & vbCrLf _
+                .Fields(EACTIONSFields.ACTIONS_fld_DESCRIPTION) = Strings.Left(sType & " sent to:'" & oRecip.EmailAddresses & vbCrLf _
                 & "Template:'" & sTemplateName & "'.", 255)
 
                 .Save()
@@ -344,9 +344,9 @@ Partial Public Class frmMain
             ' orders. Zero IDs are skipped, and any other report type adds no rows.
             For iRow As Integer = 1 To .NumberOfRecords
                 iVendID = .FieldValue("QRECID")
-                If miReportType = Ebbrep_ReportTypes.GARTADEX_VEND_1099FORM Then
+                If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
                     If iVendID <> 0 Then oRecipients.Add(Get1099Recipient(iVendID))
-                ElseIf miReportType = Ebbrep_ReportTypes.GARTADEX_PO Then
+                ElseIf miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
                     If iVendID <> 0 Then oRecipients.Add(GetPORecipient(iVendID))
                 End If
                 .MoveNext()
@@ -368,8 +368,8 @@ Partial Public Class frmMain
         ' loading of the whole query.
         oPOs.Init(moSC)
         oPOs.Load(iPurchaseOrderID, True)
-        iVendID = CInt(oPOs.Fields(EAPPURCHASEORDERSFields.VENDOR_ID))
-        sPONumber = CStr(oPOs.Fields(EAPPURCHASEORDERSFields.PURCHASE_ORDERNO))
+        iVendID = CInt(oPOs.Fields(EAPPURCHASEORDERSFields.APPURCHASEORDERS_fld_AP7VENDORSID))
+        sPONumber = CStr(oPOs.Fields(EAPPURCHASEORDERSFields.APPURCHASEORDERS_fld_PURCHASEORDERNUMBER))
         ' The purchase order is closed before the vendor is loaded. Only its vendor ID and number
         ' are kept.
         cEFTCommon.CloseFEObject(oPOs)
@@ -387,7 +387,7 @@ Partial Public Class frmMain
             'Assign vendor values
             With oRecip
                 .VendorID = iVendID
-                .VendorName = CStr(oVend.Fields(EAPVENDORSFields.MAIL_NAME))
+                .VendorName = CStr(oVend.Fields(EAPVENDORSFields.APVENDORS_fld_VENDORNAME))
                 .PurchaseOrderID = iPurchaseOrderID
                 .PurchaseOrderNumber = sPONumber
 
@@ -395,7 +395,7 @@ Partial Public Class frmMain
                 ' the primary contact. If neither exists, the Catch below reports the error and
                 ' the recipient is still returned without addresses.
                 If Not oContacts.Default1099Address Is Nothing Then
-                    .AddressBlock = CStr(oContacts.Default1099Address.Address.Fields(EADDRESSFields.SINGLE_LINE_ADDRESS))
+                    .AddressBlock = CStr(oContacts.Default1099Address.Address.Fields(EADDRESSFields.ADDRESS_fld_ADDRESSBLOCK))
                     .EmailAddresses = GetEmailAddresseses(oContacts.Default1099Address.Phones)
                 Else
                     .EmailAddresses = GetEmailAddresseses(oContacts.PrimaryContact.Phones)
@@ -407,13 +407,13 @@ Partial Public Class frmMain
                 With oContacts.PrimaryContact
                     ' For 1099 forms the contact name falls back from POSITION to DESCRIPTION to
                     ' the sort name. For purchase orders only the sort name is used.
-                    If miReportType = Ebbrep_ReportTypes.GARTADEX_VEND_1099FORM Then
-                        oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.POSITION))
+                    If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
+                        oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_POSITION))
                         If oRecip.primaryContact = "" Then _
-                            oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.DESCRIPTION))
+                            oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_DESCRIPTION))
                     End If
                     If oRecip.primaryContact = "" Then _
-                        oRecip.primaryContact = CStr(.NameObject.Fields(ENAMEFields.SORTNAME))
+                        oRecip.primaryContact = CStr(.NameObject.Fields(ENAMEFields.NAME_fld_FULLNAME))
                 End With
             End If
 
@@ -446,10 +446,10 @@ Partial Public Class frmMain
             'Assign vendor values
             With oRecip
                 .VendorID = iVendorID
-                .VendorName = CStr(oVend.Fields(EAPVENDORSFields.MAIL_NAME))
+                .VendorName = CStr(oVend.Fields(EAPVENDORSFields.APVENDORS_fld_VENDORNAME))
 
                 If Not oContacts.Default1099Address Is Nothing Then
-                    .AddressBlock = CStr(oContacts.Default1099Address.Address.Fields(EADDRESSFields.SINGLE_LINE_ADDRESS))
+                    .AddressBlock = CStr(oContacts.Default1099Address.Address.Fields(EADDRESSFields.ADDRESS_fld_ADDRESSBLOCK))
                     .EmailAddresses = GetEmailAddresseses(oContacts.Default1099Address.Phones)
                 Else
                     .EmailAddresses = GetEmailAddresseses(oContacts.PrimaryContact.Phones)
@@ -459,13 +459,13 @@ Partial Public Class frmMain
 
             If oContacts.PrimaryContact IsNot Nothing Then
                 With oContacts.PrimaryContact
-                    If miReportType = Ebbrep_ReportTypes.GARTADEX_VEND_1099FORM Then
-                        oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.POSITION))
+                    If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
+                        oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_POSITION))
                         If oRecip.primaryContact = "" Then _
-                            oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.DESCRIPTION))
+                            oRecip.primaryContact = CStr(.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_DESCRIPTION))
                     End If
                     If oRecip.primaryContact = "" Then _
-                        oRecip.primaryContact = CStr(.NameObject.Fields(ENAMEFields.SORTNAME))
+                        oRecip.primaryContact = CStr(.NameObject.Fields(ENAMEFields.NAME_fld_FULLNAME))
                 End With
             End If
 
@@ -500,7 +500,7 @@ Partial Public Class frmMain
             ' A row must be selected. SelectedRows(0) throws when none is, and this method has no
             ' Catch.
             oRecip = CType(dgvRecips.Rows(dgvRecips.SelectedRows(0).Index).DataBoundItem, c1099Recipient)
-            If miReportType = Ebbrep_ReportTypes.GARTADEX_VEND_1099FORM Then
+            If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
                 ' The fourth argument is True here, while the send path passes False for the same
                 ' export.
                 sFile = cEFTCommon.ExportReportToPDF(oRecip.VendorID, miReportType, sFormat, True, "")
@@ -537,12 +537,12 @@ Partial Public Class frmMain
         Try
 
             For Each oPH In oPHs
-                iID = oCodes.GetTableEntryID(CType(oPH.Fields(EPHONESFields.PHONE_TYPE), String), ECodeTableNumbers.ADDRESS_PHONE_TYPES, False, False)
+                iID = oCodes.GetTableEntryID(CType(oPH.Fields(EPhonesFields.Phone_fld_PhoneType), String), ECodeTableNumbers.ctnumPhoneType, False, False)
                 ' The string entry is compared with the integer ID using Visual Basic's loose
                 ' conversion. A type whose ID is not in the list is ignored.
-                If Array.Exists(Of String)(oTypes, Function(sType As String) sType = iID) AndAlso Not oPH.Fields(EPHONESFields.PHONE_NUMBER) Is Nothing Then
-                    If InStr(CStr(oPH.Fields(EPHONESFields.PHONE_NUMBER)), "@") > 0 Then
-                        sEmails = sEmails & IIf(Len(sEmails) > 0, ", ", "") & oPH.Fields(EPHONESFields.PHONE_NUMBER)
+                If Array.Exists(Of String)(oTypes, Function(sType As String) sType = iID) AndAlso Not oPH.Fields(EPhonesFields.Phone_fld_Num) Is Nothing Then
+                    If InStr(CStr(oPH.Fields(EPhonesFields.Phone_fld_Num)), "@") > 0 Then
+                        sEmails = sEmails & IIf(Len(sEmails) > 0, ", ", "") & oPH.Fields(EPhonesFields.Phone_fld_Num)
                     End If
 
                 End If

@@ -84,9 +84,9 @@ Partial Public Class frmMain
         .MRU_System = CInt(Me.cboSystemForDateRange.SelectedValue)
       ElseIf Me.radSearchByAPQuery.Checked Then
         ' Query searches have no system picker, so the system is fixed by the search type.
-        .MRU_System = EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
+        .MRU_System = EEltelixSystems.bbEltelix_AP_System
       ElseIf Me.radSearchByPYQuery.Checked Then
-        .MRU_System = EBlackbaudSystems.EBBASYS_PAYROLL
+        .MRU_System = EEltelixSystems.bbEltelix_PY_System
       End If
 
       ' CInt turns an empty selection into 0, so nothing selected is saved as 0.
@@ -167,7 +167,7 @@ Partial Public Class frmMain
     Me.moDGVNoEmailCellStyle.SelectionForeColor = Color.Red
 
   End Sub
-  Private Sub LoadEmailTemplateList(ByVal eSystem As EBlackbaudSystems)
+  Private Sub LoadEmailTemplateList(ByVal eSystem As EEltelixSystems)
     With Me.cboEmailTemplates
       ' The binding is removed first because Items cannot be cleared while the list is bound to a
       ' data source.
@@ -176,12 +176,12 @@ Partial Public Class frmMain
       .DisplayMember = "Name"
       .ValueMember = "TextStreamID"
       Select Case eSystem
-        Case EBlackbaudSystems.EBBASYS_ACCOUNTSPAYABLE
+        Case EEltelixSystems.bbEltelix_AP_System
           .DataSource = cEFTSettings.EMAIL_AP_Templates
-        Case EBlackbaudSystems.EBBASYS_PAYROLL
+        Case EEltelixSystems.bbEltelix_PY_System
           .DataSource = cEFTSettings.EMAIL_PY_Templates
-        ' Volunteers gets no templates, so the list stays empty for that system.
-        Case EBlackbaudSystems.EBBASYS_VOLUNTEERS
+        ' Student billing gets no templates, so the list stays empty for that system.
+        Case EEltelixSystems.bbEltelix_SB_System
       End Select
       .Refresh()
     End With
@@ -209,13 +209,13 @@ Partial Public Class frmMain
       End If
       oCol = New CPYChecksClass
       oCol.Init(Me.moSC, EST_CheckTypes.EST_CheckRegistry,
-                TopViewFilter_Check.ECHEK_EftChecks,
+                TopViewFilter_Check.tvf_Check_CustomWhereClause,
                 sWhere, True)
 
       For Each oC In oCol
         ' Regular checks are always included; bank drafts only when IncludeBankDrafts is set.
-        If oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_Check OrElse
-           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
+        If oC.StaticEntryField(ECHECKSFields.CHECKS_fld_CHECKTYPE) = EST_CheckTypes.staticentry_CheckTypes_EFTCheck OrElse
+           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(ECHECKSFields.CHECKS_fld_CHECKTYPE) = EST_CheckTypes.staticentry_CheckTypes_BankDraft) Then
 
           tCol.Add(CreatePaymentFromCheck(oC))
           ' Released only after CreatePaymentFromCheck has copied everything it needs from the
@@ -248,12 +248,12 @@ Partial Public Class frmMain
     Try
       oCol = New CAPChecksClass
       oCol.Init(Me.moSC, EST_CheckTypes.EST_CheckRegistry,
-                TopViewFilter_Check.ECHEK_EftChecks,
+                TopViewFilter_Check.tvf_Check_CustomWhereClause,
                 sWhere, True)
 
       For Each oC In oCol
-        If oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_Check OrElse
-           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(ECHECKSFields.ECHECKS_Fields_CheckType) = EBankCheckRegisterEntryType.EBKCHK_BankDraft) Then
+        If oC.StaticEntryField(ECHECKSFields.CHECKS_fld_CHECKTYPE) = EST_CheckTypes.staticentry_CheckTypes_EFTCheck OrElse
+           (cEFTSettings.IncludeBankDrafts And oC.StaticEntryField(ECHECKSFields.CHECKS_fld_CHECKTYPE) = EST_CheckTypes.staticentry_CheckTypes_BankDraft) Then
 
           tCol.Add(CreatePaymentFromCheck(oC))
           cEFTCommon.CloseFEObject(oC)
@@ -284,37 +284,35 @@ Partial Public Class frmMain
     End If
 
     With oCheck
-      tPayment.Amount = .Fields(ECHECKSFields.ECHECKS_Fields_Amount)
-      tPayment.BankAccount = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_BankAccountNumber), True)
-      tPayment.BankDescription = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_BankIDs), True)
-      tPayment.CheckAmount = .Fields(ECHECKSFields.ECHECKS_Fields_CheckAmount)
-      tPayment.CheckDate = .Fields(ECHECKSFields.ECHECKS_Fields_CheckDate)
-      tPayment.CheckNotes = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_Note), True)
-      tPayment.CheckNumber = .Fields(ECHECKSFields.ECHECKS_Fields_CheckNumber)
-      tPayment.CheckType = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_CheckType), True)
-      tPayment.Description = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_Description), True)
-      tPayment.ID = .Fields(ECHECKSFields.ECHECKS_Fields_ID)
+      tPayment.Amount = .Fields(ECHECKSFields.CHECKS_fld_AMOUNT)
+      tPayment.BankAccount = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_BANKACCOUNTID), True)
+      tPayment.BankDescription = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_BANKDESCRIPTION), True)
+      tPayment.CheckAmount = .Fields(ECHECKSFields.CHECKS_fld_CHECKAMOUNT)
+      tPayment.CheckDate = .Fields(ECHECKSFields.CHECKS_fld_CHECKDATE)
+      tPayment.CheckNotes = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_CHECKNOTES), True)
+      tPayment.CheckNumber = .Fields(ECHECKSFields.CHECKS_fld_CHECKNUMBER)
+      tPayment.CheckType = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_CHECKTYPE), True)
+      tPayment.Description = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_DESCRIPTION), True)
+      tPayment.ID = .Fields(ECHECKSFields.CHECKS_fld_CHECKS7ID)
 
-      ' A check counts as already notified only when its EFT bank name field is non-empty and
-      ' contains the NOTICE_SENT marker; a null or empty field means not sent.
-      tPayment.NoticeSent = Not (String.IsNullOrEmpty(CStr(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankName))) OrElse
-                                Not CStr(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankName)).Contains(NOTICE_SENT))
+      ' A check counts as already notified only when its transaction notes are non-empty and
+      ' contain the NOTICE_SENT marker; a null or empty field means not sent.
+      tPayment.NoticeSent = Not (String.IsNullOrEmpty(CStr(.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))) OrElse
+                                Not CStr(.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES)).Contains(NOTICE_SENT))
 
-      ' PayeeCode comes from the EFT entry description field and TaxID from the EFT bank account
-      ' type field, not from fields of those names.
-      tPayment.PayeeCode = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_EFTEntryDescription), True)
-      tPayment.PayeeName = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_Payee), True)
-      ' TransactionNotes takes the whole EFT bank name field, including the NOTICE_SENT marker
+      tPayment.PayeeCode = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_PAYEEUSERDEFINEDID), True)
+      tPayment.PayeeName = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_PAYEENAME), True)
+      ' TransactionNotes takes the whole transaction notes field, including the NOTICE_SENT marker
       ' when present.
-      tPayment.TransactionNotes = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankName), True)
-      tPayment.TaxID = cEFTCommon.CNTS(.Fields(ECHECKSFields.ECHECKS_Fields_EFTBankAccountType), True)
-      tPayment.Unwritten = .Fields(ECHECKSFields.ECHECKS_Fields_Unwritten)
+      tPayment.TransactionNotes = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES), True)
+      tPayment.TaxID = cEFTCommon.CNTS(.Fields(ECHECKSFields.CHECKS_fld_TAXIDNUMBER), True)
+      tPayment.Unwritten = .Fields(ECHECKSFields.CHECKS_fld_UNWRITTEN)
 
       ' Without payment options, EFTEntryDescription and EFTFederalID keep their defaults.
       If .PaymentOptions IsNot Nothing Then
         With .PaymentOptions
-          tPayment.EFTEntryDescription = .Fields(EPAYMENTOPTIONSFields.EPAYMENTOPTIONS_Fields_RemittanceName)
-          tPayment.EFTFederalID = .Fields(EPAYMENTOPTIONSFields.EPAYMENTOPTIONS_Fields_RemittanceTaxID)
+          tPayment.EFTEntryDescription = .Fields(EPAYMENTOPTIONSFields.PAYMENTOPTIONS_fld_EFTDESCRIPTION)
+          tPayment.EFTFederalID = .Fields(EPAYMENTOPTIONSFields.PAYMENTOPTIONS_fld_EFTFEDERALID)
         End With
       End If
 
@@ -322,7 +320,7 @@ Partial Public Class frmMain
 
 
     Dim bFirstInvoice As Boolean = True
-    Dim sCheckTemplate As String = oCheck.Fields(ECHECKSFields.ECHECKS_Fields_CheckNumber) & vbTab & oCheck.Fields(ECHECKSFields.ECHECKS_Fields_CheckAmount) & vbTab & oCheck.Fields(ECHECKSFields.ECHECKS_Fields_CheckDate)
+    Dim sCheckTemplate As String = oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKNUMBER) & vbTab & oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKAMOUNT) & vbTab & oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKDATE)
 
     'Get the details for invoices/vouchers
     Dim oDeet As CAPCheckDetailItem
@@ -330,17 +328,17 @@ Partial Public Class frmMain
     Dim oInv As CAPInvoice
     For Each oDeet In oCheck.TransactionDetails
       oXD = New cEFTTransactionDetail
-      Select Case CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentType))
+      Select Case CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTTYPE))
         Case EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice
           If bFirstInvoice Then
             oInv = New CAPInvoiceClass
             oInv.Init(Me.moSC)
-            oInv.Load(CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentID)), True)
-            tPayment.VendorID = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_VendorID)
-            tPayment.ContactID = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_ContactID)
+            oInv.Load(CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTID)), True)
+            tPayment.VendorID = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_AP7VENDORSID)
+            tPayment.ContactID = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_AP7VENDORCONTACTSID)
             ' InvoiceAmount is set only for invoice details; voucher details leave it at its
             ' default.
-            oXD.InvoiceAmount = oInv.Fields(EAPINVOICESFields.EAPINVOICES_Fields_InvoiceAmount)
+            oXD.InvoiceAmount = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_INVOICEAMOUNT)
             oInv.CloseDown()
             oInv = Nothing
             tPayment.ContactEmail = cEFTCommon.GetContactEmails(tPayment.VendorID, tPayment.ContactID, tPayment.ContactName, tPayment.EFTBankName, tPayment.EFTBankAccountType, tPayment.EFTBankAccountNumber, tPayment.AddressBlock, tPayment.AddressCity, tPayment.AddressState, tPayment.AddressZIP, False, tPayment.PayeeLastName)
@@ -349,18 +347,18 @@ Partial Public Class frmMain
         Case Else
           ' An unknown parent type stops the loop, so this detail and all later ones are left out,
           ' but the payment is still returned.
-          MsgBox("Unhandled check parent type. Type = '" & CStr(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentType)) & "'.")
+          MsgBox("Unhandled check parent type. Type = '" & CStr(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTTYPE)) & "'.")
           Exit For
       End Select
 
-      oXD.Amount = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_Amount)
-      oXD.Description = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_Description), True)
-      oXD.DetailDate = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_Date)
-      oXD.DiscountAmount = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_DiscountAmount)
-      oXD.ID = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ID)
-      oXD.TransactionNumber = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_TransactionNumber), True)
-      oXD.TransactionType = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_TransactionType), True)
-      oXD.ParentID = oDeet.Fields(EAPCHECKDETAILITEMFields.EAPCHECKDETAILITEM_Fields_ParentID)
+      oXD.Amount = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_AMOUNT)
+      oXD.Description = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DESCRIPTION), True)
+      oXD.DetailDate = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DATE)
+      oXD.DiscountAmount = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DISCOUNTAMOUNT)
+      oXD.ID = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_APCHECKDETAILITEMSID)
+      oXD.TransactionNumber = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_TRANSACTIONNUMBER), True)
+      oXD.TransactionType = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_TRANSACTIONTYPE), True)
+      oXD.ParentID = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTID)
       ' The list is created on first use, so a check with no detail items leaves
       ' TransactionDetails as Nothing.
       If tPayment.TransactionDetails Is Nothing Then tPayment.TransactionDetails = New ArrayList

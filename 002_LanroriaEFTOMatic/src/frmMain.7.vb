@@ -17,33 +17,33 @@ Partial Public Class frmMain
 
             oNewPayment.Amount = CDec(.Fields(CType(9, ECHECKSFields)))
 
-            oNewPayment.BankAccount = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_BankAcct)), True)
-            oNewPayment.BankDescription = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_BankDesc)), True)
+            oNewPayment.BankAccount = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_BANKACCOUNTID)), True)
+            oNewPayment.BankDescription = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_BANKDESCRIPTION)), True)
 
-            oNewPayment.CheckAmount = CDec(.Fields(ECHECKSFields.CHECKS_CheckAmount))
-            oNewPayment.CheckDate = CDate(.Fields(ECHECKSFields.CHECKS_CheckDate))
-            oNewPayment.CheckNotes = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_Comments)), True)
-            oNewPayment.CheckNumber = CInt(.Fields(ECHECKSFields.CHECKS_CheckNumber))
-            oNewPayment.CheckType = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_CheckType)), True)
-            oNewPayment.ContactName = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_Payee)), True)
-            oNewPayment.Description = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_CheckDesc)), True)
-            oNewPayment.ID = CInt(.Fields(ECHECKSFields.CHECKS_ID))
+            oNewPayment.CheckAmount = CDec(.Fields(ECHECKSFields.CHECKS_fld_CHECKAMOUNT))
+            oNewPayment.CheckDate = CDate(.Fields(ECHECKSFields.CHECKS_fld_CHECKDATE))
+            oNewPayment.CheckNotes = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_CHECKNOTES)), True)
+            oNewPayment.CheckNumber = CInt(.Fields(ECHECKSFields.CHECKS_fld_CHECKNUMBER))
+            oNewPayment.CheckType = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_CHECKTYPE)), True)
+            oNewPayment.ContactName = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_PAYEENAME)), True)
+            oNewPayment.Description = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_DESCRIPTION)), True)
+            oNewPayment.ID = CInt(.Fields(ECHECKSFields.CHECKS_fld_CHECKS7ID))
             ' A check counts as notified only when its remark contains NOTICE_SENT. The empty
             ' check runs first so Contains is never called on Nothing.
-            oNewPayment.NoticeSent = Not String.IsNullOrEmpty(CStr(.Fields(ECHECKSFields.CHECKS_Remark))) AndAlso CStr(.Fields(ECHECKSFields.CHECKS_Remark)).Contains(Me.NOTICE_SENT)
-            oNewPayment.PayeeCode = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_PayeeCode)), True)
-            oNewPayment.PayeeName = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_Payee)), True)
-            oNewPayment.TransactionNotes = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_Remark)), True)
-            oNewPayment.TaxID = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_ID9Number)), True)
-            oNewPayment.Unwritten = CBool(.Fields(ECHECKSFields.CHECKS_Unwritten))
+            oNewPayment.NoticeSent = Not String.IsNullOrEmpty(CStr(.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))) AndAlso CStr(.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES)).Contains(Me.NOTICE_SENT)
+            oNewPayment.PayeeCode = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_PAYEEUSERDEFINEDID)), True)
+            oNewPayment.PayeeName = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_PAYEENAME)), True)
+            oNewPayment.TransactionNotes = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES)), True)
+            oNewPayment.TaxID = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_TAXIDNUMBER)), True)
+            oNewPayment.Unwritten = CBool(.Fields(ECHECKSFields.CHECKS_fld_UNWRITTEN))
 
             'PaymentOptions 
             If .PaymentOptions IsNot Nothing Then
                 ' When PaymentOptions is Nothing, the EFT description and federal ID are left
                 ' unset.
                 With .PaymentOptions
-                    oNewPayment.EFTEntryDescription = CStr(.Fields(EPAYMENTOPTIONSFields.PAYMENTOPTIONS_EFT_Description))
-                    oNewPayment.EFTFederalID = CStr(.Fields(EPAYMENTOPTIONSFields.PAYMENTOPTIONS_EFT_FederalID))
+                    oNewPayment.EFTEntryDescription = CStr(.Fields(EPAYMENTOPTIONSFields.PAYMENTOPTIONS_fld_EFTDESCRIPTION))
+                    oNewPayment.EFTFederalID = CStr(.Fields(EPAYMENTOPTIONSFields.PAYMENTOPTIONS_fld_EFTFEDERALID))
                 End With
             End If
 
@@ -52,20 +52,20 @@ Partial Public Class frmMain
 
         Dim lbHasCoA As Boolean = True
         'Audit Trail
-        Dim lsAuditTrail As String = oCheck.Fields(ECHECKSFields.CHECKS_CheckNumber) & vbTab &
-             oCheck.Fields(ECHECKSFields.CHECKS_CheckAmount) & vbTab & oCheck.Fields(ECHECKSFields.CHECKS_CheckDate)
+        Dim lsAuditTrail As String = oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKNUMBER) & vbTab &
+             oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKAMOUNT) & vbTab & oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKDATE)
 
         For Each oDetail As CPYCheckDetailItem In oCheck.TransactionDetails()
 
             Dim oNewDetail As New cEFTTransactionDetail()
 
             With oDetail
-                oNewDetail.Amount = CDec(.Fields(EPYCHECKDETAILITEMFields.EPYCHECKDETAILITEM_Amount))
-                oNewDetail.Description = CNTS(CStr(.Fields(EPYCHECKDETAILITEMFields.EPYCHECKDETAILITEM_Description)), True)
-                oNewDetail.DetailDate = CDate(.Fields(EPYCHECKDETAILITEMFields.EPYCHECKDETAILITEM_Date))
-                oNewDetail.ID = CInt(.Fields(EPYCHECKDETAILITEMFields.EPYCHECKDETAILITEM_ID))
-                oNewDetail.TransactionNumber = CNTS(CStr(.Fields(EPYCHECKDETAILITEMFields.EPYCHECKDETAILITEM_InvoiceNumber)), True)
-                oNewDetail.TransactionType = CNTS(CStr(.Fields(EPYCHECKDETAILITEMFields.EPYCHECKDETAILITEM_TransactionType)), True)
+                oNewDetail.Amount = CDec(.Fields(EPYCHECKDETAILITEMFields.PYCHECKDETAILITEMS_fld_AMOUNT))
+                oNewDetail.Description = CNTS(CStr(.Fields(EPYCHECKDETAILITEMFields.PYCHECKDETAILITEMS_fld_DESCRIPTION)), True)
+                oNewDetail.DetailDate = CDate(.Fields(EPYCHECKDETAILITEMFields.PYCHECKDETAILITEMS_fld_DATE))
+                oNewDetail.ID = CInt(.Fields(EPYCHECKDETAILITEMFields.PYCHECKDETAILITEMS_fld_PYCHECKDETAILITEMSID))
+                oNewDetail.TransactionNumber = CNTS(CStr(.Fields(EPYCHECKDETAILITEMFields.PYCHECKDETAILITEMS_fld_TRANSACTIONNUMBER)), True)
+                oNewDetail.TransactionType = CNTS(CStr(.Fields(EPYCHECKDETAILITEMFields.PYCHECKDETAILITEMS_fld_TRANSACTIONTYPE)), True)
 
                 ' The list is created only on the first detail, and only if it is still Nothing. A
                 ' check with no detail items leaves it untouched.
@@ -85,7 +85,7 @@ Partial Public Class frmMain
         '9243 - Use CalcID associated to CheckID to get EEID to get Contact.
         Dim liChecksID As Integer
 
-        liChecksID = CInt(oCheck.Fields(ECHECKSFields.CHECKS_ID))
+        liChecksID = CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKS7ID))
         'Get the CalcID from the CalcChecksTable.
         Dim liCalcID As Integer = moPY.GetCalcIDFromChecksID(liChecksID)
 
@@ -96,10 +96,10 @@ Partial Public Class frmMain
             oCalculation.Init(moSC)
             oCalculation.Load(liCalcID, True)
 
-            oNewPayment.VendorID = CInt(oCalculation.Fields(NORLETEC.EPYCALCULATIONSFields.CALCULATIONS_SpecialID3))
+            oNewPayment.VendorID = CInt(oCalculation.Fields(NORLETEC.EPYCALCULATIONSFields.PYCALCULATIONS_fld_PY7EMPLOYEESID))
             ' VendorID and ContactID both take CALCULATIONS_SpecialID3. In the non-fundraising
             ' branch, ChangeContactEmail loads the employee by ContactID.
-            oNewPayment.ContactID = CInt(oCalculation.Fields(NORLETEC.EPYCALCULATIONSFields.CALCULATIONS_SpecialID3))
+            oNewPayment.ContactID = CInt(oCalculation.Fields(NORLETEC.EPYCALCULATIONSFields.PYCALCULATIONS_fld_PY7EMPLOYEESID))
 
             Dim lsPayeeLastName As String = ""
             ' The payee last name is read back from lsPayeeLastName after this call.
@@ -131,7 +131,7 @@ Partial Public Class frmMain
                 oForm.Init(oParentGrid, meCurrentFESystem, CStr(Me.cboEmailTemplates.SelectedValue))
 
             ElseIf oParentGrid.Name = "dgv1099Vendors" Then
-                oForm.Init(oParentGrid, EBlackbaudSystems.FUNDRAISING, CStr(Me.cbo1099EmailTemplate.SelectedValue))
+                oForm.Init(oParentGrid, EEltelixSystems.bbEltelix_AP_System, CStr(Me.cbo1099EmailTemplate.SelectedValue))
             End If
 
             oForm.ShowDialog(Me)
@@ -217,12 +217,12 @@ Partial Public Class frmMain
         Dim oE As NORLETEC.CPYEmployee = Nothing
 
         Try
-            If meCurrentFESystem = EBlackbaudSystems.FUNDRAISING Then
+            If meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
                 oV = New cAPVendor()
                 oV.Init(moSC)
                 oV.Load(iVendorID, False)
                 For Each oC In oV.Contacts
-                    If iContactID = CInt(oC.Fields(EAPVENDORCONTACTSFields.CONTACTS_ID)) Then
+                    If iContactID = CInt(oC.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_AP7VENDORCONTACTSID)) Then
                         'Delete all the existing "email" type phone numbers for the contact
                         DeleteAllPhonesByType(oC.Phones, cEFTSettings.ContactPhoneType_Email)
                         'Add a new email phone. Allow the user to enter comma-separated emails in the same control and parse them here
@@ -231,8 +231,8 @@ Partial Public Class frmMain
                             ' phone. Each kept value is trimmed.
                             If sValue.Trim().Length > 0 Then
                                 With oC.Phones.Add()
-                                    .Fields(EPhoneFields.PHONES_PhoneType) = cEFTSettings.ContactPhoneType_Email
-                                    .Fields(EPhoneFields.PHONES_Value) = sValue.Trim()
+                                    .Fields(EPhonesFields.Phone_fld_PhoneType) = cEFTSettings.ContactPhoneType_Email
+                                    .Fields(EPhonesFields.Phone_fld_Num) = sValue.Trim()
                                 End With
                             End If
                         Next
@@ -250,7 +250,7 @@ Partial Public Class frmMain
                 For Each oAddress As IBBAddressHeader In oE.AddressHeaders()
                     ' Only the primary address gets the new email. If no address is primary,
                     ' nothing changes before Save.
-                    If CBool(oAddress.AddressOptions.Fields(EAddressOptionsFields.ADDRESSOPTIONS_Primary)) Then
+                    If CBool(oAddress.AddressOptions.Fields(EAddressOptionsFields.ADDRESSOPTIONS_fld_PY_PRIMARYADDRESS)) Then
 
                         'Delete all the existing "email" type phone numbers for the contact
                         DeleteAllPhonesByType(oAddress.Phones, cEFTSettings.ContactPhoneType_Email)
@@ -258,8 +258,8 @@ Partial Public Class frmMain
                         For Each sValue As String In sEmail.Split(",")
                             If sValue.Trim().Length > 0 Then
                                 With oAddress.Phones.Add()
-                                    .Fields(EPhoneFields.PHONES_PhoneType) = cEFTSettings.ContactPhoneType_Email
-                                    .Fields(EPhoneFields.PHONES_Value) = sValue.Trim()
+                                    .Fields(EPhonesFields.Phone_fld_PhoneType) = cEFTSettings.ContactPhoneType_Email
+                                    .Fields(EPhonesFields.Phone_fld_Num) = sValue.Trim()
                                 End With
                             End If
                         Next
@@ -280,7 +280,7 @@ Partial Public Class frmMain
 
     Private Sub DeleteAllPhonesByType(ByVal oPhones As IBBPhonesAPI, ByVal sPhoneType As String)
         For Each p As IBBPhone In oPhones
-            If p.Fields(EPhoneFields.PHONES_PhoneType) = sPhoneType Then oPhones.Remove(p)
+            If p.Fields(EPhonesFields.Phone_fld_PhoneType) = sPhoneType Then oPhones.Remove(p)
         Next
     End Sub
 
@@ -294,16 +294,16 @@ Partial Public Class frmMain
         Try
 
             'Remove existing Notice Sent, if any and then add the new notice
-            If meCurrentFESystem = EBlackbaudSystems.FUNDRAISING Then
+            If meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
                 oCheck = New CAPCheck
                 oCheck.Init(moSC)
                 oCheck.Load(iPaymentID)
-                sRemark = CStr(oCheck.Fields(ECHECKSFields.CHECKS_Remark))
-            ElseIf meCurrentFESystem = EBlackbaudSystems.HUMANRESOURCES Then
+                sRemark = CStr(oCheck.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
+            ElseIf meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
                 oCheck9 = New CPYCheck()
                 oCheck9.Init(moSC)
                 oCheck9.Load(iPaymentID)
-                sRemark = CStr(oCheck9.Fields(ECHECKSFields.CHECKS_Remark))
+                sRemark = CStr(oCheck9.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
             Else
                 ' An unsupported system throws before anything is saved, and Finally still closes
                 ' whatever was created.
@@ -333,11 +333,11 @@ Partial Public Class frmMain
             End If
 
             'Set the new value
-            If meCurrentFESystem = EBlackbaudSystems.FUNDRAISING Then
-                oCheck.Fields(ECHECKSFields.CHECKS_Remark) = sRemark & sNotice
+            If meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
+                oCheck.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sRemark & sNotice
                 oCheck.Save()
-            ElseIf meCurrentFESystem = EBlackbaudSystems.HUMANRESOURCES Then
-                oCheck9.Fields(ECHECKSFields.CHECKS_Remark) = sRemark & sNotice
+            ElseIf meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
+                oCheck9.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sRemark & sNotice
                 oCheck9.Save()
             End If
 
@@ -357,16 +357,16 @@ Partial Public Class frmMain
             oAction.Init(moSC)
 
             With oAction
-                .Fields(EACTIONSFields.ACTIONS_VendorID) = oP.VendorID
-                .Fields(EACTIONSFields.ACTIONS_Date) = Now().ToShortDateString
-                .Fields(EACTIONSFields.ACTIONS_Time) = Now().ToShortTimeString
-                .Fields(EACTIONSFields.ACTIONS_Type) = Me.msVendorActionType
-                .Fields(EACTIONSFields.ACTIONS_Priority) = "Low"
-                .Fields(EACTIONSFields.ACTIONS_ActionCompletedDate) = Now().ToShortDateString
-                .Fields(EACTIONSFields.ACTIONS_JustCreatedFlag) = True
+                .Fields(EACTIONSFields.ACTIONS_fld_PARENTID) = oP.VendorID
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONDATE) = Now().ToShortDateString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTIME) = Now().ToShortTimeString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTYPE) = Me.msVendorActionType
+                .Fields(EACTIONSFields.ACTIONS_fld_PRIORITY) = "Low"
+                .Fields(EACTIONSFields.ACTIONS_fld_DATECOMPLETED) = Now().ToShortDateString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONCOMPLETED) = True
                 ' The internal description is capped at 255 characters, so a long email or
                 ' template name cuts off the end.
-                .Fields(EACTIONSFields.ACTIONS_InternalDescription) = Strings.Left("Check#:" & CStr(oP.CheckNumber) & ControlChars.NewLine & "To:'" & oP.ContactEmail & ControlChars.NewLine & "Template:'" & sTemplateName & "'.", 255)
+                .Fields(EACTIONSFields.ACTIONS_fld_DESCRIPTION) = Strings.Left("Check#:" & CStr(oP.CheckNumber) & ControlChars.NewLine & "To:'" & oP.ContactEmail & ControlChars.NewLine & "Template:'" & sTemplateName & "'.", 255)
                 .Save()
             End With
 

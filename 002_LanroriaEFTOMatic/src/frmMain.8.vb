@@ -34,17 +34,17 @@ Partial Public Class frmMain
             oAPAction = New NORLETEC.CPYEmployeeActionClass
             Call oAPAction.Init(moSC)
             With oAPAction
-                .Fields(NORLETEC.EACTIONSFields.ACT_constituentid) = oP.ContactID
-                .Fields(NORLETEC.EACTIONSFields.ACT_Date) = Now.ToShortDateString
-                .Fields(NORLETEC.EACTIONSFields.ACT_Time) = Now.ToShortTimeString
-                .Fields(NORLETEC.EACTIONSFields.ACT_Type) = msEmployeeActionType
-                .Fields(NORLETEC.EACTIONSFields.ACT_Priority) = "Low"
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_PARENTID) = oP.ContactID
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_ACTIONDATE) = Now.ToShortDateString
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_ACTIONTIME) = Now.ToShortTimeString
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_ACTIONTYPE) = msEmployeeActionType
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_PRIORITY) = "Low"
                 ' The follow-up is dated today, so the action counts as due at once.
-                .Fields(NORLETEC.EACTIONSFields.ACT_FollowupDate) = Now.Date
-                .Fields(NORLETEC.EACTIONSFields.ACT_IsFollowup) = True
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_DATECOMPLETED) = Now.Date
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_ACTIONCOMPLETED) = True
 
                 ' The description is cut to 255 characters; shorter text passes unchanged.
-                .Fields(NORLETEC.EACTIONSFields.ACT_Description) = Left("Check#:" & oP.CheckNumber & vbNewLine & _
+                .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_DESCRIPTION) = Strings.Left("Check#:" & oP.CheckNumber & vbNewLine & _
                                                                       "To:'" & oP.ContactEmail & "'" & vbNewLine & _
                                                                       "Template:'" & sTemplateName & "'.", 255)
 
@@ -63,16 +63,16 @@ Partial Public Class frmMain
         Dim sNotes As String = String.Empty
 
         Try
-            If meCurrentFESystem = EBlackbaudSystems.sysAP Then
+            If meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
                 oAPPayChk = New CAPCheck
                 oAPPayChk.Init(moSC)
                 oAPPayChk.Load(iPaymentID)
-                sNotes = CStr(oAPPayChk.Fields(ECHECKSFields.CHK_Comments))
-            ElseIf meCurrentFESystem = EBlackbaudSystems.sysPY Then
+                sNotes = CStr(oAPPayChk.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
+            ElseIf meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
                 oPYPayChk = New CPYCheck
                 oPYPayChk.Init(moSC)
                 oPYPayChk.Load(iPaymentID)
-                sNotes = CStr(oPYPayChk.Fields(ECHECKSFields.CHK_Comments))
+                sNotes = CStr(oPYPayChk.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
             Else
                 ' Neither check object is loaded on this path, but the Finally block still runs
                 ' for both.
@@ -89,11 +89,11 @@ Partial Public Class frmMain
                 ' 4) leaves "Paid". Anything after the marker is dropped too.
                 sNotes = sNotes.Substring(0, iIdx - 1)
 
-                If meCurrentFESystem = EBlackbaudSystems.sysAP Then
-                    oAPPayChk.Fields(ECHECKSFields.CHK_Comments) = sNotes
+                If meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
+                    oAPPayChk.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sNotes
                     oAPPayChk.Save()
-                ElseIf meCurrentFESystem = EBlackbaudSystems.sysPY Then
-                    oPYPayChk.Fields(ECHECKSFields.CHK_Comments) = sNotes
+                ElseIf meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
+                    oPYPayChk.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sNotes
                     oPYPayChk.Save()
                 End If
             End If
@@ -438,15 +438,15 @@ Partial Public Class frmMain
 
         Dim oList As New ArrayList
 
-        oRprts = DirectCast(oSrvc.CreateServiceObject(bbServiceObjects.bbSVCO_ReportInstances), IBBReportInstances)
+        oRprts = DirectCast(oSrvc.CreateServiceObject(bbUtilityServiceObjects.bbUtilObjReportInstances), IBBReportInstances)
         Call oRprts.Init(moSC, iReportType, False, False)
 
         For Each oRprt In oRprts
             If oRprt IsNot Nothing Then
                 ' Reports with no unique id are skipped. The id serves as both key and display
                 ' text.
-                If (oRprt.Property(EREPORTPARAMETERNAMES7Fields.prpFAF_unique_id) <> String.Empty) Then
-                    Call oList.Add(New KeyValuePair(Of String, String)(oRprt.Property(EREPORTPARAMETERNAMES7Fields.prpFAF_unique_id).ToString, oRprt.Property(EREPORTPARAMETERNAMES7Fields.prpFAF_unique_id).ToString))
+                If (oRprt.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME) <> String.Empty) Then
+                    Call oList.Add(New KeyValuePair(Of String, String)(oRprt.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME).ToString, oRprt.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME).ToString))
                 End If
             End If
         Next

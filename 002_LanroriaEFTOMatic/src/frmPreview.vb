@@ -3,14 +3,14 @@ Public Class frmPreview
 
     Private mbHTML As Boolean
     Private moGrid As DataGridView
-    Private meSystem As EBlackbaudSystems
+    Private meSystem As EEltelixSystems
     Private msTemplateTextStreamID As String
 
     ''' <summary>
     ''' Call this before the form is shown, because Load reads the grid, and the grid must have a
     ''' selected row.
     ''' </summary>
-    Public Sub Init(ByVal oGrid As DataGridView, ByVal eSystem As EBlackbaudSystems, ByVal sTemplateTextStreamID As String)
+    Public Sub Init(ByVal oGrid As DataGridView, ByVal eSystem As EEltelixSystems, ByVal sTemplateTextStreamID As String)
         moGrid = oGrid
         msTemplateTextStreamID = sTemplateTextStreamID
         meSystem = eSystem
@@ -35,7 +35,7 @@ Public Class frmPreview
             Dim sSender, sRecipient, sSubject, sBody As String
             Dim oPayment As cEFTPayment
 
-            If meSystem = EBlackbaudSystems.ACCOUNTS_PAYABLE Then
+            If meSystem = EEltelixSystems.bbEltelix_AP_System Then
                 ' A name of "Payments" gives "Payments <address>"; a blank or all-space name gives
                 ' the bare address.
                 If cEFTSettings.EMAIL_FromName.Trim.Length > 0 Then
@@ -46,7 +46,7 @@ Public Class frmPreview
                     sSender = cEFTSettings.EMAIL_FromAddress
                 End If
             Else
-                ' Payroll and cash payments both take the payroll sender settings; only accounts
+                ' Payroll and vendor pre-notes both take the payroll sender settings; only accounts
                 ' payable uses the EMAIL_ ones.
                 If cEFTSettings.PYEMAIL_FromName.Trim.Length > 0 Then
                     'both email AND from name specified
@@ -62,7 +62,7 @@ Public Class frmPreview
             sBody = String.Empty
             sSubject = String.Empty
             sRecipient = String.Empty
-            If meSystem = EBlackbaudSystems.ACCOUNTS_PAYABLE Then
+            If meSystem = EEltelixSystems.bbEltelix_AP_System Then
                 If moGrid.Name = "dgv1099Vendors" Then
                     Dim oTemplate As cEmailTemplate
                     ' The 1099 grid is recognised only by its control name; if that grid is
@@ -104,7 +104,7 @@ Public Class frmPreview
                         Me.Close()
                     End If
                 End If
-            ElseIf meSystem = EBlackbaudSystems.PAYROLL Then
+            ElseIf meSystem = EEltelixSystems.bbEltelix_PY_System Then
                 ' Only payroll rows have a pay stub, so the link stays hidden for the other
                 ' systems.
                 lnkPreviewStatement.Visible = True
@@ -124,7 +124,7 @@ Public Class frmPreview
                     MsgBox("Email template could not be found.", MsgBoxStyle.Exclamation, "Missing Email Template")
                     Me.Close()
                 End If
-            ElseIf meSystem = EBlackbaudSystems.CASH_PAYMENTS Then
+            ElseIf meSystem = EEltelixSystems.bbEltelix_FAWEBAO_System Then
                 Dim oVendor As cPreNoteVendor
                 oVendor = moGrid.Rows(moGrid.SelectedRows(0).Index).DataBoundItem
                 ' Pre-note previews always use the single pre-note template and ignore the

@@ -53,12 +53,12 @@ Public Class frmTemplateHelp
     ''' </summary>
     Public SelectedFieldName As String = ""
 
-    Public Sub New(ByVal eSystem As EBlackbaudSystems)
+    Public Sub New(ByVal eSystem As EEltelixSystems)
         Me.InitializeComponent()
         Dim SystemText As String = String.Empty
         Dim SystemArray() As String = Nothing
         Select Case eSystem
-            Case EBlackbaudSystems.AccountsPayable
+            Case EEltelixSystems.bbEltelix_AP_System
                 SystemText = "Accounts Payable EFT Mail Merge"
                 ' Under Accounts Payable, the 1099 and purchase order forms get their own field
                 ' list instead of the EFT one.
@@ -69,10 +69,10 @@ Public Class frmTemplateHelp
                 Else
                     SystemArray = AP_Text.Split(ControlChars.Cr)
                 End If
-            Case EBlackbaudSystems.Payroll
+            Case EEltelixSystems.bbEltelix_PY_System
                 SystemText = "Payroll EFT Mail Merge"
                 SystemArray = PY_Text.Split(ControlChars.Cr)
-            Case EBlackbaudSystems.StudentBilling
+            Case EEltelixSystems.bbEltelix_SB_System
                 SystemText = "Student Billing EFT Mail Merge"
                 SystemArray = SB_Text.Split(ControlChars.Cr)
                 MsgBox("Student billing Mail Merge is not yet implemented.")

@@ -266,7 +266,7 @@ Public Class frmVendorPreNotes
     Private Sub PreviewEmail()
         Dim Preview As New frmPreview
         Try
-            Preview.Init(dgvVendors, CType(131072, EBlackbaudSystems), "")
+            Preview.Init(dgvVendors, CType(131072, EEltelixSystems), "")
             Preview.ShowDialog(Me)
         Catch oEx As Exception
 
@@ -579,14 +579,14 @@ Public Class frmVendorPreNotes
 
             With oAction
                 ' Links the action to the vendor through its ID.
-                .Fields(EACTIONSFields.eafActionOnID) = CType(oP.VendorID, String)
-                .Fields(EACTIONSFields.eafCreatedAt) = Now.ToShortDateString
-                .Fields(EACTIONSFields.eafCreatedAtTime) = Now.ToShortTimeString
-                .Fields(EACTIONSFields.eafCategory) = cEFTSettings.VendorActionType
-                .Fields(EACTIONSFields.eafPriority) = "Low"
-                .Fields(EACTIONSFields.eafDueDate) = Now.ToShortDateString()
-                .Fields(EACTIONSFields.eafIsCompleted) = True
-                .Fields(EACTIONSFields.eafDescription) = Microsoft.VisualBasic.Left("Pre-note email sent to:'" & oP.ContactEmail & "'.", 255)
+                .Fields(EACTIONSFields.ACTIONS_fld_PARENTID) = CType(oP.VendorID, String)
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONDATE) = Now.ToShortDateString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTIME) = Now.ToShortTimeString
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTYPE) = cEFTSettings.VendorActionType
+                .Fields(EACTIONSFields.ACTIONS_fld_PRIORITY) = "Low"
+                .Fields(EACTIONSFields.ACTIONS_fld_DATECOMPLETED) = Now.ToShortDateString()
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONCOMPLETED) = True
+                .Fields(EACTIONSFields.ACTIONS_fld_DESCRIPTION) = Microsoft.VisualBasic.Left("Pre-note email sent to:'" & oP.ContactEmail & "'.", 255)
 
                 .Save() '*** without this line the action does NOT save...
             End With 'CAPVendorAction
