@@ -61,8 +61,8 @@ namespace NORLETEC
     {
         public HostPaymentOptions(HostRecord owner) : base(owner, typeof(EPAYMENTOPTIONSFields))
         {
-            var copy = owner.DataRow.Table.NewRow();
-            copy.ItemArray = owner.DataRow.ItemArray;
+            var copy = owner.Row.Table.NewRow();
+            copy.ItemArray = owner.Row.ItemArray;
             Attach(copy);
         }
 

@@ -31,7 +31,7 @@ namespace NORLETEC
 
     public class CGeneralinfo : HostRecord
     {
-        public CGeneralinfo() : base("GeneralInfo", "GENERALINFO7ID", typeof(EGENERALINFO7Fields)) { }
+        public CGeneralinfo() : base("GeneralInfo", "SERIALNUMBER", typeof(EGENERALINFO7Fields)) { }
 
         public void Load() => Attach(HostData.Table("GeneralInfo").Select().FirstOrDefault() ?? throw new InvalidOperationException("There is no general information."));
     }

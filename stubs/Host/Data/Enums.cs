@@ -69,13 +69,6 @@ namespace NORLETEC
         EACHKDETAIL_Voucher = 2,
     }
 
-    // A check's CHECKTYPE, as the payment search's where clause names them (CheckType=8, 16).
-    public enum EBankCheckRegisterEntryType
-    {
-        EBKCHK_Check = 8,
-        EBKCHK_BankDraft = 16,
-    }
-
     public enum PYChecksStatic_Fields
     {
         PrintFormat = ECHECKSFields.CHECKS_fld_CHECKFORMAT,
@@ -104,10 +97,9 @@ namespace NORLETEC
         TableEntry_fld_ACTIVE = 5,
     }
 
+    // The general information's record number is the database's serial number (its key).
     public enum EGENERALINFO7Fields
     {
-        GENERALINFO_fld_GENERALINFO7ID = 1,
-        GENERALINFO_fld_SERIALNUMBER = 2,
-        GENERALINFO_fld_INSTALLEDPRODUCTS = 3,
+        eGENERALINFORecordNumber = 1,
     }
 }

@@ -10,40 +10,40 @@ using System.Runtime.CompilerServices;
 
 namespace NORLETEC
 {
-    public class HostRecord : IBBDataObject
+    public class HostRecord : IBBDataObject, IHostRecord
     {
         readonly string table, key;
         readonly Type fields;
-        protected DataRow Row;
+        DataRow row;
 
         public HostRecord(string table, string key, Type fields) { this.table = table; this.key = key; this.fields = fields; }
 
         // A view of another record's row through another field enum (a check's payment options, a
         // contact's name or address).
-        public HostRecord(HostRecord owner, Type fields) : this(owner.table, owner.key, fields) { Row = owner.Row; }
+        public HostRecord(HostRecord owner, Type fields) : this(owner.table, owner.key, fields) { row = owner.Row; }
 
-        internal HostRecord Attach(DataRow row) { Row = row; return this; }
+        internal HostRecord Attach(DataRow row) { this.row = row; return this; }
 
         // A new record starts as a row of its table that Save adds.
         public void Init(IBBSessionContext oSC) { }
 
         public void Load(int lID, bool bReadOnly = false)
         {
-            Row = HostData.Find(table, key, lID) ?? throw new ArgumentException("There is no record " + lID + " in " + table + ".");
+            row = HostData.Find(table, key, lID) ?? throw new ArgumentException("There is no record " + lID + " in " + table + ".");
         }
 
         public void Save()
         {
-            if (Row == null) Row = HostData.Table(table).NewRow();
             if (Row.RowState == DataRowState.Detached) HostData.Insert(Row, key);
             HostData.Save();
         }
 
         public void CloseDown() { }
 
-        internal DataRow DataRow => Row ?? (Row = HostData.Table(table).NewRow());
+        // The record's row; before Load, a new row of its table.
+        public DataRow Row => row ?? (row = HostData.Table(table).NewRow());
 
-        internal bool Flag(string column) => DataRow.Table.Columns.Contains(column) && DataRow[column] is bool b && b;
+        internal bool Flag(string column) => Row.Table.Columns.Contains(column) && Row[column] is bool b && b;
 
         internal string Column(int field)
         {
@@ -59,18 +59,18 @@ namespace NORLETEC
             get
             {
                 var c = Column(field);
-                return c == null || !DataRow.Table.Columns.Contains(c) ? null : Read(c);
+                return c == null || !Row.Table.Columns.Contains(c) ? null : Read(c);
             }
             set
             {
                 var c = Column(field) ?? throw new ArgumentException("Unknown field " + field + " of " + fields.Name + ".");
-                if (!DataRow.Table.Columns.Contains(c)) DataRow.Table.Columns.Add(c, value?.GetType() ?? typeof(string));
+                if (!Row.Table.Columns.Contains(c)) Row.Table.Columns.Add(c, value?.GetType() ?? typeof(string));
                 Write(c, value);
             }
         }
 
-        protected virtual object Read(string column) => DataRow[column] is DBNull ? null : DataRow[column];
-        protected virtual void Write(string column, object value) => DataRow[column] = value ?? DBNull.Value;
+        protected virtual object Read(string column) => Row[column] is DBNull ? null : Row[column];
+        protected virtual void Write(string column, object value) => Row[column] = value ?? DBNull.Value;
 
         // The stored code of a field, where Fields gives its text.
         public StaticEntries StaticEntryField => new StaticEntries(this);
@@ -82,12 +82,12 @@ namespace NORLETEC
 
             public int this[int field]
             {
-                get { var c = record.Column(field); return c == null || record.DataRow[c] is DBNull ? 0 : Convert.ToInt32(record.DataRow[c]); }
-                set => record.DataRow[record.Column(field)] = value;
+                get { var c = record.Column(field); return c == null || record.Row[c] is DBNull ? 0 : Convert.ToInt32(record.Row[c]); }
+                set => record.Row[record.Column(field)] = value;
             }
         }
 
-        public void QuickView(bool bNonModal = false) => RecordWindow.Show(table, DataRow);
+        public void QuickView(bool bNonModal = false) => RecordWindow.Show(table, Row);
 
         void IBBDataObject.Validate() => throw new NotSupportedException();
         void IBBDataObject.ValidateField(int lFieldConstant) => throw new NotSupportedException();

@@ -75,7 +75,7 @@ namespace NORLETEC
         {
             var phone = vPhoneOrID as HostPhone ?? Items.First(p => Convert.ToString(p[1]) == Convert.ToString(vPhoneOrID));
             Items.Remove(phone);
-            phone.DataRow.Table.Rows.Remove(phone.DataRow);
+            phone.Row.Table.Rows.Remove(phone.Row);
         }
 
         IBBPhone IBBPhonesAPI.Item(object vIndex) => Item(vIndex);
