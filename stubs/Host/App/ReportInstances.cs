@@ -30,13 +30,13 @@ namespace NORLETEC
         IBBReportInstance IBBReportInstances.Item(object Key) => throw new NotSupportedException();
     }
 
-    // Which record a report prints: its table and key column, by report type.
     public class ReportInstance : IBBReportInstance, IBBReportMetaData
     {
+        // Which record a report prints: its table and key column, by report type.
         static readonly Dictionary<Ebbrep_ReportTypes, string[]> RecordTables = new Dictionary<Ebbrep_ReportTypes, string[]>
         {
-            [Ebbrep_ReportTypes.gartadex_AP_1099Forms] = new[] { "Vendors", "VendorID" },
-            [Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders] = new[] { "PurchaseOrders", "PurchaseOrderID" },
+            [Ebbrep_ReportTypes.gartadex_AP_1099Forms] = new[] { "AP7Vendors", "AP7VENDORSID" },
+            [Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders] = new[] { "AP7PurchaseOrders", "AP7PURCHASEORDERSID" },
         };
 
         readonly DataRow report;
@@ -87,7 +87,7 @@ namespace NORLETEC
             var fields = new List<KeyValuePair<string, object>>();
             if (filter != null && RecordTables.TryGetValue(ReportTypesID, out var table))
                 foreach (DataRow row in HostData.Table(table[0]).Rows)
-                    if (Convert.ToString(row[table[1]]) == Convert.ToString(filter[EDATAOBJECTFilterFields.eCurrentKey]))
+                    if (Convert.ToString(row[table[1]]) == Convert.ToString(filter[(int)EDATAOBJECTFilterFields.eCurrentKey]))
                         foreach (DataColumn c in row.Table.Columns) fields.Add(new KeyValuePair<string, object>(c.ColumnName, row[c]));
             RecordPdf.Write(fileName, Convert.ToString(report["Name"]), fields);
             return 0;
@@ -142,10 +142,10 @@ namespace NORLETEC
     // One value set of a report's record filter.
     public class FilterDataObject : IBBDataObject
     {
-        readonly Dictionary<EDATAOBJECTFilterFields, object> values = new Dictionary<EDATAOBJECTFilterFields, object>();
+        readonly Dictionary<int, object> values = new Dictionary<int, object>();
 
         [System.Runtime.CompilerServices.IndexerName("Fields")]
-        public object this[EDATAOBJECTFilterFields field]
+        public object this[int field]
         {
             get => values.TryGetValue(field, out var v) ? v : null;
             set => values[field] = value;
