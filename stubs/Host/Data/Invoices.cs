@@ -29,6 +29,9 @@ namespace NORLETEC
     {
         public InvoiceDistribution() : base("Distributions", "BBDISTRIBUTIONSID", typeof(EBBDistributionsFields)) { }
 
+        // How the plug-in reads a distribution's fields through IBBDistribution.
+        public object get_Fields(EBBDistributionsFields lFieldConstant) => this[(int)lFieldConstant];
+
         IBBAttributesAPI IBBDistribution.Attributes => throw new NotSupportedException();
         IBBTranDistributions IBBDistribution.this[EBBTranDistributionType TranDistType] => throw new NotSupportedException();
         void IBBDistribution.SetSecurity() => throw new NotSupportedException();
