@@ -127,6 +127,7 @@ Public Class StartTests
         For Each oForm In Application.OpenForms.Cast(Of Form)().ToArray()
             oForm.Close()
         Next
+        System.IO.File.Delete(HostData.FileName)
     End Sub
 
 End Class
