@@ -12,6 +12,7 @@ namespace NORLETEC
     [ComImport, ClassInterface((short)0), Guid("CC6DE0E2-FBC5-46D7-BFEA-08567E21DE57")]
     public class CEmployer_DistClass : _CEmployer_Dist, CEmployer_Dist, IBBPermissionInfo, IBBMetaField, IBBDataObject
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Placeholder slots keep the vtable layout of the COM interface in step. Removing or
         /// reordering them would shift every later member onto the wrong slot. TypeLibFunc 1 marks

@@ -9,6 +9,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None)]
     public class CNonResident_DistClass : _CNonResident_Dist, CNonResident_Dist, IBBPermissionInfo, IBBMetaField, IBBDataObject
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// These slots are restricted and use PreserveSig in the same way as the other class. Their
         /// DispIds run from ...808 to ...819 and are declared out of order, so the ids, not the

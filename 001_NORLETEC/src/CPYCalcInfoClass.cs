@@ -17,6 +17,7 @@ namespace NORLETEC
     [ComImport]
     public class CPYCalcInfoClass : _CPYCalcInfo, CPYCalcInfo, IBBPermissionInfo, IBBDeletionRule, IBBDataObject, IBBMetaField, IBBSpecificRule, IBBImport, IBBUIConfirmed
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// TypeLibFunc(1) marks this slot and the ones after it as restricted, hiding them from
         /// scripting clients. With PreserveSig, any HRESULT they return is not turned into an

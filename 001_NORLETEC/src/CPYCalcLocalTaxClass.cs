@@ -15,6 +15,7 @@ namespace NORLETEC
     [ComImport]
     public class CPYCalcLocalTaxClass : _CPYCalcLocalTax, CPYCalcLocalTax, IBBDataObject, IBBDeletionRule, IBBSpecificRule, IBBMetaField, IBBImport, IBBUIConfirmed
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The MissingN slots are restricted placeholders that keep every later member at the
         /// vtable position the COM object expects; removing or reordering any of them shifts each

@@ -11,6 +11,7 @@ namespace NORLETEC
     [System.Runtime.InteropServices.Guid("0D28E2E6-5B37-4583-8551-309EC55D22BE")]
     public class CPYCalcbatchClass : NORLETEC._CPYCalcbatch, NORLETEC.CPYCalcbatch, NORLETEC.IBBPermissionInfo, NORLETEC.IBBFieldDefer, NORLETEC.IBBTopLockable, NORLETEC.IBBTopObject, NORLETEC.IBBDataObject, NORLETEC.IBBProgressClient, NORLETEC.IBBWeakObj, NORLETEC.IBBImport, NORLETEC.IBBMetaField, NORLETEC.IBBUIConfirmed
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
     /// <summary>
     /// Missing7 to Missing45 hold the early slots of _CPYCalcbatch so that the later members land
     /// at the same positions the COM object expects. Do not delete, reorder or rename them. Doing

@@ -15,6 +15,7 @@ namespace NORLETEC
     [Guid("C81F8252-1099-4EA3-B946-B02A9B0F9AB1")]
     public class CPYCalculationClass : _CPYCalculation, CPYCalculation, IBBTopObject, IBBDeletionRule, IBBSpecificRule, IBBPYCalculationEx, IBBDataObject, IBBWeakObj, IBBImport, IBBPermissionInfo, IBBImportBrowseField, IBBMetaField, IBBFKDataHelper, IBBUIConfirmed, IBBTopLockable
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Missing7 through Missing57 are restricted placeholders. They hold DispIds 0x60020000 to
         /// 0x60020032 in unbroken sequence, so the later members keep their slot positions.

@@ -13,6 +13,7 @@ namespace NORLETEC
     [Guid("FE3E8832-8FA8-4A12-B5D1-07909A58C73D"), ClassInterface(ClassInterfaceType.None), ComImport]
     public class CPYComptypeslocalcodeClass : _CPYComptypeslocalcode, CPYComptypeslocalcode, IBBGACD, IBBMetaField, IBBDataObject, IBBSpecificRule, IBBImport, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Placeholder slots that keep the vtable offsets of the members after them in line with
         /// the native interface. TypeLibFunc 1 marks them restricted. Removing or reordering any of

@@ -12,6 +12,7 @@
     [ComImport, Guid("2A3E6665-6B51-4011-A67C-995342CD6901"), ClassInterface(ClassInterfaceType.None)]
     public class CPYDedLocalCodeClass : _CPYDedLocalCode, CPYDedLocalCode, IBBUIConfirmed, IBBWarningRule, IBBMetaField, IBBDataObject, IBBSpecificRule, IBBImport, IBBGACD, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// These restricted placeholders hold the vtable slots in the order the type library
         /// declares them; removing or reordering any of them shifts every later slot and makes

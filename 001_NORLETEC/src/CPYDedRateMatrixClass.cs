@@ -14,6 +14,7 @@ namespace NORLETEC
     [ComImport, ClassInterface(ClassInterfaceType.None), Guid("C52199CA-8B9F-468E-A1AF-76F46512864A")]
     public class CPYDedRateMatrixClass : _CPYDedRateMatrix, CPYDedRateMatrix, IBBDataObject, IBBImport, IBBSpecificRule, IBBMetaField, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         // Methods
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60020000), TypeLibFunc(1)]
         public virtual extern void Missing7();

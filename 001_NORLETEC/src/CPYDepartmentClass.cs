@@ -18,6 +18,7 @@ namespace NORLETEC
 	[ComImport, Guid("0B08BA5C-9AFE-4C35-9344-24671EC861E6"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	public class CPYDepartmentClass : _CPYDepartment, NORLETEC.CPYDepartment, NORLETEC.IBBPermissionInfo, NORLETEC.IBBFieldDefer, NORLETEC.IBBTopLockable, NORLETEC.IBBSpecificRule, NORLETEC.IBBDeletionRule, NORLETEC.IBBUIConfirmed, NORLETEC.IBBMetaField, NORLETEC.IBBImport, NORLETEC.IBBTopObject, NORLETEC.IBBDataObject
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Restricted slots with PreserveSig, so a failing HRESULT comes back unchanged instead of
         /// being thrown as an exception. Their DispIds run one per slot from 1610743808 to

@@ -13,6 +13,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYEmpAPlanClass : _CPYEmpAPlan, CPYEmpAPlan, IBBMetaField, IBBWarningRule, IBBDataObject, IBBDeletionRule, IBBGACD, IBBSpecificRule, IBBPermissionInfo, IBBImport, IBBFKDataHelper, IBBUIConfirmed
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The Missing7 through Missing39 entries take consecutive dispatch IDs starting at
         /// 1610743808. Removing or reordering them shifts which dispatch ID each declaration

@@ -13,6 +13,7 @@ namespace NORLETEC
     [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     public class CPYEmpAttendClass : _CPYEmpAttend, CPYEmpAttend, IBBSpecificRule, IBBGACD, IBBDataObject, IBBFKDataHelper, IBBPermissionInfo, IBBMetaField, IBBWarningRule, IBBFieldsDefaults, IBBUIConfirmed, IBBImport
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         
         /// <summary>
         /// Missing7 through Missing36 hold placeholder slots with consecutive DispIds, so the

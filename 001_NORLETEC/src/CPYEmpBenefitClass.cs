@@ -17,6 +17,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYEmpBenefitClass : _CPYEmpBenefit, CPYEmpBenefit, IBBFKDataHelper, IBBMetaField, IBBPermissionInfo, IBBUIConfirmed, IBBPYEmpCompTypeEx, IBBTopLockable, IBBWarningRule, IBBTopObject, IBBDeletionRule, IBBImport, IBBSpecificRule, IBBFieldsDefaults, IBBDataObject, IBBGACD
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Placeholder slots: TypeLibFunc(1) marks these restricted, and PreserveSig keeps the raw
         /// result with no exception on failure. They exist only to hold vtable positions, so that

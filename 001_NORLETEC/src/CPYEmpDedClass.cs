@@ -14,6 +14,7 @@ namespace NORLETEC
 	[ComImport]
 	public class CPYEmpDedClass : _CPYEmpDed, CPYEmpDed, IBBFKDataHelper, IBBMetaField, IBBPermissionInfo, IBBUIConfirmed, IBBPYEmpCompTypeEx, IBBTopLockable, IBBWarningRule, IBBTopObject, IBBDeletionRule, IBBImport, IBBSpecificRule, IBBFieldsDefaults, IBBDataObject, IBBGACD
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The restricted slots from here on hold consecutive DispIds starting at 1610743808. Each
         /// DispId must stay exactly as declared, because late-bound callers reach members by DispId

@@ -14,6 +14,7 @@ namespace NORLETEC
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     public class CPYEmpDepPosClass : _CPYEmpDepPos, CPYEmpDepPos, IBBFKDataHelper, IBBMetaField, IBBDataObject, IBBSpecificRule, IBBImport, IBBGACD, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Missing7 through Missing33 are placeholder slots with DispIds that climb by one, from
         /// 1610743808 here to 1610743834 at Missing33. They keep the positions of the interface

@@ -13,6 +13,7 @@ namespace NORLETEC
     [ComImport, Guid("DAA44E50-CB18-41AF-84E4-81784E124E25"), ClassInterface(ClassInterfaceType.None)]
     public class CPYEmpchecklistitemClass : _CPYEmpchecklistitem, CPYEmpchecklistitem, IBBStaticDataServer, IBBMetaField, IBBDataObject, IBBSpecificRule, IBBImport, IBBGACD, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Restricted placeholder slots. They keep the vtable layout so that later members land on
         /// the DispIds and offsets the type library expects. Removing or reordering any of them

@@ -14,6 +14,7 @@ namespace NORLETEC {
     [System.Runtime.InteropServices.Guid("A11F29AE-0D8B-47AD-A14A-5930BE0D8EBE")]
     [System.Runtime.InteropServices.TypeLibType((short)2)]
     public class CPYEmpi9infoActionClass : NORLETEC._CPYEmpi9infoAction, NORLETEC.CPYEmpi9infoAction, NORLETEC.IBBMetaField, NORLETEC.IBBGACD, NORLETEC.IBBPermissionInfo, NORLETEC.IBBDeletionRule, NORLETEC.IBBImport, NORLETEC.IBBSpecificRule, NORLETEC.IBBTopObject, NORLETEC.IBBAction, NORLETEC.IBBTopLockable, NORLETEC.IBBUIConfirmed, NORLETEC.IBBDataObject {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         
         /// <summary>
         /// PreserveSig combined with a void return means any failure HRESULT from this slot is

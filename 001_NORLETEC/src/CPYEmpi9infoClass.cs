@@ -16,6 +16,7 @@ namespace NORLETEC
 	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	public class CPYEmpi9infoClass : _CPYEmpi9info, CPYEmpi9info, IBBPermissionInfo, IBBDataObject, IBBImport, IBBUIConfirmed, IBBMetaField, IBBSpecificRule, IBBGACD
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// Restricted, PreserveSig placeholders that take up consecutive DispIds through Missing27.
 		/// They hold interface positions so the members after them keep their slots. Removing or

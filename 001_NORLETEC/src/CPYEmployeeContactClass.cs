@@ -12,6 +12,7 @@ namespace NORLETEC
     [Guid("08C6314B-2F2B-4204-B273-D63BFEDE523C"), ComImport, ClassInterface(ClassInterfaceType.None)]
     public class CPYEmployeeContactClass : _CPYEmployeeContact, CPYEmployeeContact, IBBPermissionInfo, IBBMetaField, IBBImport, IBBDataObject, IBBUIConfirmed, IBBPropBag, IBBGACD
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Vtable placeholders: TypeLibFunc flag 1 marks these slots as restricted, and with
         /// PreserveSig no HRESULT is turned into an exception. They exist only to keep later

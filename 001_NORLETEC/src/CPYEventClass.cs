@@ -26,6 +26,7 @@ namespace NORLETEC {
     IBBTableEntryField,
     IBBMetaFieldEx1
   {
+      [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
     /// <summary>
     /// Restricted (TypeLibFunc 1) slot-holding entries that keep the later interface members at
     /// their vtable positions. Removing or reordering any of them shifts every later call onto the

@@ -15,6 +15,7 @@ namespace NORLETEC {
     [Guid("90A17860-55B7-4D5D-89AC-019C0EEC2544")]
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYFlexdisbClass : _CPYFlexdisb, CPYFlexdisb, IBBDeletionRule, IBBUIConfirmed, IBBTopObject, IBBDataObject, IBBSpecificRule, IBBImport, IBBPermissionInfo, IBBFieldDefer, IBBGACD, IBBFieldsDefaults, IBBMetaField, IBBTopLockable, IBBFKDataHelper {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         
         /// <summary>
         /// Missing7 through Missing54 are restricted placeholders that hold their DispIds,

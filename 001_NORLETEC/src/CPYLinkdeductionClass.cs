@@ -15,6 +15,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYLinkdeductionClass : _CPYLinkdeduction, CPYLinkdeduction, IBBSpecificRule, IBBDataObject, IBBWarningRule, IBBMetaField, IBBPermissionInfo, IBBFieldDefer, IBBUIConfirmed, IBBImport
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         // Methods
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [TypeLibFunc(1)]

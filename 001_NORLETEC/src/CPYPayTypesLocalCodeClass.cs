@@ -16,6 +16,7 @@ namespace NORLETEC
     [ComImport()]
     public class CPYPayTypesLocalCodeClass : _CPYPayTypesLocalCode, CPYPayTypesLocalCode, IBBSpecificRule, IBBGACD, IBBDataObject, IBBImport, IBBMetaField, IBBPermissionInfo, IBBFieldDefer, IBBUIConfirmed
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         
         /// <summary>
         /// Placeholder slots keep the vtable layout aligned with the type library. TypeLibFunc flag

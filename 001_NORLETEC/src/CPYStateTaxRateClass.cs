@@ -11,6 +11,7 @@ namespace NORLETEC
     [ComImport()]
     public class CPYStateTaxRateClass : _CPYStateTaxRate, CPYStateTaxRate, IBBDataObject, IBBMetaField, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Restricted Missing7 to Missing18 fill vtable slots DispId 0x60020000 to 0x6002000b; they
         /// must stay in this count and order or later calls land on the wrong methods.

@@ -17,6 +17,7 @@ namespace NORLETEC
     [ComImport, ClassInterface(ClassInterfaceType.None), Guid("29EEAFD8-A0B5-4F6E-8A18-E45D6A3807DB")]
     public class CPYTimebatchentryClass : _CPYTimebatchentry, CPYTimebatchentry, IBBFKDataHelper, IBBDataObject, IBBSpecificRule, IBBMetaField, IBBDeletionRule, IBBUIConfirmed, IBBPermissionInfo, IBBImport, IBBGACD
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Missing7 through Missing42 are restricted placeholders that hold vtable slots. Their
         /// DispIds are consecutive, starting at 1610743808. Removing, reordering or retyping one

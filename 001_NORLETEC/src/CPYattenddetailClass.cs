@@ -14,6 +14,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYattenddetailClass : _CPYattenddetail, CPYattenddetail, IBBUIConfirmed, IBBPermissionInfo, IBBImport, IBBGACD, IBBDataObject, IBBSpecificRule, IBBMetaField
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// These restricted members, with consecutive DispIds, hold vtable positions ahead of the
         /// callable members. Deleting one or changing their order would shift every later member

@@ -9,6 +9,7 @@ namespace NORLETEC
 	[ClassInterface(ClassInterfaceType.None)]
 	public class CSDIER_DistClass : _CSDIER_Dist, CSDIER_Dist, IBBPermissionInfo, IBBMetaField, IBBDataObject
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// The Missing7 to Missing18 placeholders occupy the vtable slots in order, so later
 		/// members bind to the right COM entries. Keep their order and count as they are, because

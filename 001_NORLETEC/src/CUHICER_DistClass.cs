@@ -13,6 +13,7 @@ namespace NORLETEC
     [ComImport]
     public class CUHICER_DistClass : _CUHICER_Dist, CUHICER_Dist, IBBPermissionInfo, IBBMetaField, IBBDataObject
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Restricted placeholders keep vtable slots aligned with the type library; removing or
         /// reordering them shifts every later slot and calls the wrong method.

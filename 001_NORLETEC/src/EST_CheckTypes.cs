@@ -22,5 +22,8 @@ namespace NORLETEC
 		staticentry_CheckTypes_AdjustmentDeposit = 68,
 		staticentry_CheckTypes_EFTDeposit = 69,
 		staticentry_CheckTypes_RefundCheck = 70,
+		// No check-type filter: the whole register of the collection's system.
+		EST_CheckRegistry = 0,
+		eCheckPayroll = 0,
 	}
 }

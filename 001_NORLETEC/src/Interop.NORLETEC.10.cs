@@ -15,6 +15,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None), Guid("E82EB2A3-4ACD-47BA-BA7F-EFC93BE556A1"), ComImport]
     public class CPYEmpStateIncTaxClass : _CPYEmpStateIncTax, CPYEmpStateIncTax, IBBSpecificRule, IBBGACD, IBBDataObject, IBBFKDataHelper, IBBImport, IBBMetaField, IBBDeletionRule, IBBPermissionInfo, IBBUIConfirmed, IBBWarningRule
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Missing7 through Missing36 hold consecutive dispatch IDs from 0x60020000 to 0x6002001d.
         /// TypeLibFunc 1 marks each one restricted, so scripting clients cannot call it. They keep

@@ -17,6 +17,7 @@ namespace NORLETEC
 	[ClassInterface(ClassInterfaceType.None)]
 	public class CPYEmployeeActionClass : _CPYEmployeeAction, CPYEmployeeAction, IBBMetaField, IBBGACD, IBBPermissionInfo, IBBDeletionRule, IBBImport, IBBSpecificRule, IBBTopObject, IBBAction, IBBTopLockable, IBBUIConfirmed, IBBDataObject
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// PreserveSig stops the runtime from turning a failing HRESULT into an exception. Because
 		/// these slots return void, any failure from them is dropped without notice.

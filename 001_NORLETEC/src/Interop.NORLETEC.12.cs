@@ -17,6 +17,7 @@ namespace NORLETEC
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class CPYEmployeeClass : _CPYEmployee, CPYEmployee, IBBTopObject, IBBUIConfirmed, IBBDataObject, IBBPropBag, IBBWarningRule, IBBFieldDefer, IBBImport, IBBGACD, IBBSpecificRule, IBBPermissionInfo, IBBFKDataHelper, IBBFieldsDefaults, IBBTopLockable, IBBMetaField, IBBPYEmployeeEx
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Restricted placeholder slots keep the vtable offsets of the members that follow in step
         /// with the native interface. Removing or reordering any of them shifts every later call

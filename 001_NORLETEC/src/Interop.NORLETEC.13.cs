@@ -16,6 +16,7 @@ namespace NORLETEC
     [ComImport]
     public class CPYEmployeePayTypeClass : _CPYEmployeePayType, CPYEmployeePayType, IBBFKDataHelper, IBBMetaField, IBBUIConfirmed, IBBPermissionInfo, IBBPYEmpCompTypeEx, IBBTopLockable, IBBWarningRule, IBBTopObject, IBBDeletionRule, IBBImport, IBBFieldsDefaults, IBBSpecificRule, IBBDataObject, IBBGACD
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Restricted placeholders that hold dispatch slots 0x60020000 to 0x60020035 in order.
         /// Removing or reordering them would shift every later slot and send calls to the wrong

@@ -11,6 +11,7 @@ namespace NORLETEC
     [TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("C6504070-EDEE-4655-854A-2379650A7316"), ClassInterface(ClassInterfaceType.None), ComImport]
     public class CPYPositionClass : _CPYPosition, CPYPosition, IBBDeletionRule, IBBFieldDefer, IBBSpecificRule, IBBTopLockable, IBBTopObject, IBBDataObject, IBBImport, IBBUIConfirmed, IBBMetaField, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         // Methods
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60020000), TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         public virtual extern void Missing7();

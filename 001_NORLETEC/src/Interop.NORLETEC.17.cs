@@ -17,6 +17,7 @@ namespace NORLETEC {
     /// </summary>
     [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("DE6B8120-ABCC-43E0-9D61-561D1BBBE8E7")]
     public class CPYTimebatchClass : _CPYTimebatch, CPYTimebatch, IBBImport, IBBGACD, IBBPYTimebatchEx, IBBTopObject, IBBTopLockable, IBBDataObject, IBBSpecificRule, IBBMetaField, IBBDeletionRule, IBBUIConfirmed, IBBPermissionInfo {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The members from here through Missing51 take no arguments and return nothing. With
         /// PreserveSig on a void method, any failing HRESULT is discarded rather than thrown. Their

@@ -98,6 +98,7 @@ namespace NORLETEC
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYTrackactionClass : _CPYTrackaction, CPYTrackaction, IBBDataObject, IBBFieldDefer, IBBMetaField, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 
         /// <summary>
         /// These placeholder members are flagged restricted through TypeLibFunc(1) and have no

@@ -12,6 +12,7 @@ namespace NORLETEC
     [Guid("59E66D7E-494F-4A93-A039-B3E920B1C998"), ComImport, ClassInterface(ClassInterfaceType.None)]
     public class CPYAllocationClass : _CPYAllocation, CPYAllocation, IBBFKDataHelper, IBBMetaField, IBBDataObject, IBBSpecificRule, IBBImport, IBBImportBrowseField, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Missing7 through Missing33 are 27 restricted members holding DispIds 0x60020000 to
         /// 0x6002001a, one each and in step. PreserveSig keeps the native signature exactly as

@@ -14,6 +14,7 @@ namespace NORLETEC
     [ComImport, ClassInterface((short) 0), Guid("BD1B5366-9482-4CEC-94B4-59EF5EF99968")]
     public class CStateIT_DistClass : _CStateIT_Dist, CStateIT_Dist, IBBPermissionInfo, IBBMetaField, IBBDataObject
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The MissingN members fill vtable slots that were not exported from the type library;
         /// they must stay in this order with these DispIds so every later member keeps its slot

@@ -218,6 +218,8 @@ namespace NORLETEC
     [ComImport, TypeLibType((short) 4288), Guid("E5A4B18E-D001-11D3-90B5-00C04F37AA48")]
     public interface IBBDataObject
     {
+        [IndexerName("Fields"), DispId(0)]
+        object this[[In] int lFieldConstant] { [return: MarshalAs(UnmanagedType.Struct)] [MethodImpl(MethodImplOptions.InternalCall), DispId(0)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(0)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
         [DispId(0x6003000c), MethodImpl(MethodImplOptions.InternalCall)]
         void QuickView([In] bool bNonModal = false);
         [DispId(0x6003000f), MethodImpl(MethodImplOptions.InternalCall)]

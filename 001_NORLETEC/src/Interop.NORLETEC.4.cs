@@ -13,6 +13,7 @@ namespace NORLETEC
     [System.Runtime.InteropServices.TypeLibType(2)]
     public class CPYConfigCompScheduleClass : _CPYConfigCompSchedule, CPYConfigCompSchedule, IBBGACD, IBBDataObject, IBBFKDataHelper, IBBMetaField, IBBUIConfirmed, IBBPermissionInfo
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 
         /// <summary>
         /// Missing7 through Missing24 carry consecutive DispIds starting at 1610743808. Keep their

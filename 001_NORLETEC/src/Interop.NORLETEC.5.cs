@@ -16,6 +16,8 @@ namespace NORLETEC {
     [ComImport()]
     [ClassInterface(ClassInterfaceType.None)]
     public class CPYDistributionClass : _CPYDistribution, CPYDistribution, IBBSpecificRule, IBBPermissionInfo, IBBUIConfirmed, IBBImport, IBBGACD, IBBMetaField, IBBDistribution, IBBFKDataHelper, IBBDefaultAcctCategory, IBBDataObject, IBBWarningRule, IBBDistributionHelper {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDistribution.get_Fields(EBBDistributionsFields lFieldConstant);
         
         /// <summary>
         /// Missing7 to Missing51 are placeholders carrying consecutive DispIds (1610743808 up to

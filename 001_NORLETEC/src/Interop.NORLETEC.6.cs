@@ -12,6 +12,7 @@ namespace NORLETEC
     [ClassInterface((short) 0), ComImport, Guid("72F6DAA8-75AF-4D17-90B7-BB3ED55324F7")]
     public class CPYEmpAPlanDetailClass : _CPYEmpAPlanDetail, CPYEmpAPlanDetail, IBBPermissionInfo, IBBDataObject, IBBUIConfirmed, IBBImport, IBBMetaField, IBBSpecificRule, IBBGACD
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The Missing placeholders hold vtable slots 0x60020000 to 0x60020014 so later members
         /// land at the right offsets; removing or reordering them shifts every following call onto

@@ -21,6 +21,7 @@ namespace NORLETEC
 		IBBSpecificRule,
 		IBBGACD
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// Placeholder vtable slots: each keeps its DispId so later members stay at the slot
 		/// offsets the native interface expects. Removing or reordering any of them shifts every

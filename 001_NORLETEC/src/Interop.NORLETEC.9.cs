@@ -15,6 +15,7 @@ namespace NORLETEC
     [ComImport, ClassInterface(ClassInterfaceType.None), Guid("295EC2A6-4F86-4758-83A8-D1140ACD428F")]
     public class CPYEmpLocalTaxClass : _CPYEmpLocalTax, CPYEmpLocalTax, IBBWarningRule, IBBMetaField, IBBDeletionRule, IBBDataObject, IBBSpecificRule, IBBImport, IBBGACD, IBBUIConfirmed, IBBPermissionInfo, IBBFKDataHelper
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// The MissingN placeholders hold vtable slots that the type library marks restricted. They
         /// must stay declared, in this order, so that every member after them lines up with the

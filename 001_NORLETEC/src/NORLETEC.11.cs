@@ -328,6 +328,8 @@ namespace NORLETEC
         staticentry_PaymentFormat_EFTAPNZ1LPP002 = 42,
         staticentry_PaymentFormat_EFTAPNZ2LPP001 = 43,
         staticentry_PaymentFormat_EFTAPNZ2LPP002 = 44,
+        ePay1099_Misc = 45,
+        ePayBlankCheckVoucher89316 = 46,
     }
     
     /// <summary>NORLETEC.EST_PaymentMethod Enumeration</summary>

@@ -309,6 +309,10 @@ namespace NORLETEC
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(1610809350)]
 		void CopySecondaryTranDistributionFromPrimary();
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(0)]
+		[return: MarshalAs(UnmanagedType.Struct)]
+		object get_Fields([In] EBBDistributionsFields lFieldConstant);
 	}
 
 	[Guid("E1A229C9-3A87-4BAE-BADC-2B9EC57582A1")]

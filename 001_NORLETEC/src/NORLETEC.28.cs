@@ -14,6 +14,7 @@ namespace NORLETEC {
     [ClassInterface(ClassInterfaceType.None)]
     [ComImport()]
     public class cSocTaxWH_DistClass : _cSocTaxWH_Dist, cSocTaxWH_Dist, IBBPermissionInfo, IBBMetaField, IBBDataObject {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 
         /// <summary>
         /// Restricted placeholder slots fill vtable positions 0x60020000 through 0x6002000b so that

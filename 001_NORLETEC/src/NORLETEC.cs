@@ -65,6 +65,7 @@ namespace NORLETEC {
 	/// </summary>
 	[ComImport, Guid("63015F26-872F-44E9-BF0F-6BD532BF00A6"), ClassInterface(ClassInterfaceType.None)]
 	public class CPYAttendanceplandetailClass : _CPYAttendanceplandetail, CPYAttendanceplandetail, IBBPermissionInfo, IBBDataObject, IBBUIConfirmed, IBBMetaField, IBBSpecificRule {
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// Fifteen placeholder slots precede the real members; their count and order must stay as
 		/// declared or every later call lands on the wrong native method.

@@ -115,6 +115,7 @@ namespace NORLETEC
     [ComImport, Guid("F4FAB8D1-2E8F-4F27-9BFD-9B8D9B9801F6"), ClassInterface(ClassInterfaceType.None)]
     public class CPYScheduledetailClass : _CPYScheduledetail, CPYScheduledetail, IBBPermissionInfo, IBBMetaField, IBBUIConfirmed, IBBDataObject
     {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         /// <summary>
         /// Twelve restricted placeholders, Missing7 through Missing18, fill slots 0x60020000
         /// through 0x6002000b. They must stay in place and in order so that later members bind to

@@ -15,6 +15,7 @@ namespace NORLETEC
 	[ComImport]
 	public class cPYCompScheduleDetailClass : _cPYCompScheduleDetail, cPYCompScheduleDetail, IBBPermissionInfo, IBBDataObject, IBBFKDataHelper, IBBUIConfirmed, IBBMetaField
 	{
+		[System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// Missing7 to Missing21 hold interface slots in sequence, so every later member keeps its
 		/// position and DispId. Removing, renaming-with-reorder or inserting members here shifts

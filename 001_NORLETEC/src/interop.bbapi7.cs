@@ -15,6 +15,7 @@ namespace NORLETEC {
     [System.Runtime.InteropServices.GuidAttribute("BCBD7EB1-F2DD-49FB-BB15-7C4CE2998BDD")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(ClassInterfaceType.None)]
     public class CPYEmployeeseftbankClass : _CPYEmployeeseftbank, CPYEmployeeseftbank, IBBGACD, IBBDataObject, IBBSpecificRule, IBBUIConfirmed, IBBImport, IBBPermissionInfo, IBBMetaField, IBBBindInfo {
+        [System.Runtime.InteropServices.DispId(0)] extern object IBBDataObject.this[int lFieldConstant] { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
         
         /// <summary>
         /// Missing7 through Missing42 are placeholder slots with consecutive DispIds starting at
