@@ -46,7 +46,7 @@ Public Class cEFTPlugin
   Dim mbInDebugMode As Boolean = False
   Public Sub OnClosedown() Implements IBBHostedPlugin.OnClosedown
     ' After this moSC is Nothing, so nothing may use the session once the host closes the add-in.
-    System.Runtime.InteropServices.Marshal.ReleaseComObject(moSC)
+    cEFTCommon.CloseFEObject(moSC)
     moSC = Nothing
   End Sub
 

@@ -366,7 +366,7 @@ Partial Public Class frmMain
 
       ' Releases each detail's COM wrapper as soon as it has been copied rather than waiting for
       ' garbage collection.
-      System.Runtime.InteropServices.Marshal.ReleaseComObject(oDeet)
+      cEFTCommon.CloseFEObject(oDeet)
       oDeet = Nothing
     Next
     ' When no contact name was found, for example a check with only voucher details, the payee

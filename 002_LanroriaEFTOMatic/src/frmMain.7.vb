@@ -78,7 +78,7 @@ Partial Public Class frmMain
 
             ' Each detail COM wrapper is released inside the loop rather than left for garbage
             ' collection.
-            System.Runtime.InteropServices.Marshal.ReleaseComObject(oDetail)
+            cEFTCommon.CloseFEObject(oDetail)
             oDetail = Nothing
         Next
 
