@@ -13,7 +13,7 @@ namespace NORLETEC
         // Whether the system is installed (GeneralInfo's INSTALLEDPRODUCTS holds the systems' bits).
         public bool ProductIs(EEltelixSystems lSystem)
         {
-            var info = HostData.Table("GeneralInfo").Select().FirstOrDefault();
+            var info = HostData.Select("GeneralInfo", null).FirstOrDefault();
             return info != null && (Convert.ToInt32(info["INSTALLEDPRODUCTS"]) & (int)lSystem) == (int)lSystem;
         }
 
@@ -33,7 +33,7 @@ namespace NORLETEC
     {
         public CGeneralinfo() : base("GeneralInfo", "SERIALNUMBER", typeof(EGENERALINFO7Fields)) { }
 
-        public void Load() => Attach(HostData.Table("GeneralInfo").Select().FirstOrDefault() ?? throw new InvalidOperationException("There is no general information."));
+        public void Load() => Attach(HostData.Select("GeneralInfo", null).FirstOrDefault() ?? throw new InvalidOperationException("There is no general information."));
     }
 
     public class CGeneralinfoClass : CGeneralinfo { }

@@ -24,13 +24,15 @@ namespace NORLETEC
             if (FileName != null) Set.WriteXml(FileName, XmlWriteMode.WriteSchema);
         }
 
+        // The table of that name, added empty when the data has none.
         public static DataTable Table(string name) => Set.Tables[name] ?? Set.Tables.Add(name);
 
         // The rows a host SQL where clause picks. A clause "col IN(SELECT col2 FROM table WHERE ...)"
         // is first turned into the list of values that its inner clause picks from that table.
         public static DataRow[] Select(string table, string where)
         {
-            var t = Table(table);
+            var t = Set.Tables[table];
+            if (t == null) return new DataRow[0];
             if (string.IsNullOrWhiteSpace(where)) return t.Select();
             where = Regex.Replace(where, @"\bIN\s*\(\s*SELECT\s+(\w+)\s+FROM\s+(\w+)\s+WHERE\s+([^()]*)\)", m =>
             {
@@ -48,8 +50,8 @@ namespace NORLETEC
 
         // The rows whose column holds the value (compared as text).
         public static DataRow[] Children(string table, string column, object value) =>
-            Table(table).Columns.Contains(column)
-                ? Table(table).Rows.Cast<DataRow>().Where(r => Convert.ToString(r[column]) == Convert.ToString(value)).ToArray()
+            Set.Tables[table] is DataTable t && t.Columns.Contains(column)
+                ? t.Rows.Cast<DataRow>().Where(r => Convert.ToString(r[column]) == Convert.ToString(value)).ToArray()
                 : new DataRow[0];
 
         // Adds a new row to its table under the next free key.
