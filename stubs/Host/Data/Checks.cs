@@ -68,8 +68,7 @@ namespace NORLETEC
 
         public void CopyFieldsToPaymentOption(HostPaymentOptions target)
         {
-            foreach (int field in Enum.GetValues(typeof(EPAYMENTOPTIONSFields)))
-                if (field != 1) target[field] = this[field];
+            foreach (int field in Enum.GetValues(typeof(EPAYMENTOPTIONSFields))) target[field] = this[field];
         }
 
         public EEltelixSystems ActiveSystemMask { get; set; }

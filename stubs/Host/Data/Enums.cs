@@ -13,7 +13,6 @@ namespace NORLETEC
     public enum EAPVENDORSFields
     {
         APVENDORS_fld_AP7VENDORSID = 1,
-        APVENDORS_fld_STATUS = 2,
         APVENDORS_fld_DEFAULTPAYMENTMETHOD = 3,
         APVENDORS_fld_USERDEFINEDID = 14,
         APVENDORS_fld_VENDORNAME = 37,
@@ -33,15 +32,10 @@ namespace NORLETEC
 
     public enum EAPINVOICESFields
     {
-        APINVOICES_fld_AP7INVOICESID = 1,
         APINVOICES_fld_AP7VENDORSID = 2,
         APINVOICES_fld_AP7VENDORCONTACTSID = 3,
-        APINVOICES_fld_INVOICENUMBER = 4,
-        APINVOICES_fld_INVOICEDATE = 5,
-        APINVOICES_fld_DESCRIPTION = 6,
         APINVOICES_fld_INVOICEAMOUNT = 7,
         APINVOICES_fld_PAYMENTMETHOD = 8,
-        APINVOICES_fld_STATUS = 9,
     }
 
     public enum APInvoicesStatic_Fields
@@ -76,14 +70,12 @@ namespace NORLETEC
 
     public enum EPAYMENTOPTIONSFields
     {
-        PAYMENTOPTIONS_fld_PAYMENTOPTIONSID = 1,
         PAYMENTOPTIONS_fld_EFTDESCRIPTION = 2,
         PAYMENTOPTIONS_fld_EFTFEDERALID = 3,
     }
 
     public enum EAPPURCHASEORDERSFields
     {
-        APPURCHASEORDERS_fld_AP7PURCHASEORDERSID = 1,
         APPURCHASEORDERS_fld_AP7VENDORSID = 2,
         APPURCHASEORDERS_fld_PURCHASEORDERNUMBER = 3,
     }
@@ -91,7 +83,6 @@ namespace NORLETEC
     public enum ETableEntryFields
     {
         TableEntry_fld_TABLEENTRIESID = 1,
-        TableEntry_fld_CODETABLESID = 2,
         TableEntry_fld_LONGDESCRIPTION = 3,
         TableEntry_fld_SHORTDESCRIPTION = 4,
         TableEntry_fld_ACTIVE = 5,
