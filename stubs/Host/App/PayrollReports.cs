@@ -47,6 +47,8 @@ namespace NORLETEC
             return 0;
         }
 
+        public void CloseDown() => checks.Clear();
+
         IBBDataObject IBBReportMetaData.ReportParameterNames { get => throw new NotSupportedException(); }
         IBBCrystalReportOptions IBBReportMetaData.CrystalOptions { get => throw new NotSupportedException(); }
         Array IBBReportMetaData.SearchTypes { get => throw new NotSupportedException(); }
@@ -82,5 +84,6 @@ namespace NORLETEC
 
         public void Init(IBBSessionContext oSC, object oChecksReport) { }
         public void PrepareForCheckProcessing() { }
+        public void CloseDown() { }
     }
 }
