@@ -35,7 +35,7 @@ namespace NORLETEC
             _ = hosted.URL; // reading URL opens the plug-in's main window
             Application.Run(new OpenFormsContext());
 
-            // The plug-in releases the session with Marshal.ReleaseComObject, which Mono refuses for a managed object.
+            // Mono refuses Marshal.ReleaseComObject on a managed object (ArgumentException): reported, not fatal.
             try { hosted.OnClosedown(); }
             catch (ArgumentException e) { Console.WriteLine("OnClosedown: " + e.Message.Split('\n')[0]); }
             return 0;
