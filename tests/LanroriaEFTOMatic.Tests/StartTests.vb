@@ -1,5 +1,3 @@
-Imports System.Configuration
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -31,30 +29,6 @@ Public Class StartTests
                         "<cEFTSettings><zAcceptedEULAUsers1>" & sAcceptedEULAUsers & "</zAcceptedEULAUsers1>" &
                         "<zIncludeBankDrafts>true</zIncludeBankDrafts></cEFTSettings>")
         Return ds
-    End Function
-
-    ''' <summary>
-    ''' The plug-in's user-scoped My.Settings (a Friend class of the plug-in).
-    ''' </summary>
-    Private Shared Function MySettings() As ApplicationSettingsBase
-        Dim t As Type = GetType(cEFTPlugin).Assembly.GetType("Lanroria.EFTOMatic.My.MySettings")
-        Return CType(t.GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
-    End Function
-
-    Private Shared Function Find(Of T As Control)(oForm As Form, sName As String) As T
-        Return CType(oForm.Controls.Find(sName, True).Single(), T)
-    End Function
-
-    Private Shared Function Texts(oList As ComboBox) As String()
-        Return oList.Items.Cast(Of Object)().Select(Function(i) oList.GetItemText(i)).ToArray()
-    End Function
-
-    ''' <summary>
-    ''' Reads URL as the host does, which opens the main window, and returns that window.
-    ''' </summary>
-    Private Shared Function OpenMainWindow(oPlugin As IBBHostedPlugin) As frmMain
-        Assert.Equal("", oPlugin.URL)
-        Return Application.OpenForms.OfType(Of frmMain)().Single()
     End Function
 
     <Fact>
@@ -124,10 +98,7 @@ Public Class StartTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each oForm In Application.OpenForms.Cast(Of Form)().ToArray()
-            oForm.Close()
-        Next
-        System.IO.File.Delete(HostData.FileName)
+        Ui.CloseAll()
     End Sub
 
 End Class
