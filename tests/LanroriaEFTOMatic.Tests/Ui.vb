@@ -48,7 +48,15 @@ Public Module Ui
     ''' licence check, so tests call their handlers behind it.
     ''' </summary>
     Public Sub Click(oForm As Form, sHandler As String)
-        oForm.GetType().GetMethod(sHandler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(oForm, {oForm, EventArgs.Empty})
+        Click(oForm, sHandler, oForm, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Runs a form's event handler with the event's own sender and arguments (a grid cell, a menu
+    ''' item).
+    ''' </summary>
+    Public Sub Click(oForm As Form, sHandler As String, sender As Object, e As EventArgs)
+        oForm.GetType().GetMethod(sHandler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(oForm, {sender, e})
     End Sub
 
     ''' <summary>
