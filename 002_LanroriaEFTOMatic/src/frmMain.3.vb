@@ -271,7 +271,7 @@ Partial Public Class frmMain
                         DisEnableRowsForEmail()
                     End If
                 Case "mnuExport"
-                    ExportGridToExcel()
+                    ExportGridToExcel(dgvPayments)
 
                     ' New pay stuff below this line
                 Case "mnuCheckStub"

@@ -457,7 +457,7 @@ Partial Public Class frmMain
         Case "mnuPreview1099"
           PreviewReport()
         Case "mnuExport"
-          ExportGridToExcel()
+          ExportGridToExcel(dgv1099Vendors)
         Case "mnuViewRecipient"
           ViewRecipient(c1099)
       End Select

@@ -272,6 +272,67 @@ Partial Public Class frmMain
     Return tCol
   End Function
 
+  ''' <summary>
+  ''' A payments query's records are check IDs (QRECID): each check is loaded and kept by the same
+  ''' check-type rule as the where-clause search. On any error the caller gets Nothing.
+  ''' </summary>
+  Private Function GetEFTsForBank_AP(ByVal iQueryID As Integer) As List(Of cEFTPayment)
+    Dim tCol As New List(Of cEFTPayment)
+    Try
+      For Each iCheckID As Integer In GetQueryRecordIDs(iQueryID)
+        Dim oC As CAPCheck = New CAPCheck
+        oC.Init(Me.moSC)
+        oC.Load(iCheckID)
+        If IsEFTCheckType(oC.StaticEntryField(ECHECKSFields.CHECKS_fld_CHECKTYPE)) Then tCol.Add(CreatePaymentFromCheck(oC))
+        cEFTCommon.CloseFEObject(oC)
+      Next
+    Catch ex As Exception
+      MsgBox("Error loading AP check collection. Error: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
+      tCol = Nothing
+    End Try
+    Return tCol
+  End Function
+
+  Private Function GetEFTsForBank_PY(ByVal iQueryID As Integer) As List(Of cEFTPayment)
+    Dim tCol As New List(Of cEFTPayment)
+    Try
+      If Me.moPY Is Nothing Then
+        Me.moPY = New cPYClass
+        Me.moPY.Init(Me.moSC)
+      End If
+      For Each iCheckID As Integer In GetQueryRecordIDs(iQueryID)
+        Dim oC As CPYCheck = New CPYCheck
+        oC.Init(Me.moSC)
+        oC.Load(iCheckID)
+        If IsEFTCheckType(oC.StaticEntryField(ECHECKSFields.CHECKS_fld_CHECKTYPE)) Then tCol.Add(CreatePaymentFromCheck(oC))
+        cEFTCommon.CloseFEObject(oC)
+      Next
+    Catch ex As Exception
+      MsgBox("Error creating payroll check collection. Error: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
+      tCol = Nothing
+    End Try
+    Return tCol
+  End Function
+
+  Private Function GetQueryRecordIDs(ByVal iQueryID As Integer) As List(Of Integer)
+    Dim oSet As New CQuerySet
+    Dim tIDs As New List(Of Integer)
+    oSet.Init(Me.moSC)
+    oSet.QueryID = iQueryID
+    oSet.OpenQuerySet()
+    Do Until oSet.EOF
+      tIDs.Add(CInt(oSet.FieldValue("QRECID")))
+      oSet.MoveNext()
+    Loop
+    oSet.CloseDown()
+    Return tIDs
+  End Function
+
+  Private Function IsEFTCheckType(ByVal iCheckType As Integer) As Boolean
+    Return iCheckType = EST_CheckTypes.staticentry_CheckTypes_EFTCheck OrElse
+           (cEFTSettings.IncludeBankDrafts And iCheckType = EST_CheckTypes.staticentry_CheckTypes_BankDraft)
+  End Function
+
   Private Function CreatePaymentFromCheck(ByVal oCheck As CAPCheck) As cEFTPayment
 
     Dim tPayment As New cEFTPayment

@@ -85,8 +85,10 @@ Partial Public Class frmMain
             ' leaves the record untouched.
             If iIdx > 0 Then
                 ' InStr is 1-based and Substring is 0-based, so iIdx - 1 keeps exactly the text
-                ' before the marker. For "Paid°°°NOTICE SENT°°°", InStr returns 5 and Substring(0,
-                ' 4) leaves "Paid". Anything after the marker is dropped too.
+                ' before the marker, less the space MarkPaymentAsNotified puts before it. For
+                ' "Paid °°°NOTICE SENT°°°", InStr returns 6 and Substring(0, 4) leaves "Paid".
+                ' Anything after the marker is dropped too.
+                If iIdx > 1 AndAlso sNotes.Chars(iIdx - 2) = " "c Then iIdx -= 1
                 sNotes = sNotes.Substring(0, iIdx - 1)
 
                 If meCurrentFESystem = EEltelixSystems.bbEltelix_AP_System Then
@@ -312,7 +314,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "EXPORT METHODS"
-    Private Sub ExportGridToExcel()
+    Private Sub ExportGridToExcel(ByVal oGrid As DataGridView)
         Dim bCancel As Boolean
         Dim lFile As Integer = FreeFile()
         Dim sFileName As String
@@ -320,7 +322,7 @@ Partial Public Class frmMain
         Dim iTotalColumns, iTotalRows As Integer
         Dim iColumn, iRow As Integer
 
-        If dgv1099Vendors.RowCount = 0 Then
+        If oGrid.RowCount = 0 Then
             MsgBox("There are no rows to export. Please do a search for EFT payments first.", MsgBoxStyle.Information, "Cannot Export")
             Return
         End If
@@ -357,16 +359,17 @@ Partial Public Class frmMain
 
             sRow = String.Empty
 
-            iTotalRows = dgv1099Vendors.Rows.Count
-            iTotalColumns = dgv1099Vendors.Columns.Count
+            iTotalRows = oGrid.Rows.Count
+            iTotalColumns = oGrid.Columns.Count
 
             sRow = String.Empty
 
-            ' Column 0, the selection check box, is left out of both the header and the data rows.
+            ' Column 0 (the 1099 grid's selection check box, the payments grid's hidden check ID) is left
+            ' out of both the header and the data rows.
             ' A tab goes between columns with none trailing: for 4 columns, columns 1 to 3 are
             ' written with two tabs.
             For iColumn = 1 To iTotalColumns - 1
-                sRow = sRow & dgv1099Vendors.Columns.Item(iColumn).HeaderText
+                sRow = sRow & oGrid.Columns.Item(iColumn).HeaderText
                 If iColumn < iTotalColumns - 1 Then
                     sRow = sRow & vbTab
                 End If
@@ -380,8 +383,8 @@ Partial Public Class frmMain
                 For iColumn = 1 To iTotalColumns - 1
                     ' Empty cells are written as nothing, which keeps the column positions
                     ' aligned.
-                    If dgv1099Vendors.Item(iColumn, iRow).Value IsNot Nothing Then
-                        sRow = sRow & CType(dgv1099Vendors.Item(iColumn, iRow).Value, String)
+                    If oGrid.Item(iColumn, iRow).Value IsNot Nothing Then
+                        sRow = sRow & CType(oGrid.Item(iColumn, iRow).Value, String)
                     Else
                         sRow = sRow & String.Empty
                     End If
