@@ -12,18 +12,51 @@ Public NotInheritable Class DialogAnswerer
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly mAnswers As Queue(Of DialogResult)
     Private WithEvents mTimer As New Timer With {.Interval = 50}
+    Private ReadOnly mActs As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly mActing As New HashSet(Of Form)
 
     Public Sub New(ParamArray answers As DialogResult())
         mAnswers = New Queue(Of DialogResult)(answers)
         mTimer.Start()
     End Sub
 
+    ''' <summary>
+    ''' The next modal window of that type is worked by the action, as a user works it, instead of
+    ''' being answered. The action runs on the window's own message loop; the boxes it opens are
+    ''' answered in turn.
+    ''' </summary>
+    Public Function Acting(Of T As Form)(act As Action(Of T)) As DialogAnswerer
+        mActs(GetType(T)) = Sub(f) act(CType(f, T))
+        Return Me
+    End Function
+
+    ''' <summary>
+    ''' The next file dialog (Mono's own window) is answered with that file name: typed into its
+    ''' name box, its Save or Open button pressed.
+    ''' </summary>
+    Public Function SavingAs(sFileName As String) As DialogAnswerer
+        mActs(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)) =
+            Sub(f)
+                f.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = sFileName
+                CType(f.AcceptButton, Button).PerformClick()
+            End Sub
+        Return Me
+    End Function
+
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
-        For Each oForm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToArray()
+        For Each oForm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not mActing.Contains(f)).ToArray()
+            Dim act As Action(Of Form) = Nothing
+            If mActs.TryGetValue(oForm.GetType(), act) Then
+                mActs.Remove(oForm.GetType())
+                mActing.Add(oForm)
+                oForm.BeginInvoke(act, oForm)
+                Continue For
+            End If
             Seen.Add(oForm.Text & ": " & MessageOf(oForm))
             Dim answer As DialogResult = If(mAnswers.Count > 0, mAnswers.Dequeue(), DialogResult.OK)
-            Dim oButton = oForm.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
-            ' Mono's message box buttons carry no DialogResult of their own; its form takes it.
+            Dim oButton = oForm.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer AndAlso oForm.GetType().Name <> "MessageBoxForm")
+            ' Mono's message box buttons carry no DialogResult of their own (but its No button takes
+            ' Cancel, as the form's first CancelButton); its form takes the answer.
             If oButton IsNot Nothing Then oButton.PerformClick() Else oForm.DialogResult = answer
         Next
     End Sub
