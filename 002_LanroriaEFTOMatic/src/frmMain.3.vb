@@ -351,14 +351,14 @@ Partial Public Class frmMain
 
         moFEServices.CloseDown() : moFEServices = Nothing
 
-        ' Both lists are reloaded for the current report type. Only the data-forms and PO-forms
-        ' types reload anything.
+        ' Both lists are reloaded for the current report type, the query and format selected
+        ' before. Only the data-forms and PO-forms types reload anything.
         If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
             LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_1099Forms, , True)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, , False)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, liQueryID, False)
         ElseIf miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
             LoadListControlWithReports(cboReportFormat, Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders, , True)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPURCHASEORDER, , False)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPURCHASEORDER, liQueryID, False)
         End If
 
         cboReportFormat.SelectedValue = lsFormatOptionID

@@ -251,7 +251,7 @@ Partial Public Class frmMain
                 .Fields(EACTIONSFields.ACTIONS_fld_PARENTID) = oRecip.VendorID
                 .Fields(EACTIONSFields.ACTIONS_fld_ACTIONDATE) = Now.ToShortDateString
                 .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTIME) = Now.ToShortTimeString
-                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTYPE) = msVendorActionType
+                .Fields(EACTIONSFields.ACTIONS_fld_ACTIONTYPE) = If(sType = "1099", msVendor1099ActionType, msVendorPOActionType)
                 .Fields(EACTIONSFields.ACTIONS_fld_PRIORITY) = "Low"
                 .Fields(EACTIONSFields.ACTIONS_fld_DATECOMPLETED) = Now.ToShortDateString
                 .Fields(EACTIONSFields.ACTIONS_fld_ACTIONCOMPLETED) = True
@@ -525,9 +525,8 @@ Partial Public Class frmMain
         Dim iID As Integer
         Dim oTypes As String()
 
-        ' ContactPhoneType_Email is a comma-separated list of code table entry IDs for the phone
-        ' types treated as email.
-        oTypes = cEFTSettings.ContactPhoneType_Email.Split(","c)
+        ' ContactPhoneTypeID_Email holds the code table entry ID of the phone type treated as email.
+        oTypes = cEFTSettings.ContactPhoneTypeID_Email.ToString.Split(","c)
         oCodes = New CCodeTablesServer()
         oCodes.Init(moSC)
 

@@ -205,6 +205,8 @@ Partial Public Class frmMain
         ' These action type descriptions are read once here. AddActionToVendor writes
         ' msVendorActionType into each new action.
         msVendorActionType = oCT.GetTableEntryLongDescription(cEFTSettings.VendorActionTypeID)
+        msVendor1099ActionType = oCT.GetTableEntryLongDescription(cEFTSettings.Vendor1099ActionTypeID)
+        msVendorPOActionType = oCT.GetTableEntryLongDescription(cEFTSettings.VendorPOActionTypeID)
         msEmployeeActionType = oCT.GetTableEntryLongDescription(cEFTSettings.EmployeeActionTypeID)
         oCT.CloseDown()
         CloseFEObject(oCT)
