@@ -64,7 +64,7 @@ Public Class frmTemplateHelp
                 ' list instead of the EFT one.
                 If cEFTCommon.Is1099Forms OrElse cEFTCommon.IsPOForms Then
                     ' Splitting on Cr alone leaves the Lf of each vbCrLf at the start of the next
-                    ' item, so every list item after the first begins with a line feed.
+                    ' item; it is dropped as the item is listed.
                     SystemArray = FORM1099_Text.Split(ControlChars.Cr)
                 Else
                     SystemArray = AP_Text.Split(ControlChars.Cr)
@@ -88,7 +88,7 @@ Public Class frmTemplateHelp
         Me.lstPlaceholders.ClearSelected()
         If SystemArray IsNot Nothing Then
             For Each line In SystemArray
-                Me.lstPlaceholders.Items.Add(line)
+                Me.lstPlaceholders.Items.Add(line.TrimStart(ControlChars.Lf))
             Next
         End If
         Me.Text = SystemText
