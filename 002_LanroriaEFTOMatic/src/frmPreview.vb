@@ -35,7 +35,7 @@ Public Class frmPreview
             Dim sSender, sRecipient, sSubject, sBody As String
             Dim oPayment As cEFTPayment
 
-            If meSystem = EEltelixSystems.bbEltelix_AP_System Then
+            If meSystem <> EEltelixSystems.bbEltelix_PY_System Then
                 ' A name of "Payments" gives "Payments <address>"; a blank or all-space name gives
                 ' the bare address.
                 If cEFTSettings.EMAIL_FromName.Trim.Length > 0 Then
@@ -46,8 +46,8 @@ Public Class frmPreview
                     sSender = cEFTSettings.EMAIL_FromAddress
                 End If
             Else
-                ' Payroll and vendor pre-notes both take the payroll sender settings; only accounts
-                ' payable uses the EMAIL_ ones.
+                ' Only payroll takes the payroll sender settings; accounts payable and vendor
+                ' pre-notes are sent with the EMAIL_ ones.
                 If cEFTSettings.PYEMAIL_FromName.Trim.Length > 0 Then
                     'both email AND from name specified
                     sSender = cEFTSettings.PYEMAIL_FromName & " <" & cEFTSettings.PYEMAIL_FromAddress & ">"

@@ -65,6 +65,7 @@ Partial Class frmVendorPreNotes
         '
         'colVendorID
         '
+        Me.colVendorID.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         Me.colVendorID.DataPropertyName = "VendorID"
         Me.colVendorID.Frozen = True
         Me.colVendorID.HeaderText = "Vendor PK"

@@ -365,6 +365,16 @@ Public Class frmVendorPreNotes
         ' and it sets the progress bar maximum.
         Dim iSelectedRowsCount As Integer = GetSelectedRowCount()
 
+        ' As in the main window, sending waits for a preview and for a vendor to send to.
+        If Not mbPreviewed Then
+            MsgBox("Please preview at least one email to ensure accuracy, content, and correct template before sending notifications.", MsgBoxStyle.Information, "Preview Required")
+            Return
+        End If
+        If iSelectedRowsCount < 1 Then
+            MsgBox("None of the listed vendors has an email address to send a pre-notification to.", MsgBoxStyle.Information, "No Vendors Selected")
+            Return
+        End If
+
         If cEFTSettings.TEST_MODE = True Then
             sMsg = "You are currently in TEST MODE. You are about to send " & iSelectedRowsCount.ToString & " vendor EFT pre-notifications to '" & _
                 cEFTSettings.EMAIL_FromAddress & "'."
