@@ -13,7 +13,8 @@ Public NotInheritable Class DialogAnswerer
     Private ReadOnly mAnswers As Queue(Of DialogResult)
     Private WithEvents mTimer As New Timer With {.Interval = 50}
     Private ReadOnly mActs As New Dictionary(Of Type, Action(Of Form))
-    Private ReadOnly mActing As New HashSet(Of Form)
+    Private ReadOnly mHandled As New HashSet(Of Form)
+    Private mFailure As Exception
 
     Public Sub New(ParamArray answers As DialogResult())
         mAnswers = New Queue(Of DialogResult)(answers)
@@ -44,14 +45,26 @@ Public NotInheritable Class DialogAnswerer
     End Function
 
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
-        For Each oForm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not mActing.Contains(f)).ToArray()
+        For Each oForm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not mHandled.Contains(f)).ToArray()
             Dim act As Action(Of Form) = Nothing
             If mActs.TryGetValue(oForm.GetType(), act) Then
                 mActs.Remove(oForm.GetType())
-                mActing.Add(oForm)
-                oForm.BeginInvoke(act, oForm)
+                mHandled.Add(oForm)
+                Dim oActed As Form = oForm
+                oForm.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            act(oActed)
+                        Catch ex As Exception
+                            ' A failed act would leave its window open and the test waiting.
+                            mFailure = If(mFailure, ex)
+                            oActed.Close()
+                        End Try
+                    End Sub))
                 Continue For
             End If
+            ' A box stays open until its modal loop sees the answer: it is answered once.
+            mHandled.Add(oForm)
             Seen.Add(oForm.Text & ": " & MessageOf(oForm))
             Dim answer As DialogResult = If(mAnswers.Count > 0, mAnswers.Dequeue(), DialogResult.OK)
             Dim oButton = oForm.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer AndAlso oForm.GetType().Name <> "MessageBoxForm")
@@ -74,6 +87,7 @@ Public NotInheritable Class DialogAnswerer
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
         mTimer.Dispose()
+        If mFailure IsNot Nothing Then Throw New Exception("An act on a modal window failed", mFailure)
     End Sub
 
 End Class

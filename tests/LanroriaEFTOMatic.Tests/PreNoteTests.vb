@@ -49,7 +49,7 @@ Public Class PreNoteTests
         cEFTSettings.EMAIL_FromName = "Payables"
         cEFTSettings.EMAIL_BCCSender = False
         cEFTSettings.TEST_MODE = bTestMode
-        cEFTSettings.EMAIL_PreNoteTemplate = New cEmailTemplate With {.Name = "Pre-note", .Subject = "EFT pre-note", .Body = TEMPLATE, .HTMLFormat = True}
+        cEFTSettings.EMAIL_PreNoteTemplate = New cEmailTemplate With {.Name = "Pre-note", .System = EEltelixSystems.bbEltelix_FAWEBAO_System, .Subject = "EFT pre-note", .Body = TEMPLATE, .HTMLFormat = True}
         Return oMain
     End Function
 

@@ -110,6 +110,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub TemplatesAreAddedEditedAndDeleted()
         Dim oMain As frmMain = StartMainWindow(Organisation(False, False))
+        cEFTSettings.EMAIL_PreNoteTemplate = Nothing
         Dim apLists As New List(Of String), apStream As String = Nothing, editorTitle As String = Nothing
         Using answers As New DialogAnswerer(DialogResult.Yes)
             answers.Acting(Of frmConfig)(
