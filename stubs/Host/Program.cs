@@ -35,9 +35,7 @@ namespace NORLETEC
             _ = hosted.URL; // reading URL opens the plug-in's main window
             Application.Run(new OpenFormsContext());
 
-            // Mono refuses Marshal.ReleaseComObject on a managed object (ArgumentException): reported, not fatal.
-            try { hosted.OnClosedown(); }
-            catch (ArgumentException e) { Console.WriteLine("OnClosedown: " + e.Message.Split('\n')[0]); }
+            hosted.OnClosedown();
             return 0;
         }
 
