@@ -159,7 +159,10 @@ Public Class frmPreview
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Try
             ' There is no bounds check here; this relies on Next being disabled on the last row.
-            moGrid.Rows(moGrid.SelectedRows(0).Index + 1).Selected = True
+            Dim iNextIndx As Integer = moGrid.SelectedRows(0).Index + 1
+            ' Mono's grid keeps the earlier row selected too unless the selection is cleared first.
+            moGrid.ClearSelection()
+            moGrid.Rows(iNextIndx).Selected = True
             LoadPreview()
         Finally
             ' This runs in Finally so the buttons match the selection even if the preview fails to
@@ -172,7 +175,9 @@ Public Class frmPreview
         Try
 
             If moGrid.SelectedRows(0).Index > 0 Then
-                moGrid.Rows(moGrid.SelectedRows(0).Index - 1).Selected = True
+                Dim iPrevIndx As Integer = moGrid.SelectedRows(0).Index - 1
+                moGrid.ClearSelection()
+                moGrid.Rows(iPrevIndx).Selected = True
                 LoadPreview()
             End If
         Finally

@@ -53,14 +53,15 @@ namespace NORLETEC
             return null;
         }
 
-        // Ends the message loop once no window of the plug-in is open.
+        // Ends the message loop once no window of the plug-in is left open and undisposed (Mono keeps a form
+        // closed from its own Load in OpenForms, disposed).
         class OpenFormsContext : ApplicationContext
         {
             readonly Timer timer = new Timer { Interval = 200 };
 
             public OpenFormsContext()
             {
-                timer.Tick += (s, e) => { if (Application.OpenForms.Count == 0) { timer.Stop(); ExitThread(); } };
+                timer.Tick += (s, e) => { if (!Application.OpenForms.Cast<Form>().Any(f => !f.IsDisposed)) { timer.Stop(); ExitThread(); } };
                 timer.Start();
             }
         }

@@ -90,7 +90,7 @@ Public Class SendTests
     End Function
 
     <Fact>
-    Public Sub PreviewShowsEachPaymentsEmailAndMovesToTheNextRow()
+    Public Sub PreviewShowsEachPaymentsEmailAndMovesToTheNextAndPreviousRow()
         Dim oMain As frmMain = StartMainWindow(Payments(25))
         Dim oGrid As DataGridView = Search(oMain)
         Dim oTemplate As cEmailTemplate = cEFTSettings.EMAIL_AP_Templates.Single()
@@ -101,12 +101,14 @@ Public Class SendTests
             cEFTCommon.CreateEmailBody_AP(CType(oGrid.SelectedRows(0).DataBoundItem, cEFTPayment), oTemplate.Body, oTemplate.HTMLFormat).Split(CChar(vbLf))(0)))
         Using New DialogAnswerer().Acting(Of frmPreview)(Sub(p)
                                                                see(p) : p.cmdNext.PerformClick()
+                                                               see(p) : p.cmdPrevious.PerformClick()
                                                                see(p) : p.Close()
                                                            End Sub)
             Preview(oMain, oGrid)
         End Using
         Assert.Equal({"jane@example.com | Accounts Payable <ap@example.org> | Payment advice | False | True | Dear Jane Smith, check 5001 for Acme Office Supply (ACME01) went to Example Bank checking account XXXXXXXX3333.",
-                      "robert@example.com | Accounts Payable <ap@example.org> | Payment advice | True | False | Dear Robert Brown, check 5002 for Blue River Printing (BLUE01) went to Example Bank checking account XXXXXXXX6666."}, shown)
+                      "robert@example.com | Accounts Payable <ap@example.org> | Payment advice | True | False | Dear Robert Brown, check 5002 for Blue River Printing (BLUE01) went to Example Bank checking account XXXXXXXX6666.",
+                      "jane@example.com | Accounts Payable <ap@example.org> | Payment advice | False | True | Dear Jane Smith, check 5001 for Acme Office Supply (ACME01) went to Example Bank checking account XXXXXXXX3333."}, shown)
     End Sub
 
     <Fact>
