@@ -130,10 +130,10 @@ Partial Public Class frmMain
             If e.Button = MouseButtons.Right Then
                 ' For any other report type, the menu keeps whatever text and visibility it was
                 ' last given.
-                If miReportType = 271 Then '1099
+                If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then '1099
                     modgvVendorMenu.Items("mnuPreview1099").Text = "Preview 1099"
                     modgvVendorMenu.Items("mnuPurchaseOrder").Visible = False
-                ElseIf miReportType = 272 Then 'po
+                ElseIf miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then 'po
                     modgvVendorMenu.Items("mnuPreview1099").Text = "Preview Purchase Order"
                     modgvVendorMenu.Items("mnuPurchaseOrder").Visible = True
                 End If

@@ -15,7 +15,7 @@ Partial Public Class frmMain
 
         With oCheck
 
-            oNewPayment.Amount = CDec(.Fields(CType(9, ECHECKSFields)))
+            oNewPayment.Amount = CDec(.Fields(ECHECKSFields.CHECKS_fld_AMOUNT))
 
             oNewPayment.BankAccount = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_BANKACCOUNTID)), True)
             oNewPayment.BankDescription = CNTS(CStr(.Fields(ECHECKSFields.CHECKS_fld_BANKDESCRIPTION)), True)

@@ -51,9 +51,9 @@ Partial Public Class frmMain
                 ' Check type 16 is added only when the IncludeBankDrafts setting is on. Type 8 is
                 ' always included.
                 If cEFTSettings.IncludeBankDrafts = True Then
-                    lsSQL = lsSQL & " AND (CheckType=" & CInt(8).ToString & " OR CheckType=" & CInt(16).ToString & ") "
+                    lsSQL = lsSQL & " AND (CheckType=" & CInt(EST_CheckTypes.staticentry_CheckTypes_EFTCheck).ToString & " OR CheckType=" & CInt(EST_CheckTypes.staticentry_CheckTypes_BankDraft).ToString & ") "
                 Else
-                    lsSQL = lsSQL & " AND CheckType=" & CInt(8).ToString
+                    lsSQL = lsSQL & " AND CheckType=" & CInt(EST_CheckTypes.staticentry_CheckTypes_EFTCheck).ToString
                 End If
 
                 If cEFTSettings.ExcludeAlreadyAnnouncedPayments = True Then
@@ -107,9 +107,9 @@ Partial Public Class frmMain
                 Dim lsSQL As String = " BanksID=" & cboBanks.SelectedValue & " AND Voided=0 " & _
                                       " AND (CHECKNUMBER>=" & liStartNum.ToString & ") "
                 If cEFTSettings.IncludeBankDrafts = True Then
-                    lsSQL = lsSQL & " AND (CheckType=" & CInt(8).ToString & " OR CheckType=" & CInt(16).ToString & ") "
+                    lsSQL = lsSQL & " AND (CheckType=" & CInt(EST_CheckTypes.staticentry_CheckTypes_EFTCheck).ToString & " OR CheckType=" & CInt(EST_CheckTypes.staticentry_CheckTypes_BankDraft).ToString & ") "
                 Else
-                    lsSQL = lsSQL & " AND CheckType=" & CInt(8).ToString
+                    lsSQL = lsSQL & " AND CheckType=" & CInt(EST_CheckTypes.staticentry_CheckTypes_EFTCheck).ToString
                 End If
 
                 If liEndNum <> Integer.MinValue Then
