@@ -82,7 +82,7 @@ Partial Public Class frmMain
             oDetail = Nothing
         Next
 
-        '9243 - Use CalcID associated to CheckID to get EEID to get Contact.
+        'Use CalcID associated to CheckID to get EEID to get Contact.
         Dim liChecksID As Integer
 
         liChecksID = CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKS7ID))
