@@ -224,7 +224,7 @@ Partial Public Class frmMain
                 ' Rows are checked only when their style object is the very instance
                 ' DisEnableRowsForEmail assigned to sendable rows. This relies on that method
                 ' having run after binding, and a copied style would not match.
-                oRow.Cells(1).Value = CBool((oRow.DefaultCellStyle Is moDGVNormalCellStyle))
+                oRow.Cells(1).Value = (oRow.DefaultCellStyle Is moDGVNormalCellStyle)
             Else
                 oRow.Cells(1).Value = False
             End If
@@ -239,7 +239,7 @@ Partial Public Class frmMain
             If bSelect = True Then
                 ' Vendor rows are checked only when they hold the same normal style instance
                 ' DisEnableVendorsForEmail assigns, so read-only no-email rows stay unchecked.
-                oRow.Cells(0).Value = CBool((oRow.DefaultCellStyle Is moDGVNormalCellStyle))
+                oRow.Cells(0).Value = (oRow.DefaultCellStyle Is moDGVNormalCellStyle)
             Else
                 oRow.Cells(0).Value = False
             End If
@@ -465,7 +465,7 @@ Partial Public Class frmMain
                 ' Any default selection is cleared before the requested value is applied. It stays
                 ' cleared when no value is passed.
                 .SelectedValue = ""
-                If sSelectedValue <> "" Then .SelectedValue = CStr(sSelectedValue)
+                If sSelectedValue <> "" Then .SelectedValue = sSelectedValue
             End If
         End With
     End Sub
