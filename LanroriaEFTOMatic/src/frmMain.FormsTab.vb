@@ -396,9 +396,9 @@ Partial Public Class frmMain
                 ' the recipient is still returned without addresses.
                 If Not oContacts.Default1099Address Is Nothing Then
                     .AddressBlock = CStr(oContacts.Default1099Address.Address.Fields(EADDRESSFields.ADDRESS_fld_ADDRESSBLOCK))
-                    .EmailAddresses = GetEmailAddresseses(oContacts.Default1099Address.Phones)
+                    .EmailAddresses = GetEmailAddresses(oContacts.Default1099Address.Phones)
                 Else
-                    .EmailAddresses = GetEmailAddresseses(oContacts.PrimaryContact.Phones)
+                    .EmailAddresses = GetEmailAddresses(oContacts.PrimaryContact.Phones)
                 End If
 
             End With
@@ -450,9 +450,9 @@ Partial Public Class frmMain
 
                 If Not oContacts.Default1099Address Is Nothing Then
                     .AddressBlock = CStr(oContacts.Default1099Address.Address.Fields(EADDRESSFields.ADDRESS_fld_ADDRESSBLOCK))
-                    .EmailAddresses = GetEmailAddresseses(oContacts.Default1099Address.Phones)
+                    .EmailAddresses = GetEmailAddresses(oContacts.Default1099Address.Phones)
                 Else
-                    .EmailAddresses = GetEmailAddresseses(oContacts.PrimaryContact.Phones)
+                    .EmailAddresses = GetEmailAddresses(oContacts.PrimaryContact.Phones)
                 End If
 
             End With
@@ -518,7 +518,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Function GetEmailAddresseses(oPHs As IBBPhonesAPI) As String
+    Private Function GetEmailAddresses(oPHs As IBBPhonesAPI) As String
         Dim oPH As IBBPhone
         Dim oCodes As CCodeTablesServer
         Dim sEmails As String = ""
@@ -550,7 +550,7 @@ Partial Public Class frmMain
         Catch
         Finally
             oCodes.CloseDown()
-            GetEmailAddresseses = sEmails
+            GetEmailAddresses = sEmails
 
         End Try
 
