@@ -28,12 +28,12 @@ Partial Public Class frmMain
 #Region "CREATE FEAUTRES"
     Private Sub AddActionToEmployee(ByVal oP As cEFTPayment, _
                                     ByVal sTemplateName As String)
-        Dim oAPAction As NORLETEC.CPYEmployeeAction = Nothing
+        Dim oEmployeeAction As NORLETEC.CPYEmployeeAction = Nothing
 
         Try
-            oAPAction = New NORLETEC.CPYEmployeeActionClass
-            Call oAPAction.Init(moSC)
-            With oAPAction
+            oEmployeeAction = New NORLETEC.CPYEmployeeActionClass
+            Call oEmployeeAction.Init(moSC)
+            With oEmployeeAction
                 .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_PARENTID) = oP.ContactID
                 .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_ACTIONDATE) = Now.ToShortDateString
                 .Fields(NORLETEC.EACTIONSFields.ACTIONS_fld_ACTIONTIME) = Now.ToShortTimeString
@@ -53,7 +53,7 @@ Partial Public Class frmMain
 
         Finally
             ' This runs even when Save throws; the exception still reaches the caller.
-            Call CloseFEObject(oAPAction)
+            Call CloseFEObject(oEmployeeAction)
         End Try
     End Sub
 

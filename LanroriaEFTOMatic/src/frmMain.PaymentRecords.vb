@@ -289,7 +289,7 @@ Partial Public Class frmMain
     Private Sub MarkPaymentAsNotified(ByVal iPaymentID As Integer, ByVal sEmail As String)
 
         Dim oCheck As CAPCheck = Nothing
-        Dim oCheck9 As CPYCheck = Nothing
+        Dim oPYCheck As CPYCheck = Nothing
         Dim sRemark As String = String.Empty
         Dim sNotice As String = String.Empty
 
@@ -302,10 +302,10 @@ Partial Public Class frmMain
                 oCheck.Load(iPaymentID)
                 sRemark = CStr(oCheck.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
             ElseIf meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
-                oCheck9 = New CPYCheck()
-                oCheck9.Init(moSC)
-                oCheck9.Load(iPaymentID)
-                sRemark = CStr(oCheck9.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
+                oPYCheck = New CPYCheck()
+                oPYCheck.Init(moSC)
+                oPYCheck.Load(iPaymentID)
+                sRemark = CStr(oPYCheck.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES))
             Else
                 ' An unsupported system throws before anything is saved, and Finally still closes
                 ' whatever was created.
@@ -339,13 +339,13 @@ Partial Public Class frmMain
                 oCheck.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sRemark & sNotice
                 oCheck.Save()
             ElseIf meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
-                oCheck9.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sRemark & sNotice
-                oCheck9.Save()
+                oPYCheck.Fields(ECHECKSFields.CHECKS_fld_TRANSACTIONNOTES) = sRemark & sNotice
+                oPYCheck.Save()
             End If
 
         Finally
             CloseFEObject(oCheck)
-            CloseFEObject(oCheck9)
+            CloseFEObject(oPYCheck)
         End Try
 
     End Sub

@@ -30,9 +30,9 @@ Partial Public Class frmMain
                 ' If the dates are entered in reverse order, they are swapped so the search still
                 ' covers the range between them.
                 If loFromDate > loToDate Then
-                    Dim lo2 As Date = loFromDate
+                    Dim loSwap As Date = loFromDate
                     loFromDate = loToDate
-                    loToDate = lo2
+                    loToDate = loSwap
                 End If
                 ' DateSerial drops the time part of each picker value, so the search works on
                 ' whole days whatever time the pickers hold.
