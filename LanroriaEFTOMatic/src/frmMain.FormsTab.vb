@@ -227,8 +227,7 @@ Partial Public Class frmMain
             MsgBox(sResult, MsgBoxStyle.Information, "Sending Complete")
             ' The grid is emptied after a batch, so the query must be run again before another
             ' send.
-            Dim oList As New List(Of c1099Recipient)
-            dgvPOs.DataSource = oList
+            dgvPOs.DataSource = New List(Of c1099Recipient)
         End If
         mbGridLoaded = False
 

@@ -278,10 +278,9 @@ Partial Public Class frmMain
       TabControl1.SelectedTab = TabControl1.TabPages("tabPaymentSearch")
 
       ' Clear the grid after sending
-      Dim oPayments As New List(Of cEFTPayment)
       ' The grid is emptied whatever the outcome. Unsent payments reappear only after a new
       ' search.
-      dgvPayments.DataSource = oPayments
+      dgvPayments.DataSource = New List(Of cEFTPayment)
     End If
   End Sub
 
