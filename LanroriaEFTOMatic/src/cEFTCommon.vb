@@ -38,7 +38,7 @@ Module cEFTCommon
         Dim strXml As String = cEFTCommon.SerializeObject(eSettings)
 
         'Save the serialized settings to the FE Database
-        SetFEDBTextStreamText("EFT-0-Matic_SETTINGS", strXml)
+        SetFEDBTextStreamText(cEFTSettings.TEXTSTREAM_SETTINGS_KEY, strXml)
 
     End Sub
 
@@ -54,7 +54,7 @@ Module cEFTCommon
 
             ' Build the Settings Object
             Dim cXml As String =
-                GetFEDBTextStreamText("EFT-0-Matic_SETTINGS")
+                GetFEDBTextStreamText(cEFTSettings.TEXTSTREAM_SETTINGS_KEY)
 
             sAreaCode = sModName & "_03"
 
