@@ -368,7 +368,7 @@ Module cEFTCommon
                 oRM = oRI
 
                 'FILTER TYPE: 
-                oRM.RemovePropertyValues(8000, 2, (38))
+                oRM.RemovePropertyValues(Ebbrep_ParameterTypeOffSets.gartadex_Offset_Filters, 2, (38))
 
 
                 If iReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
@@ -376,7 +376,7 @@ Module cEFTCommon
                 Else
                     eFilterType = bbFilterTypes.bbftAP7VendorFilter
                 End If
-                dob = oRM.PropertyDataObject(8000, 2, 1, CStr(eFilterType), Nothing)
+                dob = oRM.PropertyDataObject(Ebbrep_ParameterTypeOffSets.gartadex_Offset_Filters, 2, 1, CStr(eFilterType), Nothing)
                 With dob
                     .Fields(EDATAOBJECTFilterFields.eFilterIncludeOptions) = bbFilterIncludeOptions.bbFilterIncludeOption_Selected
                     .Fields(EDATAOBJECTFilterFields.eFilterAttributeActionFieldNumber) = CType(1, bbFilterAttributeActionTypes)
@@ -799,10 +799,10 @@ Module cEFTCommon
                                 End If
                             End If
                         Next
-                        sAddressBlock = .Address.Fields(3) & String.Empty
-                        sAddressCity = .Address.Fields(5) & String.Empty
-                        sAddressState = .Address.Fields(8) & String.Empty
-                        sAddressZIP = .Address.Fields(7) & String.Empty
+                        sAddressBlock = .Address.Fields(EADDRESSFields.ADDRESS_fld_ADDRESSBLOCK) & String.Empty
+                        sAddressCity = .Address.Fields(EADDRESSFields.ADDRESS_fld_CITY) & String.Empty
+                        sAddressState = .Address.Fields(EADDRESSFields.ADDRESS_fld_STATE) & String.Empty
+                        sAddressZIP = .Address.Fields(EADDRESSFields.ADDRESS_fld_POSTCODE) & String.Empty
                     End With
                     Exit For
                 End If
@@ -994,7 +994,7 @@ Module cEFTCommon
             oPayCheck.Init(moSC)
             oPayCheck.Load(oPayment.ID)
             sAreaCode = "CPS 01.1"
-            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.BANKS_fld_BANKSID)) <> CDbl(Val(oPayCheck.Fields(CType(3, ECHECKSFields)))) Then
+            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.BANKS_fld_BANKSID)) <> CDbl(Val(oPayCheck.Fields(ECHECKSFields.CHECKS_fld_BANKSID))) Then
                 If Bank IsNot Nothing Then
                     Bank.CloseDown()
                     cEFTCommon.CloseFEObject(Bank)
@@ -1002,7 +1002,7 @@ Module cEFTCommon
                 sAreaCode = "CPS 01.2"
                 Bank = New cBankClass
                 Bank.Init(moSC)
-                Bank.Load(CInt(Val(oPayCheck.Fields(CType(3, ECHECKSFields)))), True)
+                Bank.Load(CInt(Val(oPayCheck.Fields(ECHECKSFields.CHECKS_fld_BANKSID))), True)
             End If
             sAreaCode = "CPS 01.3"
             Try
@@ -1028,7 +1028,7 @@ Module cEFTCommon
             sAreaCode = "CPS 04"
 
             ePrintFormat = oPayCheck.StaticEntryField(PYChecksStatic_Fields.PrintFormat)
-            If ePrintFormat = 29 Or ePrintFormat = 30 Then
+            If ePrintFormat = EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LBP001 Or ePrintFormat = EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LBP002 Then
                 'these formats can't be done, so print as a plain paper check
                 ePrintFormat = EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LBP003
             End If
@@ -1063,7 +1063,7 @@ Module cEFTCommon
             sAreaCode = "CPS 10"
             With oReportMeta
                 sAreaCode = "CPS 10.1"
-                .PeriodEndDate = oPayCheck.Fields(CType(55, ECHECKSFields))
+                .PeriodEndDate = oPayCheck.Fields(ECHECKSFields.CHECKS_fld_PERIODENDDATE)
                 sAreaCode = "CPS 10.2"
                 .PrepareForCheckProcessing(ePrintFormat, CType(4, Ebbrep_ProcessOptions))
                 sAreaCode = "CPS 10.3"
@@ -1081,7 +1081,7 @@ Module cEFTCommon
             Dim Ex_Opt As IBBCrystalExportOptions = oReportMeta.ExportOptions
             sFile = System.Windows.Forms.Application.CommonAppDataPath & "\" & oPayment.ID.ToString & ".PDF"
             Ex_Opt.ExportFileName = sFile
-            Ex_Opt.ExportFormat = 31 'CrystalExportFormat.PDFFormat
+            Ex_Opt.ExportFormat = CrystalExportFormat.PDFFormat
 
             sAreaCode = "CPS 16"
             Try
@@ -1106,13 +1106,13 @@ Module cEFTCommon
             sAreaCode = "CPS 21"
             oCPYName.Load(oCPYEmployee.Fields(NORLETEC.EPYEMPLOYEESFields.PYEMPLOYEES_fld_EMPLOYEESNAMEID))
             Dim sFYyear As String
-            If Not String.IsNullOrEmpty(oCPYName.Fields(CType(16, ENAMEFields))) Then
-                sFYyear = CDate(oCPYName.Fields(CType(16, ENAMEFields))).Year
+            If Not String.IsNullOrEmpty(oCPYName.Fields(ENAMEFields.NAME_fld_BIRTHDATE)) Then
+                sFYyear = CDate(oCPYName.Fields(ENAMEFields.NAME_fld_BIRTHDATE)).Year
             Else
                 sFYyear = "####"
             End If
-            If Not String.IsNullOrEmpty(oCPYName.Fields(CType(13, ENAMEFields))) Then
-                sFYyear = sFYyear & Microsoft.VisualBasic.Right(oCPYName.Fields(CType(13, ENAMEFields)).ToString, 4)
+            If Not String.IsNullOrEmpty(oCPYName.Fields(ENAMEFields.NAME_fld_SSN)) Then
+                sFYyear = sFYyear & Microsoft.VisualBasic.Right(oCPYName.Fields(ENAMEFields.NAME_fld_SSN).ToString, 4)
             Else
                 sFYyear = sFYyear & "####"
             End If
