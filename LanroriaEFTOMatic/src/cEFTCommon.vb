@@ -872,7 +872,7 @@ Module cEFTCommon
                     If CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_EFTSTATUS), True).ToUpper = sStatus.ToUpper Then
                         sEFTBankName = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_BANKNAME), True)
                         sEFTBankAccountNumber = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTNUMBER), True)
-                        sEFTBankAccountType = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTTYPE), True).ToString.ToLower
+                        sEFTBankAccountType = CNTS(oVendorBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTTYPE), True).ToLower
                         bReturn = True
                     End If
                 End With
@@ -994,7 +994,7 @@ Module cEFTCommon
             oPayCheck.Init(moSC)
             oPayCheck.Load(oPayment.ID)
             sAreaCode = "CPS 01.1"
-            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.BANKS_fld_BANKSID)) <> CDbl(Val(oPayCheck.Fields(ECHECKSFields.CHECKS_fld_BANKSID))) Then
+            If Bank Is Nothing OrElse Val(Bank.Fields(EBANKSFields.BANKS_fld_BANKSID)) <> Val(oPayCheck.Fields(ECHECKSFields.CHECKS_fld_BANKSID)) Then
                 If Bank IsNot Nothing Then
                     Bank.CloseDown()
                     cEFTCommon.CloseFEObject(Bank)

@@ -387,7 +387,7 @@ Public Class cEFTPayment
           sInvoiceDetail.Append("<TR>")
           ' Only invoice rows show the starting amount in the Invoice Amount column; other types
           ' show "N/A". The paid column shows the running balance, not oTrans.Amount.
-          sInvoiceDetail.Append(String.Concat("<TD>", oTrans.TransactionType, "&nbsp;", CStr(sTransactionNumber), "</TD>", "<TD>", CStr(CDate(oTrans.DetailDate)), "</TD>", "<TD>", CStr(sDescription), "</TD>", "<TD>", If(oTrans.TransactionType = "Invoice", sList, "N/A"), "</TD>", "<TD>", sDiscountAmount, "</TD>", "<TD>", sLastRunningTotal, "</TD>"))
+          sInvoiceDetail.Append(String.Concat("<TD>", oTrans.TransactionType, "&nbsp;", sTransactionNumber, "</TD>", "<TD>", CStr(oTrans.DetailDate), "</TD>", "<TD>", sDescription, "</TD>", "<TD>", If(oTrans.TransactionType = "Invoice", sList, "N/A"), "</TD>", "<TD>", sDiscountAmount, "</TD>", "<TD>", sLastRunningTotal, "</TD>"))
           sInvoiceDetail.Append("</TR>")
           ' Each detail row spans the first four of the six columns. The invoice loaded here is
           ' closed before the next transaction loads its own.
@@ -429,7 +429,7 @@ Public Class cEFTPayment
         Else 'Not HTML!
           ' Text rows show the transaction's own InvoiceAmount, DiscountAmount and Amount, with no
           ' running balance and no "N/A" substitution.
-          sInvoiceDetail.Append(oTrans.TransactionType & " " & oTrans.TransactionNumber & ", " & CStr(CDate(oTrans.DetailDate)) & ", " & oTrans.Description & ", " & FormatCurrency(oTrans.InvoiceAmount, 2, TriState.True, TriState.True, TriState.True) & ", " & FormatCurrency(oTrans.DiscountAmount, 2, TriState.True, TriState.True, TriState.True) & ", " & FormatCurrency(oTrans.Amount, 2, TriState.True, TriState.True, TriState.True) & vbNewLine)
+          sInvoiceDetail.Append(oTrans.TransactionType & " " & oTrans.TransactionNumber & ", " & CStr(oTrans.DetailDate) & ", " & oTrans.Description & ", " & FormatCurrency(oTrans.InvoiceAmount, 2, TriState.True, TriState.True, TriState.True) & ", " & FormatCurrency(oTrans.DiscountAmount, 2, TriState.True, TriState.True, TriState.True) & ", " & FormatCurrency(oTrans.Amount, 2, TriState.True, TriState.True, TriState.True) & vbNewLine)
           ' Text mode lists distributions only; bIncludeMiscEntries has no effect here.
           If bIncludeDistributions Then
             oInv = New CAPInvoice
