@@ -1105,21 +1105,21 @@ Module cEFTCommon
             oCPYName.init(moSC, oCPYEmployee, 0)
             sAreaCode = "CPS 21"
             oCPYName.Load(oCPYEmployee.Fields(NORLETEC.EPYEMPLOYEESFields.PYEMPLOYEES_fld_EMPLOYEESNAMEID))
-            Dim sFYyear As String
+            Dim sPdfPassword As String
             If Not String.IsNullOrEmpty(oCPYName.Fields(ENAMEFields.NAME_fld_BIRTHDATE)) Then
-                sFYyear = CDate(oCPYName.Fields(ENAMEFields.NAME_fld_BIRTHDATE)).Year
+                sPdfPassword = CDate(oCPYName.Fields(ENAMEFields.NAME_fld_BIRTHDATE)).Year
             Else
-                sFYyear = "####"
+                sPdfPassword = "####"
             End If
             If Not String.IsNullOrEmpty(oCPYName.Fields(ENAMEFields.NAME_fld_SSN)) Then
-                sFYyear = sFYyear & Microsoft.VisualBasic.Right(oCPYName.Fields(ENAMEFields.NAME_fld_SSN).ToString, 4)
+                sPdfPassword = sPdfPassword & Microsoft.VisualBasic.Right(oCPYName.Fields(ENAMEFields.NAME_fld_SSN).ToString, 4)
             Else
-                sFYyear = sFYyear & "####"
+                sPdfPassword = sPdfPassword & "####"
             End If
 
             oCPYName.CloseDown()
             oCPYEmployee.CloseDown()
-            AddPDFBackground(ePrintFormat, sFile, sFYyear, bPassword)
+            AddPDFBackground(ePrintFormat, sFile, sPdfPassword, bPassword)
 
             Return sFile
         Catch ex As Exception
