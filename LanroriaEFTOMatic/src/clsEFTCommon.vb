@@ -328,7 +328,7 @@ Public Class cEFTPayment
     Get
       Dim sInvoiceDetail As StringBuilder = New StringBuilder
       Dim bFirst As Boolean = True
-      Dim sList As String = ""
+      Dim sOpeningBalance As String = ""
       Dim curInvAmount As Decimal
       Dim curRunningTotal As Decimal
       Dim curPayAmount As Decimal
@@ -362,16 +362,16 @@ Public Class cEFTPayment
         ' it carry on from the previous row's balance.
         If oTrans.TransactionType = "Invoice" Then bFirst = True
         If bFirst Then
-          sList = FormatCurrency(oTrans.InvoiceAmount, 2, TriState.True, TriState.True, TriState.True)
+          sOpeningBalance = FormatCurrency(oTrans.InvoiceAmount, 2, TriState.True, TriState.True, TriState.True)
           bFirst = False
         Else
-          sList = sLastRunningTotal
+          sOpeningBalance = sLastRunningTotal
         End If
         ' Example: an invoice of 100.00 with a 2.00 discount shows a balance of $98.00. A
         ' following credit memo of 10.00 with no discount shows $88.00. This arithmetic runs on
         ' FormatCurrency strings, which VB converts back to numbers under the current culture.
         sDiscountAmount = FormatCurrency(oTrans.DiscountAmount, 2, TriState.True, TriState.True, TriState.True)
-        sLastRunningTotal = FormatCurrency(sList - sDiscountAmount, 2, TriState.True, TriState.True, TriState.True)
+        sLastRunningTotal = FormatCurrency(sOpeningBalance - sDiscountAmount, 2, TriState.True, TriState.True, TriState.True)
         ' For a credit memo, its Amount fills the Discount/Credit column and is taken off the
         ' balance. Credit memo amounts are left out of the Amount Paid total.
         If oTrans.TransactionType = "Credit Memo" Then
@@ -387,7 +387,7 @@ Public Class cEFTPayment
           sInvoiceDetail.Append("<TR>")
           ' Only invoice rows show the starting amount in the Invoice Amount column; other types
           ' show "N/A". The paid column shows the running balance, not oTrans.Amount.
-          sInvoiceDetail.Append(String.Concat("<TD>", oTrans.TransactionType, "&nbsp;", sTransactionNumber, "</TD>", "<TD>", CStr(oTrans.DetailDate), "</TD>", "<TD>", sDescription, "</TD>", "<TD>", If(oTrans.TransactionType = "Invoice", sList, "N/A"), "</TD>", "<TD>", sDiscountAmount, "</TD>", "<TD>", sLastRunningTotal, "</TD>"))
+          sInvoiceDetail.Append(String.Concat("<TD>", oTrans.TransactionType, "&nbsp;", sTransactionNumber, "</TD>", "<TD>", CStr(oTrans.DetailDate), "</TD>", "<TD>", sDescription, "</TD>", "<TD>", If(oTrans.TransactionType = "Invoice", sOpeningBalance, "N/A"), "</TD>", "<TD>", sDiscountAmount, "</TD>", "<TD>", sLastRunningTotal, "</TD>"))
           sInvoiceDetail.Append("</TR>")
           ' Each detail row spans the first four of the six columns. The invoice loaded here is
           ' closed before the next transaction loads its own.
