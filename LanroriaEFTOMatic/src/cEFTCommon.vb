@@ -32,10 +32,10 @@ Module cEFTCommon
     Public Sub SaveSettings()
 
         'A serializable object containing necessary settings
-        Dim eSettings As New cEFTSettings()
+        Dim oSettings As New cEFTSettings()
 
         'Serialize the settings
-        Dim strXml As String = cEFTCommon.SerializeObject(eSettings)
+        Dim strXml As String = cEFTCommon.SerializeObject(oSettings)
 
         'Save the serialized settings to the FE Database
         SetFEDBTextStreamText(cEFTSettings.TEXTSTREAM_SETTINGS_KEY, strXml)
@@ -53,16 +53,16 @@ Module cEFTCommon
             sAreaCode = sModName & "_02"
 
             ' Build the Settings Object
-            Dim cXml As String =
+            Dim sXml As String =
                 GetFEDBTextStreamText(cEFTSettings.TEXTSTREAM_SETTINGS_KEY)
 
             sAreaCode = sModName & "_03"
 
-            If cXml IsNot Nothing AndAlso cXml.Length > 0 Then
+            If sXml IsNot Nothing AndAlso sXml.Length > 0 Then
 
                 sAreaCode = sModName & "_04"
 
-                Dim objStringReader As New System.IO.StringReader(cXml)
+                Dim objStringReader As New System.IO.StringReader(sXml)
 
                 sAreaCode = sModName & "_05"
 
@@ -915,8 +915,8 @@ Module cEFTCommon
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LPP001.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LPP001.pdf")
                 Else
-                    Dim m_MemoryStream As New System.IO.MemoryStream(My.Resources.EFTPYUS1LPP001)
-                    my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
+                    Dim oMemoryStream As New System.IO.MemoryStream(My.Resources.EFTPYUS1LPP001)
+                    my_background = PdfSharp.Drawing.XPdfForm.FromStream(oMemoryStream)
                 End If
                 bIsFilled = True
             Case EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LBP003
@@ -930,8 +930,8 @@ Module cEFTCommon
                 If System.IO.File.Exists(sPath & "\EFTPYUS1LPP002.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\EFTPYUS1LPP002.pdf")
                 Else
-                    Dim m_MemoryStream As New System.IO.MemoryStream(My.Resources.EFTPYUS1LPP002)
-                    my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
+                    Dim oMemoryStream As New System.IO.MemoryStream(My.Resources.EFTPYUS1LPP002)
+                    my_background = PdfSharp.Drawing.XPdfForm.FromStream(oMemoryStream)
                 End If
                 bIsFilled = True
             Case EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LAF001, EST_PaymentFormat.staticentry_PaymentFormat_EFTPYUS1LAF002, EST_PaymentFormat.staticentry_PaymentFormat_CHKPYUS1LBP003
@@ -945,8 +945,8 @@ Module cEFTCommon
                 If System.IO.File.Exists(sPath & "\1099MISC.pdf") Then
                     my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\1099MISC.pdf")
                 Else
-                    Dim m_MemoryStream As New System.IO.MemoryStream(My.Resources._1099MISC)
-                    my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
+                    Dim oMemoryStream As New System.IO.MemoryStream(My.Resources._1099MISC)
+                    my_background = PdfSharp.Drawing.XPdfForm.FromStream(oMemoryStream)
                 End If
                 bIsFilled = True
             Case EST_PaymentFormat.ePayBlankCheckVoucher89316
@@ -954,8 +954,8 @@ Module cEFTCommon
                     If System.IO.File.Exists(sPath & "\PURCHASEORDER.pdf") Then
                         my_background = PdfSharp.Drawing.XPdfForm.FromFile(sPath & "\PURCHASEORDER.pdf")
                     Else
-                        Dim m_MemoryStream As New System.IO.MemoryStream(My.Resources.PURCHASEORDER)
-                        my_background = PdfSharp.Drawing.XPdfForm.FromStream(m_MemoryStream)
+                        Dim oMemoryStream As New System.IO.MemoryStream(My.Resources.PURCHASEORDER)
+                        my_background = PdfSharp.Drawing.XPdfForm.FromStream(oMemoryStream)
                     End If
                     bIsFilled = True
                 Else

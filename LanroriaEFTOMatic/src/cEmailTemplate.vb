@@ -19,15 +19,15 @@ Public Class cEmailTemplate
     ''' filled, and the Finally block still closes the stream collection.
     ''' </summary>
     Public Shared Sub RefreshTemplateSettings()
-        Dim moTexts As CDBTextStreams = Nothing
+        Dim oTexts As CDBTextStreams = Nothing
         Dim sPrefix As String = ""
         Dim sName As String = String.Empty
         Try
             cEFTSettings.EMAIL_PY_Templates.Clear()
             cEFTSettings.EMAIL_AP_Templates.Clear()
 
-            moTexts = New CDBTextStreams
-            moTexts.Init(cEFTCommon.moSC)
+            oTexts = New CDBTextStreams
+            oTexts.Init(cEFTCommon.moSC)
 
             ' Pass 1 loads payroll templates, pass 2 accounts payable.
             For i As Integer = 1 To 2
@@ -48,11 +48,11 @@ Public Class cEmailTemplate
                     ' gives "EFT_EmailTemplate_AP_42". GetFreeTextStreamID must build keys the
                     ' same way or the slots will not line up.
                     Dim sKey As String = sPrefix + IIf(j.ToString.Length = 1, "0", String.Empty).ToString + j.ToString
-                    If moTexts.Exists(sKey) Then
+                    If oTexts.Exists(sKey) Then
                         Dim oTextStream As CDBTextStream = Nothing
                         Dim sContents As String = String.Empty
 
-                        oTextStream = moTexts.OpenStream(sKey)
+                        oTextStream = oTexts.OpenStream(sKey)
                         sContents = oTextStream.ReadAll
                         ' The stream is read completely and closed before deserializing, so a
                         ' parse failure leaves no open stream.
@@ -84,8 +84,8 @@ Public Class cEmailTemplate
             Next
 
         Finally
-            If Not moTexts Is Nothing Then moTexts.CloseDown()
-            cEFTCommon.CloseFEObject(moTexts)
+            If Not oTexts Is Nothing Then oTexts.CloseDown()
+            cEFTCommon.CloseFEObject(oTexts)
         End Try
     End Sub
 
@@ -95,7 +95,7 @@ Public Class cEmailTemplate
     ''' Nothing is reserved: two calls before a stream is written return the same key.
     ''' </summary>
     Public Shared Function GetFreeTextStreamID(ByVal iSystem As EEltelixSystems) As String
-        Dim moTexts As CDBTextStreams = Nothing
+        Dim oTexts As CDBTextStreams = Nothing
         Dim sPrefix As String = ""
         Dim sName As String = String.Empty
         Try
@@ -114,12 +114,12 @@ Public Class cEmailTemplate
                     Throw New Exception("Email templates are not supported for the specified system: '" + iSystem.ToString + "'.")
             End Select
 
-            moTexts = New CDBTextStreams
-            moTexts.Init(cEFTCommon.moSC)
+            oTexts = New CDBTextStreams
+            oTexts.Init(cEFTCommon.moSC)
 
             For i As Integer = 0 To 99
                 Dim sKey As String = sPrefix + IIf(i.ToString.Length = 1, "0", String.Empty).ToString + i.ToString
-                If Not moTexts.Exists(sKey) Then
+                If Not oTexts.Exists(sKey) Then
                     Return sKey
                 End If
             Next
@@ -127,8 +127,8 @@ Public Class cEmailTemplate
             Throw New Exception("You have used the maximum amount of " + sName + " email templates allowed.")
 
         Finally
-            If Not moTexts Is Nothing Then moTexts.CloseDown()
-            cEFTCommon.CloseFEObject(moTexts)
+            If Not oTexts Is Nothing Then oTexts.CloseDown()
+            cEFTCommon.CloseFEObject(oTexts)
         End Try
     End Function
 
