@@ -15,14 +15,14 @@ Public Class frmConfig
     Private Sub SetValuesFromSettings()
 
         'Get a standard list of contact phone types
-        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboEmailContactType, 8, cEFTSettings.ContactPhoneTypeID_Email, False, False, False)
+        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboEmailContactType, ECodeTableNumbers.ctnumPhoneType, cEFTSettings.ContactPhoneTypeID_Email, False, False, False)
         ' The vendor, 1099 and PO action lists all come from table 134, each preselecting its own
         ' saved ID. The employee list uses table 117.
-        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboActionType_Vendor, 134, cEFTSettings.VendorActionTypeID, False, True, False)
-        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboActionType_Employee, 117, cEFTSettings.EmployeeActionTypeID, False, True, False)
-        cEFTCommonUI.LoadListControlWithFETableValues(Me.cbo1099Action, 134, cEFTSettings.Vendor1099ActionTypeID, False, True, False)
-        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboPOAction, 134, cEFTSettings.VendorPOActionTypeID, False, True, False)
-        cEFTCommonUI.LoadListControlWithFEQueries(Me.cboPreNoteVendorQuery, CType(4, EEltelixSystems), CType(36, bbQueryTypes), Int32.MinValue, False)
+        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboActionType_Vendor, ECodeTableNumbers.ctnumAPActionType, cEFTSettings.VendorActionTypeID, False, True, False)
+        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboActionType_Employee, ECodeTableNumbers.ctnumPYActionType, cEFTSettings.EmployeeActionTypeID, False, True, False)
+        cEFTCommonUI.LoadListControlWithFETableValues(Me.cbo1099Action, ECodeTableNumbers.ctnumAPActionType, cEFTSettings.Vendor1099ActionTypeID, False, True, False)
+        cEFTCommonUI.LoadListControlWithFETableValues(Me.cboPOAction, ECodeTableNumbers.ctnumAPActionType, cEFTSettings.VendorPOActionTypeID, False, True, False)
+        cEFTCommonUI.LoadListControlWithFEQueries(Me.cboPreNoteVendorQuery, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, Int32.MinValue, False)
 
         Me.chkExcludeAlreadyNotified.Checked = cEFTSettings.ExcludeAlreadyAnnouncedPayments
         Me.chkIncludeBankDrafts.Checked = cEFTSettings.IncludeBankDrafts
@@ -63,9 +63,9 @@ Public Class frmConfig
     ''' only the PY list, matching the System values given to new templates. The lists hold
     ''' cEmailTemplate objects, which the edit and delete code casts back.
     ''' </summary>
-    Private Sub ReloadEmailTemplates(Optional ByVal iSystem As EEltelixSystems = CType(32767, EEltelixSystems))
+    Private Sub ReloadEmailTemplates(Optional ByVal iSystem As EEltelixSystems = EEltelixSystems.bbEltelix_All_System)
 
-        If iSystem = CType(32767, EEltelixSystems) OrElse iSystem = CType(4, EEltelixSystems) Then
+        If iSystem = EEltelixSystems.bbEltelix_All_System OrElse iSystem = EEltelixSystems.bbEltelix_AP_System Then
             lstEmailTemplates_AP.Items.Clear()
             lstEmailTemplates_AP.DisplayMember = "Name"
             lstEmailTemplates_AP.ValueMember = "TextStreamID"
@@ -78,7 +78,7 @@ Public Class frmConfig
         End If
 
 
-        If iSystem = CType(32767, EEltelixSystems) OrElse iSystem = CType(64, EEltelixSystems) Then
+        If iSystem = EEltelixSystems.bbEltelix_All_System OrElse iSystem = EEltelixSystems.bbEltelix_PY_System Then
             lstEmailTemplates_PY.Items.Clear()
             lstEmailTemplates_PY.DisplayMember = "Name"
             lstEmailTemplates_PY.ValueMember = "TextStreamID"
@@ -220,7 +220,7 @@ Public Class frmConfig
         Dim oTemplate As New cEmailTemplate
         ' New AP templates start as HTML and are tagged with the AP System value, so the reload
         ' below picks them up in the AP list.
-        oTemplate.System = CType(4, EEltelixSystems)
+        oTemplate.System = EEltelixSystems.bbEltelix_AP_System
         oTemplate.HTMLFormat = True
 
         Dim frmEdit As New frmTemplate
@@ -232,7 +232,7 @@ Public Class frmConfig
             ' The list is rebuilt only after the editor returns OK. A cancelled edit leaves it as
             ' it was.
             cEmailTemplate.RefreshTemplateSettings()
-            ReloadEmailTemplates(CType(4, EEltelixSystems))
+            ReloadEmailTemplates(EEltelixSystems.bbEltelix_AP_System)
         End If
 
         frmEdit = Nothing
@@ -268,7 +268,7 @@ Public Class frmConfig
 
                 If frmEdit.DialogResult = Windows.Forms.DialogResult.OK Then
                     cEmailTemplate.RefreshTemplateSettings()
-                    ReloadEmailTemplates(CType(4, EEltelixSystems))
+                    ReloadEmailTemplates(EEltelixSystems.bbEltelix_AP_System)
                 End If
 
                 frmEdit = Nothing
@@ -300,7 +300,7 @@ Public Class frmConfig
                 ' so the removed entry disappears.
                 cEFTCommon.DeleteFEDBTextStreamText(oTemplate.TextStreamID)
                 cEmailTemplate.RefreshTemplateSettings()
-                ReloadEmailTemplates(CType(4, EEltelixSystems))
+                ReloadEmailTemplates(EEltelixSystems.bbEltelix_AP_System)
             End If
         End If
     End Sub
@@ -310,7 +310,7 @@ Public Class frmConfig
         Dim oTemplate As New cEmailTemplate
         ' New PY templates start as HTML and are tagged with the PY System value, so the reload
         ' below picks them up in the PY list.
-        oTemplate.System = CType(64, EEltelixSystems)
+        oTemplate.System = EEltelixSystems.bbEltelix_PY_System
         oTemplate.HTMLFormat = True
 
         Dim frmEdit As New frmTemplate
@@ -320,7 +320,7 @@ Public Class frmConfig
 
         If frmEdit.DialogResult = Windows.Forms.DialogResult.OK Then
             cEmailTemplate.RefreshTemplateSettings()
-            ReloadEmailTemplates(CType(64, EEltelixSystems))
+            ReloadEmailTemplates(EEltelixSystems.bbEltelix_PY_System)
         End If
 
         frmEdit = Nothing
@@ -354,7 +354,7 @@ Public Class frmConfig
 
                 If frmEdit.DialogResult = Windows.Forms.DialogResult.OK Then
                     cEmailTemplate.RefreshTemplateSettings()
-                    ReloadEmailTemplates(CType(64, EEltelixSystems))
+                    ReloadEmailTemplates(EEltelixSystems.bbEltelix_PY_System)
                 End If
 
                 frmEdit = Nothing
@@ -384,7 +384,7 @@ Public Class frmConfig
 
                 cEFTCommon.DeleteFEDBTextStreamText(oTemplate.TextStreamID)
                 cEmailTemplate.RefreshTemplateSettings()
-                ReloadEmailTemplates(CType(64, EEltelixSystems))
+                ReloadEmailTemplates(EEltelixSystems.bbEltelix_PY_System)
             End If
         End If
     End Sub
@@ -450,7 +450,7 @@ Public Class frmConfig
             oTemplate.TextStreamID = "EFT_EmailTemplate_VendorPreNote"
             oTemplate.HTMLFormat = True
             oTemplate.Name = "Vendor Pre-notification"
-            oTemplate.System = CType(131072, EEltelixSystems)
+            oTemplate.System = EEltelixSystems.bbEltelix_FAWEBAO_System
             cEFTSettings.EMAIL_PreNoteTemplate = oTemplate
         End If
         frmTemplate.Init(cEFTSettings.EMAIL_PreNoteTemplate)
