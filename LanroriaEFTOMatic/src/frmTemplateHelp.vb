@@ -77,7 +77,7 @@ Public Class frmTemplateHelp
                 SystemArray = SB_Text.Split(ControlChars.Cr)
                 MsgBox("Student billing Mail Merge is not yet implemented.")
                 Me.Close()
-            Case 131072
+            Case EEltelixSystems.bbEltelix_FAWEBAO_System
                 SystemText = "Vendor Pre-note Mail Merge"
                 SystemArray = PreNote_Text.Split(ControlChars.Cr)
             Case Else

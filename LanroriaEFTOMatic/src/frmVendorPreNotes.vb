@@ -266,7 +266,7 @@ Public Class frmVendorPreNotes
     Private Sub PreviewEmail()
         Dim Preview As New frmPreview
         Try
-            Preview.Init(dgvVendors, CType(131072, EEltelixSystems), "")
+            Preview.Init(dgvVendors, EEltelixSystems.bbEltelix_FAWEBAO_System, "")
             Preview.ShowDialog(Me)
         Catch oEx As Exception
 
