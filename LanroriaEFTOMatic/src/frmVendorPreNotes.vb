@@ -113,31 +113,31 @@ Public Class frmVendorPreNotes
 
                     'Must be loaded so we can check it
                     sLastSQL = "VPN_LG_11"
-                    oP.VendorName = cEFTCommon.CNTS(.Fields(37), True)
+                    oP.VendorName = cEFTCommon.CNTS(.Fields(EAPVENDORSFields.APVENDORS_fld_VENDORNAME), True)
 
                     sLastSQL = "VPN_LG_12"
-                    oP.VendorCode = cEFTCommon.CNTS(.Fields(14), True)
+                    oP.VendorCode = cEFTCommon.CNTS(.Fields(EAPVENDORSFields.APVENDORS_fld_USERDEFINEDID), True)
 
                     'find if vendor has an EFT bank record for pre-note
                     sLastSQL = "VPN_LG_13"
                     For Each voBank In .EFTBanks
                         sLastSQL = "VPN_LG_14"
                         ' Compared upper-cased, so the case of the status text does not matter.
-                        If voBank.Fields(8).ToString.ToUpper = "PRE-NOTE" Then
+                        If voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_EFTSTATUS).ToString.ToUpper = "PRE-NOTE" Then
 
                             sLastSQL = "VPN_LG_15"
-                            oP.BankID = voBank.Fields(1)
+                            oP.BankID = voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_EFTBANKSID)
 
                             sLastSQL = "VPN_LG_16"
-                            oP.BankName = cEFTCommon.CNTS(voBank.Fields(3), True)
+                            oP.BankName = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_BANKNAME), True)
                             sLastSQL = "VPN_LG_17"
-                            oP.AccountNumber = cEFTCommon.CNTS(voBank.Fields(5), True)
+                            oP.AccountNumber = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTNUMBER), True)
 
                             sLastSQL = "VPN_LG_18"
-                            oP.AccountType = cEFTCommon.CNTS(voBank.Fields(4), True)
+                            oP.AccountType = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTTYPE), True)
 
                             sLastSQL = "VPN_LG_19"
-                            oP.RoutingNumber = cEFTCommon.CNTS(voBank.Fields(6), True)
+                            oP.RoutingNumber = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ROUTINGNUMBER), True)
 
                             sLastSQL = "VPN_LG_20"
                             Exit For    'only one bank per vendor for pre-note
@@ -153,10 +153,10 @@ Public Class frmVendorPreNotes
                         'valid bank for pre-note; add to vendor list
 
                         sLastSQL = "VPN_LG_23"
-                        oP.VendorCode = .Fields(14)
+                        oP.VendorCode = .Fields(EAPVENDORSFields.APVENDORS_fld_USERDEFINEDID)
 
                         sLastSQL = "VPN_LG_24"
-                        oP.ContactEmail = cEFTCommon.GetContactEmails(oV, CInt(oV.Contacts.PrimaryContact.Fields(1)), oP.ContactName, _
+                        oP.ContactEmail = cEFTCommon.GetContactEmails(oV, CInt(oV.Contacts.PrimaryContact.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_AP7VENDORCONTACTSID)), oP.ContactName, _
                                                                         "", "", "", oP.AddressBlock, oP.AddressCity, oP.AddressState, _
                                                                         oP.AddressZIP, True, "")
                         sLastSQL = "VPN_LG_25"
