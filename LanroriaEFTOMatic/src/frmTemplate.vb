@@ -28,7 +28,7 @@ Public Class frmTemplate
     ''' -------------------------------------------------------------------------------------------
     Private Sub frmTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim bMarker As Boolean = False
+        Dim bLoadingEditor As Boolean = False
         Try
             ' Closing from Load with Cancel tells the caller nothing was edited.
             If (moEmailTemplate Is Nothing) Then
@@ -50,7 +50,7 @@ Public Class frmTemplate
             txtSubject.Text = moEmailTemplate.Subject
             txtTemplateName.Text = moEmailTemplate.Name
 
-            bMarker = False
+            bLoadingEditor = False
 
 
             Me.PositionBannerCover()
@@ -60,7 +60,7 @@ Public Class frmTemplate
             Me.HTMLEditor1.Value = moEmailTemplate.Body
 
         Catch exc As System.Exception
-            If bMarker Then
+            If bLoadingEditor Then
                 MsgBox("Error loading email WYSIWYG editor: '" & exc.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
             Else
                 MsgBox("Error loading email template form: '" & exc.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
