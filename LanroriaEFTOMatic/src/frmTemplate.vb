@@ -145,8 +145,7 @@ Public Class frmTemplate
             End If
 
             ' The whole template object is serialized and stored, not just the body.
-            Dim SerializedTemplate As String = cEFTCommon.SerializeObject(moEmailTemplate)
-            cEFTCommon.SetFEDBTextStreamText(moEmailTemplate.TextStreamID, SerializedTemplate)
+            cEFTCommon.SetFEDBTextStreamText(moEmailTemplate.TextStreamID, cEFTCommon.SerializeObject(moEmailTemplate))
         End If
 
         Me.DialogResult = DialogResult.OK
