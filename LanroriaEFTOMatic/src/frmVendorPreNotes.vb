@@ -240,7 +240,6 @@ Public Class frmVendorPreNotes
 
     Private Sub moDGVMenu_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles moDGVMenu.ItemClicked
         Dim oP As cPreNoteVendor
-        Dim sName As String
 
         moDGVMenu.Hide()
 
@@ -248,9 +247,8 @@ Public Class frmVendorPreNotes
 
         Try
             oP = CType(Me.dgvVendors.Rows(Me.moCurrentGridCell.RowIndex).DataBoundItem, cPreNoteVendor)
-            sName = e.ClickedItem.Name
 
-            Select Case sName
+            Select Case e.ClickedItem.Name
                 Case "mnuPreview"
                     PreviewEmail()
                 Case "mnuExport"
