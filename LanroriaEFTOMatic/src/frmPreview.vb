@@ -19,7 +19,7 @@ Public Class frmPreview
     Private Sub frmPreview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         LoadPreview()
-        setVCRButtons()
+        SetVCRButtons()
     End Sub
 
     Private Sub SetVCRButtons()
