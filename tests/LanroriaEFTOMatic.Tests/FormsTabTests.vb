@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports PdfSharp.Pdf.IO
 
 ''' <summary>
-''' Job 12: the 1099 and purchase-order forms tab.
+''' The 1099 and purchase-order forms tab.
 ''' </summary>
 Public Class FormsTabTests
     Implements IDisposable

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 16: vendor pre-notes, opened from the settings with a pre-note vendor query.
+''' Vendor pre-notes, opened from the settings with a pre-note vendor query.
 ''' </summary>
 Public Class PreNoteTests
     Implements IDisposable

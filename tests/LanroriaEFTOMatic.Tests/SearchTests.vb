@@ -2,9 +2,8 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 3, 4, 5 (payment search by date range, check number and query) and 8, 9, 10, 11 (the payment
-''' grid's menu: reset the notice-sent status, set a contact's e-mail, view records and the pay stub,
-''' export the grid).
+''' The payment search by date range, check number and query, and the payment grid's menu: reset
+''' the notice-sent status, set a contact's e-mail, view records and the pay stub, export the grid.
 ''' </summary>
 Public Class SearchTests
     Implements IDisposable

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>
-''' Jobs 6 and 7: the e-mail of a payment previewed, and the notifications sent through SMTP.
+''' The e-mail of a payment previewed, and the notifications sent through SMTP.
 ''' </summary>
 Public Class SendTests
     Implements IDisposable

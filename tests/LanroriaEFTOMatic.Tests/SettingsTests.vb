@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 13, 14 and 15: the settings screen saves to the host's text stream and sends test e-mails,
+''' The settings screen saves to the host's text stream and sends test e-mails,
 ''' e-mail templates are added, edited and deleted, and vendors are converted to EFT.
 ''' </summary>
 Public Class SettingsTests

@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Jobs 1 and 2: the host loads the plug-in, and its main window opens on the host's data.
+''' The host loads the plug-in, and its main window opens on the host's data.
 ''' </summary>
 Public Class StartTests
     Implements IDisposable
