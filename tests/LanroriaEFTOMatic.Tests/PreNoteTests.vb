@@ -19,8 +19,8 @@ Public Class PreNoteTests
         Dim ds As DataSet = TestData.Empty()
         TestData.AddRow(ds, "Session", "UserID", 7, "UserName", "Clerk", "IsSupervisor", True, "DatabaseName", "Test Org")
         TestData.AddRow(ds, "GeneralInfo", "SERIALNUMBER", "TEST-0042", "INSTALLEDPRODUCTS", AP)
-        TestData.AddRow(ds, "Queries", "QUERIES7ID", QUERY, "SYSTEMMASK", AP, "NAME", "New EFT vendors", "TYPE", 36, "HIDDEN", False)
-        TestData.AddRow(ds, "Queries", "QUERIES7ID", QUERY_NO_EMAIL, "SYSTEMMASK", AP, "NAME", "Freight", "TYPE", 36, "HIDDEN", False)
+        TestData.AddRow(ds, "Queries", "QUERIES7ID", QUERY, "SYSTEMMASK", AP, "NAME", "New EFT vendors", "TYPE", bbQueryTypes.QTYPE_APVENDORS, "HIDDEN", False)
+        TestData.AddRow(ds, "Queries", "QUERIES7ID", QUERY_NO_EMAIL, "SYSTEMMASK", AP, "NAME", "Freight", "TYPE", bbQueryTypes.QTYPE_APVENDORS, "HIDDEN", False)
         For Each v In {(1, "Acme Supply", "Ann Lee"), (2, "Birch Paper", "Bo Park"), (3, "Cole Freight", "Cy Moss"), (4, "Dale Freight", "Di Ray")}
             TestData.AddRow(ds, "AP7Vendors", "AP7VENDORSID", v.Item1, "USERDEFINEDID", "V" & v.Item1, "VENDORNAME", v.Item2)
             TestData.AddRow(ds, "AP7VendorContacts", "AP7VENDORCONTACTSID", v.Item1, "AP7VENDORSID", v.Item1, "ISPRIMARY", True,

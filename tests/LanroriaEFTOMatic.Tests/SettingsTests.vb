@@ -23,7 +23,7 @@ Public Class SettingsTests
         TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 3, "CODETABLESID", 8, "LONGDESCRIPTION", "Email", "ACTIVE", True)
         TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 11, "CODETABLESID", 134, "LONGDESCRIPTION", "Email sent", "ACTIVE", True)
         TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 21, "CODETABLESID", 117, "LONGDESCRIPTION", "Pay stub e-mailed", "ACTIVE", True)
-        TestData.AddRow(ds, "Queries", "QUERIES7ID", 31, "SYSTEMMASK", AP, "NAME", "New EFT vendors", "TYPE", 36, "HIDDEN", False)
+        TestData.AddRow(ds, "Queries", "QUERIES7ID", 31, "SYSTEMMASK", AP, "NAME", "New EFT vendors", "TYPE", bbQueryTypes.QTYPE_APVENDORS, "HIDDEN", False)
         TestData.AddRow(ds, "TextStreams", "NAME", cEFTSettings.TEXTSTREAM_SETTINGS_KEY, "TEXT",
                         "<cEFTSettings><zAcceptedEULAUsers1>|7</zAcceptedEULAUsers1><zRestrictNonAdminUsers>" &
                         bRestricted.ToString.ToLower & "</zRestrictNonAdminUsers></cEFTSettings>")
