@@ -20,8 +20,8 @@ Public Class SendTests
         TestData.AddRow(ds, "Session", "UserID", 7, "UserName", "Clerk", "IsSupervisor", True, "DatabaseName", "Test Org")
         TestData.AddRow(ds, "GeneralInfo", "SERIALNUMBER", "TEST-0042", "INSTALLEDPRODUCTS", AP)
         TestData.AddRow(ds, "Banks", "BANKSID", 5, "ACCOUNTNAME", "Operating", "DESCRIPTION", "Main checking")
-        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 3, "CODETABLESID", 8, "LONGDESCRIPTION", "Email", "ACTIVE", True)
-        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 11, "CODETABLESID", 134, "LONGDESCRIPTION", "Email sent", "ACTIVE", True)
+        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 3, "CODETABLESID", ECodeTableNumbers.ctnumPhoneType, "LONGDESCRIPTION", "Email", "ACTIVE", True)
+        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 11, "CODETABLESID", ECodeTableNumbers.ctnumAPActionType, "LONGDESCRIPTION", "Email sent", "ACTIVE", True)
         For Each v In {New With {.ID = 1, .Code = "ACME01", .Name = "Acme Office Supply", .Contact = "Jane Smith", .Mail = "jane@example.com", .Acct = "111122223333", .Amount = 1250D},
                        New With {.ID = 2, .Code = "BLUE01", .Name = "Blue River Printing", .Contact = "Robert Brown", .Mail = "robert@example.com", .Acct = "444455556666", .Amount = 480.5D}}
             TestData.AddRow(ds, "AP7Vendors", "AP7VENDORSID", v.ID, "USERDEFINEDID", v.Code, "VENDORNAME", v.Name, "STATUS", 1)

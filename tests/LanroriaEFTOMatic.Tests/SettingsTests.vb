@@ -19,10 +19,10 @@ Public Class SettingsTests
         Dim ds As DataSet = TestData.Empty()
         TestData.AddRow(ds, "Session", "UserID", USER_ID, "UserName", "Clerk", "IsSupervisor", bSupervisor, "DatabaseName", "Test Org")
         TestData.AddRow(ds, "GeneralInfo", "SERIALNUMBER", "TEST-0042", "INSTALLEDPRODUCTS", AP Or PY)
-        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 1, "CODETABLESID", 8, "LONGDESCRIPTION", "Phone", "ACTIVE", True)
-        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 3, "CODETABLESID", 8, "LONGDESCRIPTION", "Email", "ACTIVE", True)
-        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 11, "CODETABLESID", 134, "LONGDESCRIPTION", "Email sent", "ACTIVE", True)
-        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 21, "CODETABLESID", 117, "LONGDESCRIPTION", "Pay stub e-mailed", "ACTIVE", True)
+        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 1, "CODETABLESID", ECodeTableNumbers.ctnumPhoneType, "LONGDESCRIPTION", "Phone", "ACTIVE", True)
+        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 3, "CODETABLESID", ECodeTableNumbers.ctnumPhoneType, "LONGDESCRIPTION", "Email", "ACTIVE", True)
+        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 11, "CODETABLESID", ECodeTableNumbers.ctnumAPActionType, "LONGDESCRIPTION", "Email sent", "ACTIVE", True)
+        TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 21, "CODETABLESID", ECodeTableNumbers.ctnumPYActionType, "LONGDESCRIPTION", "Pay stub e-mailed", "ACTIVE", True)
         TestData.AddRow(ds, "Queries", "QUERIES7ID", 31, "SYSTEMMASK", AP, "NAME", "New EFT vendors", "TYPE", bbQueryTypes.QTYPE_APVENDORS, "HIDDEN", False)
         TestData.AddRow(ds, "TextStreams", "NAME", cEFTSettings.TEXTSTREAM_SETTINGS_KEY, "TEXT",
                         "<cEFTSettings><zAcceptedEULAUsers1>|7</zAcceptedEULAUsers1><zRestrictNonAdminUsers>" &
