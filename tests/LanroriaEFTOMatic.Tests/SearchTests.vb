@@ -30,12 +30,12 @@ Public Class SearchTests
         TestData.AddRow(ds, "Phones", "PHONESID", 2, "PARENTID", 41, "PHONETYPE", "Phone", "NUM", "555-0100")
         TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", 1, "AP7VENDORSID", 40, "BANKNAME", "Acme Bank", "EFTSTATUS", 1)
         TestData.AddRow(ds, "AP7Invoices", "AP7INVOICESID", 50, "AP7VENDORSID", 40, "AP7VENDORCONTACTSID", 41, "INVOICEAMOUNT", 300D)
-        AddCheck(ds, 101, 5, AP, 8, 1001, #3/4/2024#, Nothing)
-        AddCheck(ds, 102, 5, AP, 16, 1002, #3/5/2024#, Nothing)
-        AddCheck(ds, 103, 5, AP, 8, 1003, #3/6/2024#, "Paid" & SENT)
-        AddCheck(ds, 104, 3, AP, 8, 1004, #3/5/2024#, Nothing)
-        AddCheck(ds, 105, 5, AP, 8, 1005, #4/20/2024#, SENT)
-        AddCheck(ds, 201, 3, PY, 8, 5001, #3/5/2024#, Nothing)
+        AddCheck(ds, 101, 5, AP, EST_CheckTypes.staticentry_CheckTypes_EFTCheck, 1001, #3/4/2024#, Nothing)
+        AddCheck(ds, 102, 5, AP, EST_CheckTypes.staticentry_CheckTypes_BankDraft, 1002, #3/5/2024#, Nothing)
+        AddCheck(ds, 103, 5, AP, EST_CheckTypes.staticentry_CheckTypes_EFTCheck, 1003, #3/6/2024#, "Paid" & SENT)
+        AddCheck(ds, 104, 3, AP, EST_CheckTypes.staticentry_CheckTypes_EFTCheck, 1004, #3/5/2024#, Nothing)
+        AddCheck(ds, 105, 5, AP, EST_CheckTypes.staticentry_CheckTypes_EFTCheck, 1005, #4/20/2024#, SENT)
+        AddCheck(ds, 201, 3, PY, EST_CheckTypes.staticentry_CheckTypes_EFTCheck, 5001, #3/5/2024#, Nothing)
         TestData.AddRow(ds, "Queries", "QUERIES7ID", 11, "SYSTEMMASK", AP, "NAME", "Vendor EFTs", "TYPE", bbQueryTypes.QTYPE_APPAYMENT, "HIDDEN", False)
         TestData.AddRow(ds, "Queries", "QUERIES7ID", 21, "SYSTEMMASK", PY, "NAME", "Direct deposits", "TYPE", bbQueryTypes.QTYPE_PY7PAYMENT, "HIDDEN", False)
         For Each oRow In {(11, 101), (11, 103), (21, 201)}
@@ -48,7 +48,7 @@ Public Class SearchTests
         TestData.AddRow(ds, "Checks", "CHECKS7ID", iID, "BANKSID", iBank, "SYSTEMMASK", iSystem, "CHECKTYPE", iType, "CHECKNUMBER", iNumber,
                         "CHECKDATE", dDate, "PAYEENAME", "Payee " & iNumber, "AMOUNT", 300D, "CHECKAMOUNT", 300D, "VOIDED", 0, "UNWRITTEN", False,
                         "TRANSACTIONNOTES", If(CObj(sNotes), DBNull.Value))
-        If iSystem = AP Then TestData.AddRow(ds, "CheckDetails", "CHECKDETAILITEMSID", iID, "CHECKS7ID", iID, "PARENTID", 50, "PARENTTYPE", 1, "AMOUNT", 300D, "DATE", dDate)
+        If iSystem = AP Then TestData.AddRow(ds, "CheckDetails", "CHECKDETAILITEMSID", iID, "CHECKS7ID", iID, "PARENTID", 50, "PARENTTYPE", EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice, "AMOUNT", 300D, "DATE", dDate)
     End Sub
 
     ''' <summary>

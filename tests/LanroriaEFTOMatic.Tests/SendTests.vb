@@ -28,10 +28,10 @@ Public Class SendTests
             TestData.AddRow(ds, "AP7VendorContacts", "AP7VENDORCONTACTSID", v.ID, "AP7VENDORSID", v.ID, "ISPRIMARY", True, "FULLNAME", v.Contact, "KEYNAME", v.Contact)
             TestData.AddRow(ds, "Phones", "PHONESID", v.ID, "PARENTID", v.ID, "PHONETYPE", "Email", "NUM", v.Mail)
             TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", v.ID, "AP7VENDORSID", v.ID, "BANKNAME", "Example Bank", "ACCOUNTTYPE", "Checking", "ACCOUNTNUMBER", v.Acct, "EFTSTATUS", 1)
-            TestData.AddRow(ds, "Checks", "CHECKS7ID", v.ID, "PARENTID", v.ID, "BANKSID", 5, "SYSTEMMASK", AP, "CHECKTYPE", 8, "CHECKNUMBER", 5000 + v.ID,
+            TestData.AddRow(ds, "Checks", "CHECKS7ID", v.ID, "PARENTID", v.ID, "BANKSID", 5, "SYSTEMMASK", AP, "CHECKTYPE", EST_CheckTypes.staticentry_CheckTypes_EFTCheck, "CHECKNUMBER", 5000 + v.ID,
                             "CHECKDATE", New Date(2026, 12, v.ID), "PAYEENAME", v.Name, "PAYEEUSERDEFINEDID", v.Code, "AMOUNT", v.Amount, "CHECKAMOUNT", v.Amount, "VOIDED", 0, "UNWRITTEN", False)
             TestData.AddRow(ds, "AP7Invoices", "AP7INVOICESID", v.ID, "AP7VENDORSID", v.ID, "AP7VENDORCONTACTSID", v.ID, "INVOICENUMBER", "INV-" & v.ID, "INVOICEAMOUNT", v.Amount)
-            TestData.AddRow(ds, "CheckDetails", "CHECKDETAILITEMSID", v.ID, "CHECKS7ID", v.ID, "PARENTID", v.ID, "PARENTTYPE", 1, "TRANSACTIONNUMBER", "INV-" & v.ID,
+            TestData.AddRow(ds, "CheckDetails", "CHECKDETAILITEMSID", v.ID, "CHECKS7ID", v.ID, "PARENTID", v.ID, "PARENTTYPE", EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice, "TRANSACTIONNUMBER", "INV-" & v.ID,
                             "TRANSACTIONTYPE", "Invoice", "DATE", New Date(2026, 11, 20), "DESCRIPTION", "Supplies", "AMOUNT", v.Amount, "DISCOUNTAMOUNT", 0)
         Next
         TestData.AddRow(ds, "TextStreams", "NAME", cEFTSettings.TEXTSTREAM_SETTINGS_KEY, "TEXT",
