@@ -55,13 +55,13 @@ Public Class SearchTests
     ''' The main window on the organisation's data, its e-mail phone type set, drafts and the
     ''' notice-sent exclusion as given, one search type chosen for bank 5 and AP.
     ''' </summary>
-    Private Shared Function Open(oSearch As String, bDrafts As Boolean, bExcludeSent As Boolean) As frmMain
+    Private Shared Function Open(sSearchButton As String, bDrafts As Boolean, bExcludeSent As Boolean) As frmMain
         Dim oMain As frmMain = StartMainWindow(Organisation())
         cEFTSettings.ContactPhoneTypeID_Email = 81
         cEFTSettings.ContactPhoneType_Email = "Email"
         cEFTSettings.IncludeBankDrafts = bDrafts
         cEFTSettings.ExcludeAlreadyAnnouncedPayments = bExcludeSent
-        Find(Of RadioButton)(oMain, oSearch).Checked = True
+        Find(Of RadioButton)(oMain, sSearchButton).Checked = True
         Find(Of ComboBox)(oMain, "cboBanks").SelectedValue = 5
         Find(Of ComboBox)(oMain, "cboSystemForDateRange").SelectedValue = EEltelixSystems.bbEltelix_AP_System
         Find(Of ComboBox)(oMain, "cboSystemForCheckRange").SelectedValue = EEltelixSystems.bbEltelix_AP_System
