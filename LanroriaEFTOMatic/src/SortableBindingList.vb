@@ -72,7 +72,7 @@ Public Class SortableBindingList(Of T)
     End Sub
 
     Public Sub New(list As System.Collections.Generic.ICollection(Of T))
-        MyBase.New(list)
+        MyBase.New(If(TryCast(list, IList(Of T)), New List(Of T)(list)))
     End Sub
 
 
