@@ -328,6 +328,7 @@ Public Class cEFTPayment
     Get
       Dim sInvoiceDetail As StringBuilder = New StringBuilder
       Dim bFirst As Boolean = True
+      Dim bHeader As Boolean
       Dim sOpeningBalance As String = ""
       Dim curInvAmount As Decimal
       Dim curRunningTotal As Decimal
@@ -398,24 +399,25 @@ Public Class cEFTPayment
             If bIncludeDistributions AndAlso oDR.Distribution.Count > 0 Then
               sInvoiceDetail.Append("<TR>")
               sInvoiceDetail.Append("<TD colspan=""4"">")
+              bHeader = True
               For Each poDist In oDR.Distribution
-                If bFirst Then
+                If bHeader Then
                   sInvoiceDetail.Append("<U>Details</U><BR>")
-                  bFirst = False
+                  bHeader = False
                 End If
                 sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poDist.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_AMOUNT)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poDist.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_DEBITACCTNUM))), "<BR>"))
               Next poDist
               sInvoiceDetail.Append("</TD>")
               sInvoiceDetail.Append("</TR>")
             End If
-            bFirst = True
+            bHeader = True
             ' Miscellaneous entries list both the debit and the credit account for each amount.
             If bIncludeMiscEntries AndAlso oDR.MiscellaneousEntries.Count > 0 Then
               sInvoiceDetail.Append("<TR>")
               sInvoiceDetail.Append("<TD colspan=""4"">")
-              If bFirst Then
+              If bHeader Then
                 sInvoiceDetail.Append("<U>Miscellaneous Entries</U><BR>")
-                bFirst = False
+                bHeader = False
               End If
               For Each poMisc In oDR.MiscellaneousEntries
                 sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_AMOUNT)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_DEBITACCTNUM))), " credited to ", moGL.GetAccountDescription((poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_CREDITACCTNUM))), "<BR>"))
@@ -447,7 +449,7 @@ Public Class cEFTPayment
         ' The totals row is written only when no detail rows were asked for. Text output never
         ' gets a totals line.
         If Not bIncludeDistributions AndAlso Not bIncludeMiscEntries Then
-          sInvoiceDetail.Append(String.Concat("<TD>&nbsp;</TD><TD>&nbsp;</TD><TD>Totals</TD><TD>", FormatCurrency(curRunningTotal, 2, TriState.True, TriState.True, TriState.True), "</TD><TD>", FormatCurrency(curDiscountAmount, 2, TriState.True, TriState.True, TriState.True), "</TD><TD>", FormatCurrency(curPayAmount, 2, TriState.True, TriState.True, TriState.True), "</TD></TR>"))
+          sInvoiceDetail.Append(String.Concat("<TR><TD>&nbsp;</TD><TD>&nbsp;</TD><TD>Totals</TD><TD>", FormatCurrency(curRunningTotal, 2, TriState.True, TriState.True, TriState.True), "</TD><TD>", FormatCurrency(curDiscountAmount, 2, TriState.True, TriState.True, TriState.True), "</TD><TD>", FormatCurrency(curPayAmount, 2, TriState.True, TriState.True, TriState.True), "</TD></TR>"))
         End If
         sInvoiceDetail.Append("</TABLE>")
       End If
