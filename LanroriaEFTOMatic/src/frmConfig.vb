@@ -93,6 +93,18 @@ Public Class frmConfig
     End Sub
 
     Private Sub cmdSaveSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveSettings.Click
+        ' Values held before this save, put back if the save does not complete. The licence key
+        ' is not among them.
+        Dim oPrev() As Object = {cEFTSettings.ContactPhoneTypeID_Email, cEFTSettings.ContactPhoneType_Email, cEFTSettings.VendorActionTypeID, _
+                                 cEFTSettings.EmployeeActionTypeID, cEFTSettings.Vendor1099ActionTypeID, cEFTSettings.VendorPOActionTypeID, _
+                                 cEFTSettings.VendorActionType, cEFTSettings.ExcludeAlreadyAnnouncedPayments, cEFTSettings.IncludeBankDrafts, _
+                                 cEFTSettings.RestrictNonAdminUsers, cEFTSettings.TEST_MODE, _
+                                 cEFTSettings.EMAIL_SMTPServer, cEFTSettings.EMAIL_FromAddress, cEFTSettings.EMAIL_FromName, _
+                                 cEFTSettings.EMAIL_BCCSender, cEFTSettings.EMAIL_SendControlReport, cEFTSettings.EMAIL_SecureServer_UserName, _
+                                 cEFTSettings.EMAIL_SecureServer_Password, cEFTSettings.EMAIL_SMTPSSL, cEFTSettings.EMAIL_SMTPPort, _
+                                 cEFTSettings.PYEMAIL_SMTPServer, cEFTSettings.PYEMAIL_FromAddress, cEFTSettings.PYEMAIL_FromName, _
+                                 cEFTSettings.PYEMAIL_SecureServer_UserName, cEFTSettings.PYEMAIL_SecureServer_Password, cEFTSettings.PYEMAIL_SMTPSSL, _
+                                 cEFTSettings.PYEMAIL_SMTPPort}
         Try
 
 
@@ -173,14 +185,41 @@ Public Class frmConfig
             End If
 
             ' Every cEFTSettings value above is already replaced in memory at this point. If
-            ' SaveSettings throws, the Catch keeps the form open with those in-memory values
-            ' changed, and DialogResult is not set to OK.
+            ' SaveSettings throws, the Catch puts the earlier in-memory values back, all but the
+            ' licence key, and keeps the form open, and DialogResult is not set to OK.
             cEFTCommon.SaveSettings()
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
 
 
         Catch ex As Exception
+            cEFTSettings.ContactPhoneTypeID_Email = oPrev(0)
+            cEFTSettings.ContactPhoneType_Email = oPrev(1)
+            cEFTSettings.VendorActionTypeID = oPrev(2)
+            cEFTSettings.EmployeeActionTypeID = oPrev(3)
+            cEFTSettings.Vendor1099ActionTypeID = oPrev(4)
+            cEFTSettings.VendorPOActionTypeID = oPrev(5)
+            cEFTSettings.VendorActionType = oPrev(6)
+            cEFTSettings.ExcludeAlreadyAnnouncedPayments = oPrev(7)
+            cEFTSettings.IncludeBankDrafts = oPrev(8)
+            cEFTSettings.RestrictNonAdminUsers = oPrev(9)
+            cEFTSettings.TEST_MODE = oPrev(10)
+            cEFTSettings.EMAIL_SMTPServer = oPrev(11)
+            cEFTSettings.EMAIL_FromAddress = oPrev(12)
+            cEFTSettings.EMAIL_FromName = oPrev(13)
+            cEFTSettings.EMAIL_BCCSender = oPrev(14)
+            cEFTSettings.EMAIL_SendControlReport = oPrev(15)
+            cEFTSettings.EMAIL_SecureServer_UserName = oPrev(16)
+            cEFTSettings.EMAIL_SecureServer_Password = oPrev(17)
+            cEFTSettings.EMAIL_SMTPSSL = oPrev(18)
+            cEFTSettings.EMAIL_SMTPPort = oPrev(19)
+            cEFTSettings.PYEMAIL_SMTPServer = oPrev(20)
+            cEFTSettings.PYEMAIL_FromAddress = oPrev(21)
+            cEFTSettings.PYEMAIL_FromName = oPrev(22)
+            cEFTSettings.PYEMAIL_SecureServer_UserName = oPrev(23)
+            cEFTSettings.PYEMAIL_SecureServer_Password = oPrev(24)
+            cEFTSettings.PYEMAIL_SMTPSSL = oPrev(25)
+            cEFTSettings.PYEMAIL_SMTPPort = oPrev(26)
             MsgBox("An error occurred while attempting to save settings. Error message: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Error Saving Settings")
         End Try
     End Sub
