@@ -172,6 +172,7 @@ Partial Public Class frmMain
         If frmOpts.ShowDialog = Windows.Forms.DialogResult.OK Then
             SetCodeTableValues()
         End If
+        frmOpts.Dispose()
         frmOpts = Nothing
 
         LoadEmailTemplateList(cEFTCommon.meCurrentFESystem)
