@@ -197,7 +197,7 @@ Partial Public Class frmMain
     Private Sub dgvPayments_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvPayments.CellMouseDown
         If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                If dgvPayments.SelectedRows(0) IsNot Nothing Then
+                If dgvPayments.SelectedRows.Count > 0 Then
                     dgvPayments.SelectedRows(0).Selected = False
                 End If
                 dgvPayments.Rows(e.RowIndex).Selected = True
