@@ -123,6 +123,7 @@ Partial Public Class frmMain
       End If
       sEmailSubject = oTemplate.Subject
 
+      Me.Enabled = False
       For iRow = 0 To dgvPayments.Rows.Count - 1
         bSendFailed = False
 
@@ -185,8 +186,8 @@ Partial Public Class frmMain
               If bMarkedNotified Then
                 Dim sPayStubLocation As String = ""
 
-                ' This lets the progress label and grid repaint between sends. Other UI events can
-                ' also run here, in the middle of the loop.
+                ' This lets the progress label and grid repaint between sends. The form is disabled
+                ' during the loop, so user input cannot run here.
                 Application.DoEvents()
 
                 If cEFTCommon.meCurrentFESystem = EEltelixSystems.bbEltelix_PY_System Then
@@ -258,6 +259,7 @@ Partial Public Class frmMain
         Application.DoEvents()
       Next
 
+      Me.Enabled = True
       Me.grpEmailStatus.Visible = False
 
       Dim sMessage As String = String.Empty
@@ -326,6 +328,9 @@ Partial Public Class frmMain
       textBrush = New SolidBrush(Color.Black)
       g.FillRectangle(backgroundBrush, e.Bounds)
       g.DrawString(Me.TabControl1.TabPages(e.Index).Text, Me.TabControl1.Font, textBrush, rectLayout, sStringFormat)
+      textBrush.Dispose()
+      backgroundBrush.Dispose()
+      sStringFormat.Dispose()
     Catch ex As Exception
 
     End Try
