@@ -112,7 +112,7 @@ Public Class frmTemplateHelp
             If iPos2 > iPos1 Then
                 ' InStr is 1-based, hence the -1. For the first item "{%VENDOR_ID%} - Vendor ID",
                 ' iPos1 is 1 and iPos2 is 12, so Substring(0, 13) returns "{%VENDOR_ID%}".
-                Return sText.Substring(iPos1 - 1, iPos2 + 1)
+                Return sText.Substring(iPos1 - 1, iPos2 - iPos1 + 2)
             Else
                 Return String.Empty
             End If
