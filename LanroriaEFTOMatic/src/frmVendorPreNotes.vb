@@ -267,7 +267,8 @@ Public Class frmVendorPreNotes
             Preview.Init(dgvVendors, EEltelixSystems.bbEltelix_FAWEBAO_System, "")
             Preview.ShowDialog(Me)
         Catch oEx As Exception
-
+            MsgBox("Error showing the email preview: '" & oEx.GetBaseException.Message & "'.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Error")
+            Return
         Finally
             If Preview IsNot Nothing Then
                 Preview.Close()
@@ -349,6 +350,7 @@ Public Class frmVendorPreNotes
 
                 MsgBox("An export file was created on your desktop:" & vbCrLf & vbCrLf & sFilepath, MsgBoxStyle.Information, "Export Successful")
             Catch ex As Exception
+                FileClose(iFilenum)
                 MsgBox("An error occurred attempting to export: '" & ex.Message & "'.", _
                        MsgBoxStyle.Exclamation, "Export Error")
             End Try
@@ -526,7 +528,6 @@ Public Class frmVendorPreNotes
                                 Else
                                     'Otherwise, just save the vendor.
                                     oV.Save()
-                                    cEFTCommon.CloseFEObject(oV)
                                 End If
 
 
@@ -538,6 +539,8 @@ Public Class frmVendorPreNotes
                                           MsgBoxStyle.Question + vbYesNo) = MsgBoxResult.No Then
                                     Exit For
                                 End If
+                            Finally
+                                cEFTCommon.CloseFEObject(oV)
                             End Try
                         End If
                     End If
