@@ -137,16 +137,16 @@ Partial Public Class frmMain
             oForm.ShowDialog(Me)
 
         Catch ex As Exception
-
+            MsgBox("Error showing the email preview: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Error")
+            Return
         Finally
-            ' The form is closed even when Init or ShowDialog throws. The empty Catch means the
-            ' error goes no further.
+            ' The form is closed even when Init or ShowDialog throws.
             If oForm IsNot Nothing Then oForm.Close()
         End Try
 
         oForm = Nothing
 
-        ' This is set after the dialog, whether or not the preview threw.
+        ' This is set only after a preview that did not throw.
         Me.mbPreviewed = True
 
     End Sub
