@@ -229,7 +229,30 @@ Public Class SendTests
         Assert.StartsWith("<TABLE width=""95%"" border=""1""><TR><TD>Invoice Number</TD>", sList)
         Assert.Contains("<TR><TD>Invoice&nbsp;INV-1</TD>", sList)
         Assert.Contains("<TD>N/A</TD><TD>" & FormatCurrency(100) & "</TD><TD>" & FormatCurrency(2) & "</TD><TD>" & FormatCurrency(98) & "</TD></TR>", sList)
+        ' The totals row opens a row of its own.
+        Assert.Contains("</TR><TR><TD>&nbsp;</TD><TD>&nbsp;</TD><TD>Totals</TD>", sList)
         Assert.Equal("Jane Smith jane@example.com 5001", cEFTCommon.CreateEmailBody_PY(oP, "{%EMP_NAME%} {%EMP_EMAIL%} {%CHECK_NUMBER%}", True))
+    End Sub
+
+    <Fact>
+    Public Sub TheInvoiceListWithDistributionsCarriesACreditMemoOnFromItsInvoicesBalance()
+        ' Check 5001 pays invoice INV-1 of 100.00 less a 2.00 discount, then takes a credit memo of
+        ' 10.00 against it; the invoice has one distribution.
+        Dim ds As DataSet = Payments(25)
+        ds.Tables("AP7Invoices").Rows(0)("INVOICEAMOUNT") = 100D
+        ds.Tables("CheckDetails").Rows(0)("DISCOUNTAMOUNT") = 2D
+        TestData.AddRow(ds, "CheckDetails", "CHECKDETAILITEMSID", 3, "CHECKS7ID", 1, "PARENTID", 1, "PARENTTYPE", EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice, "TRANSACTIONNUMBER", "CM-1",
+                        "TRANSACTIONTYPE", "Credit Memo", "DATE", New Date(2026, 11, 25), "DESCRIPTION", "Returned toner", "AMOUNT", 10D, "DISCOUNTAMOUNT", 0)
+        TestData.AddRow(ds, "Distributions", "BBDISTRIBUTIONSID", 1, "PARENTID", 1, "AMOUNT", 100D, "DEBITACCTNUM", "01-5100-00", "CREDITACCTNUM", "01-2000-00", "MISCENTRY", False)
+        TestData.AddRow(ds, "GLAccounts", "ACCOUNTNUMBER", "01-5100-00", "DESCRIPTION", "Office supplies expense")
+        Dim oMain As frmMain = StartMainWindow(ds)
+        Dim oP = CType(Search(oMain).Rows(0).DataBoundItem, cEFTPayment)
+
+        Dim sList As String = cEFTCommon.CreateEmailBody_AP(oP, "{%INVOICE_LIST_DIST%}", True)
+        Assert.Contains("<TD colspan=""4""><U>Details</U><BR>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & FormatCurrency(100) & " - Office supplies expense<BR></TD>", sList)
+        Assert.Contains("<TD>Supplies</TD><TD>" & FormatCurrency(100) & "</TD><TD>" & FormatCurrency(2) & "</TD><TD>" & FormatCurrency(98) & "</TD></TR>", sList)
+        ' The credit memo's amount fills the Discount/Credit column and comes off the invoice's balance.
+        Assert.Contains("<TD>Returned toner</TD><TD>N/A</TD><TD>" & FormatCurrency(10) & "</TD><TD>" & FormatCurrency(88) & "</TD></TR>", sList)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
