@@ -185,6 +185,11 @@ Public Class SearchTests
     Public Sub ResetTakesTheNoticeSentMarkerOffOneRowOrAllRows()
         Dim oMain As frmMain = Open("radSearchByNumber", False, False)
         Assert.Equal({1001, 1003, 1005}, SearchByNumbers(oMain, "1001", ""))
+        ' A right-click with no row selected selects the row under the pointer.
+        Dim oGrid = Find(Of DataGridView)(oMain, "dgvPayments")
+        oGrid.ClearSelection()
+        Click(oMain, "dgvPayments_CellMouseDown", oGrid, New DataGridViewCellMouseEventArgs(2, 1, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)))
+        Assert.Equal({1}, oGrid.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index))
 
         Using New DialogAnswerer(DialogResult.Yes)
             Menu(oMain, "mnuResetStatus", 1)
