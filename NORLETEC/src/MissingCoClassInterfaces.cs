@@ -6,7 +6,7 @@ namespace NORLETEC
     // The coclass interfaces X that the declarations of this folder name but nobody declared. As
     // tlbimp makes them, each carries the Guid of its default interface _X, inherits _X (and the
     // source interface __X_Event where XClass has one) and names XClass in CoClass, so "new X()"
-    // creates an XClass. Where 001 holds no XClass (or no _X), X is a plain interface with a fresh Guid.
+    // creates an XClass. Where this folder holds no XClass (or no _X), X is a plain interface with a fresh Guid.
 
     [ComImport, Guid("109A67B7-762B-422C-B1A0-B12140013034"), CoClass(typeof(CAddTrackFormClass))]
     public interface CAddTrackForm : _CAddTrackForm

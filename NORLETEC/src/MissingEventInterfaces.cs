@@ -5,7 +5,7 @@ namespace NORLETEC
     using System.Threading;
 
     // The source (event) interfaces that the event providers and coclasses of this folder name but
-    // nobody declared. The providers (files NN._ARCAControl.cs / NN._PayrollControl.cs) subscribe
+    // nobody declared. The providers (files __X_EventProvider.cs) subscribe
     // handlers through their public add_/remove_ methods; no caller reaches the events through these
     // interfaces, so they carry no members.
 
