@@ -27,7 +27,7 @@ Public Class PreNoteTests
                             "FULLNAME", v.Item3, "ADDRESSBLOCK", v.Item1 & " Main Street", "CITY", "Springfield", "STATE", "IL", "POSTCODE", "62701")
             If v.Item1 < 3 Then TestData.AddRow(ds, "Phones", "PHONESID", v.Item1, "PARENTID", v.Item1, "PHONETYPE", "Email", "NUM", "vendor" & v.Item1 & "@example.com")
             TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", v.Item1, "AP7VENDORSID", v.Item1, "BANKNAME", "Bank " & v.Item1, "ACCOUNTTYPE", "Checking",
-                            "ACCOUNTNUMBER", "90000000" & v.Item1 & "42" & v.Item1, "ROUTINGNUMBER", "01100001" & v.Item1, "EFTSTATUS", If(v.Item1 < 4, 2, 1))
+                            "ACCOUNTNUMBER", "90000000" & v.Item1 & "42" & v.Item1, "ROUTINGNUMBER", "01100001" & v.Item1, "EFTSTATUS", If(v.Item1 < 4, EST_APVendorEFTBankStatus.staticentry_APVendorEFTBankStatus_PreNote, EST_APVendorEFTBankStatus.staticentry_APVendorEFTBankStatus_EFT))
             TestData.AddRow(ds, "QueryRows", "QUERIES7ID", If(v.Item1 < 3, QUERY, QUERY_NO_EMAIL), "QRECID", v.Item1)
         Next
         TestData.AddRow(ds, "QueryRows", "QUERIES7ID", QUERY, "QRECID", 3)

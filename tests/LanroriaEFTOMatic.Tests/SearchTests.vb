@@ -28,7 +28,7 @@ Public Class SearchTests
         TestData.AddRow(ds, "AP7VendorContacts", "AP7VENDORCONTACTSID", 41, "AP7VENDORSID", 40, "FULLNAME", "Ann Lee", "KEYNAME", "Lee")
         TestData.AddRow(ds, "Phones", "PHONESID", 1, "PARENTID", 41, "PHONETYPE", "Email", "NUM", "ann@acme.example")
         TestData.AddRow(ds, "Phones", "PHONESID", 2, "PARENTID", 41, "PHONETYPE", "Phone", "NUM", "555-0100")
-        TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", 1, "AP7VENDORSID", 40, "BANKNAME", "Acme Bank", "EFTSTATUS", 1)
+        TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", 1, "AP7VENDORSID", 40, "BANKNAME", "Acme Bank", "EFTSTATUS", EST_APVendorEFTBankStatus.staticentry_APVendorEFTBankStatus_EFT)
         TestData.AddRow(ds, "AP7Invoices", "AP7INVOICESID", 50, "AP7VENDORSID", 40, "AP7VENDORCONTACTSID", 41, "INVOICEAMOUNT", 300D)
         AddCheck(ds, 101, 5, AP, EST_CheckTypes.staticentry_CheckTypes_EFTCheck, 1001, #3/4/2024#, Nothing)
         AddCheck(ds, 102, 5, AP, EST_CheckTypes.staticentry_CheckTypes_BankDraft, 1002, #3/5/2024#, Nothing)

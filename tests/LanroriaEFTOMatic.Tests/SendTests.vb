@@ -24,10 +24,10 @@ Public Class SendTests
         TestData.AddRow(ds, "TableEntries", "TABLEENTRIESID", 11, "CODETABLESID", ECodeTableNumbers.ctnumAPActionType, "LONGDESCRIPTION", "Email sent", "ACTIVE", True)
         For Each v In {New With {.ID = 1, .Code = "ACME01", .Name = "Acme Office Supply", .Contact = "Jane Smith", .Mail = "jane@example.com", .Acct = "111122223333", .Amount = 1250D},
                        New With {.ID = 2, .Code = "BLUE01", .Name = "Blue River Printing", .Contact = "Robert Brown", .Mail = "robert@example.com", .Acct = "444455556666", .Amount = 480.5D}}
-            TestData.AddRow(ds, "AP7Vendors", "AP7VENDORSID", v.ID, "USERDEFINEDID", v.Code, "VENDORNAME", v.Name, "STATUS", 1)
+            TestData.AddRow(ds, "AP7Vendors", "AP7VENDORSID", v.ID, "USERDEFINEDID", v.Code, "VENDORNAME", v.Name, "STATUS", EST_APVendorStatus.staticentry_APVendorStatus_Active)
             TestData.AddRow(ds, "AP7VendorContacts", "AP7VENDORCONTACTSID", v.ID, "AP7VENDORSID", v.ID, "ISPRIMARY", True, "FULLNAME", v.Contact, "KEYNAME", v.Contact)
             TestData.AddRow(ds, "Phones", "PHONESID", v.ID, "PARENTID", v.ID, "PHONETYPE", "Email", "NUM", v.Mail)
-            TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", v.ID, "AP7VENDORSID", v.ID, "BANKNAME", "Example Bank", "ACCOUNTTYPE", "Checking", "ACCOUNTNUMBER", v.Acct, "EFTSTATUS", 1)
+            TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", v.ID, "AP7VENDORSID", v.ID, "BANKNAME", "Example Bank", "ACCOUNTTYPE", "Checking", "ACCOUNTNUMBER", v.Acct, "EFTSTATUS", EST_APVendorEFTBankStatus.staticentry_APVendorEFTBankStatus_EFT)
             TestData.AddRow(ds, "Checks", "CHECKS7ID", v.ID, "PARENTID", v.ID, "BANKSID", 5, "SYSTEMMASK", AP, "CHECKTYPE", EST_CheckTypes.staticentry_CheckTypes_EFTCheck, "CHECKNUMBER", 5000 + v.ID,
                             "CHECKDATE", New Date(2026, 12, v.ID), "PAYEENAME", v.Name, "PAYEEUSERDEFINEDID", v.Code, "AMOUNT", v.Amount, "CHECKAMOUNT", v.Amount, "VOIDED", 0, "UNWRITTEN", False)
             TestData.AddRow(ds, "AP7Invoices", "AP7INVOICESID", v.ID, "AP7VENDORSID", v.ID, "AP7VENDORCONTACTSID", v.ID, "INVOICENUMBER", "INV-" & v.ID, "INVOICEAMOUNT", v.Amount)

@@ -221,7 +221,7 @@ Public Class SettingsTests
             TestData.AddRow(ds, "AP7VendorEFTBanks", "EFTBANKSID", b(0), "AP7VENDORSID", b(0), "BANKNAME", "Bank", "EFTSTATUS", b(1))
         Next
         For Each i In {({101, 1, 1}), ({102, 1, 2}), ({103, 1, 4}), ({104, 3, 1})}
-            TestData.AddRow(ds, "AP7Invoices", "AP7INVOICESID", i(0), "AP7VENDORSID", i(1), "PAYMENTMETHOD", 1, "STATUS", i(2))
+            TestData.AddRow(ds, "AP7Invoices", "AP7INVOICESID", i(0), "AP7VENDORSID", i(1), "PAYMENTMETHOD", EST_APPaymentMethod.staticentry_APPaymentMethod_Check, "STATUS", i(2))
         Next
         Return ds
     End Function
