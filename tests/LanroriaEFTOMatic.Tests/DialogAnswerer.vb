@@ -39,7 +39,7 @@ Public NotInheritable Class DialogAnswerer
         mActs(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)) =
             Sub(f)
                 f.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = sFileName
-                CType(f.AcceptButton, Button).PerformClick()
+                f.AcceptButton.PerformClick()
             End Sub
         Return Me
     End Function
