@@ -83,8 +83,7 @@ Public Class SearchTests
     End Function
 
     Private Shared Function Payments(oMain As frmMain) As cEFTPayment()
-        Dim oGrid = Find(Of DataGridView)(oMain, "dgvPayments")
-        Return oGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, cEFTPayment)).ToArray()
+        Return Find(Of DataGridView)(oMain, "dgvPayments").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, cEFTPayment)).ToArray()
     End Function
 
     ''' <summary>

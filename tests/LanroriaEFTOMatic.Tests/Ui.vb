@@ -10,8 +10,7 @@ Public Module Ui
     ''' The plug-in's user-scoped My.Settings (a Friend class of the plug-in).
     ''' </summary>
     Public Function MySettings() As ApplicationSettingsBase
-        Dim t As Type = GetType(cEFTPlugin).Assembly.GetType("Lanroria.EFTOMatic.My.MySettings")
-        Return CType(t.GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
+        Return CType(GetType(cEFTPlugin).Assembly.GetType("Lanroria.EFTOMatic.My.MySettings").GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
     End Function
 
     Public Function Find(Of T As Control)(oForm As Form, sName As String) As T
