@@ -90,9 +90,9 @@ Public Class SearchTests
     ''' Picks a command of the payment grid's menu for the row, as a right-click on it does.
     ''' </summary>
     Private Shared Sub Menu(oMain As frmMain, sItem As String, iRow As Integer)
-        Const ANY As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-        GetType(frmMain).GetField("moCurrentGridCell", ANY).SetValue(oMain, Find(Of DataGridView)(oMain, "dgvPayments").Rows(iRow).Cells(2))
-        Dim oMenu = CType(GetType(frmMain).GetField("_moDGVMenu", ANY).GetValue(oMain), ContextMenuStrip)
+        Const PRIVATE_FIELD As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        GetType(frmMain).GetField("moCurrentGridCell", PRIVATE_FIELD).SetValue(oMain, Find(Of DataGridView)(oMain, "dgvPayments").Rows(iRow).Cells(2))
+        Dim oMenu = CType(GetType(frmMain).GetField("_moDGVMenu", PRIVATE_FIELD).GetValue(oMain), ContextMenuStrip)
         Click(oMain, "moDGVMenu_ItemClicked", oMenu, New ToolStripItemClickedEventArgs(oMenu.Items(sItem)))
     End Sub
 
