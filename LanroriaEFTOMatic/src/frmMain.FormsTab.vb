@@ -522,14 +522,14 @@ Partial Public Class frmMain
         Dim oCodes As CCodeTablesServer
         Dim sEmails As String = ""
         Dim iID As Integer
-        Dim oTypes As String()
+        Dim sTypeIDs As String()
 
         ' ContactPhoneTypeID_Email holds the code table entry ID of the phone type treated as email.
-        oTypes = cEFTSettings.ContactPhoneTypeID_Email.ToString.Split(","c)
+        sTypeIDs = cEFTSettings.ContactPhoneTypeID_Email.ToString.Split(","c)
         oCodes = New CCodeTablesServer()
         oCodes.Init(moSC)
 
-        If oTypes.Length = 0 Then Return ""
+        If sTypeIDs.Length = 0 Then Return ""
 
 
         Try
@@ -538,7 +538,7 @@ Partial Public Class frmMain
                 iID = oCodes.GetTableEntryID(CType(oPH.Fields(EPhonesFields.Phone_fld_PhoneType), String), ECodeTableNumbers.ctnumPhoneType, False, False)
                 ' The string entry is compared with the integer ID using Visual Basic's loose
                 ' conversion. A type whose ID is not in the list is ignored.
-                If Array.Exists(Of String)(oTypes, Function(sType As String) sType = iID) AndAlso Not oPH.Fields(EPhonesFields.Phone_fld_Num) Is Nothing Then
+                If Array.Exists(Of String)(sTypeIDs, Function(sType As String) sType = iID) AndAlso Not oPH.Fields(EPhonesFields.Phone_fld_Num) Is Nothing Then
                     If InStr(CStr(oPH.Fields(EPhonesFields.Phone_fld_Num)), "@") > 0 Then
                         sEmails = sEmails & IIf(Len(sEmails) > 0, ", ", "") & oPH.Fields(EPhonesFields.Phone_fld_Num)
                     End If

@@ -75,7 +75,7 @@ Partial Public Class frmMain
       Dim oTemplate As cEmailTemplate
       Dim iRow As Integer
       Dim fUnmark As Boolean
-      Dim vbRow As DataGridViewRow
+      Dim oRow As DataGridViewRow
       Dim oPayment As cEFTPayment
       Dim sEmailTo As String
       Dim sBody As String
@@ -127,20 +127,20 @@ Partial Public Class frmMain
       For iRow = 0 To dgvPayments.Rows.Count - 1
         bSendFailed = False
 
-        vbRow = dgvPayments.Rows(iRow)
+        oRow = dgvPayments.Rows(iRow)
 
         ' Column 1 holds the selection check box. A checked row is processed only when its
         ' DefaultCellStyle is the same instance as moDGVNormalCellStyle. This is a reference
         ' comparison, so an equal but separate style object excludes the row.
-        If CBool(vbRow.Cells(1).Value) Then
-          If vbRow.DefaultCellStyle Is moDGVNormalCellStyle Then
+        If CBool(oRow.Cells(1).Value) Then
+          If oRow.DefaultCellStyle Is moDGVNormalCellStyle Then
             iCount += 1
             ProgressBar1.Value = iCount
             Me.lblEmailProgress.Text = "Currently processing " & iCount.ToString() & " of " & iSelectedRows & " emails..."
             Me.lblEmailProgress.Refresh()
 
             bStopProcessing = False
-            oPayment = CType(vbRow.DataBoundItem, cEFTPayment)
+            oPayment = CType(oRow.DataBoundItem, cEFTPayment)
             bMarkedNotified = False
             ' The payment is marked "Notice Sent" before the email is sent. If marking fails,
             ' bMarkedNotified stays False, no email is sent, and the row counts as failed.
@@ -312,25 +312,25 @@ Partial Public Class frmMain
     Dim g As Drawing.Graphics
     Dim textBrush As Brush
     Dim backgroundBrush As Brush
-    Dim sStringFormat As StringFormat
+    Dim oStringFormat As StringFormat
 
     Dim rectLayout As RectangleF
 
     Try
       g = e.Graphics
-      sStringFormat = New StringFormat()
+      oStringFormat = New StringFormat()
 
       rectLayout = New RectangleF(e.Bounds.X, e.Bounds.Y + 6, e.Bounds.Width, e.Bounds.Height)
 
-      sStringFormat.Alignment = StringAlignment.Center
+      oStringFormat.Alignment = StringAlignment.Center
 
       backgroundBrush = New SolidBrush(Color.White)
       textBrush = New SolidBrush(Color.Black)
       g.FillRectangle(backgroundBrush, e.Bounds)
-      g.DrawString(Me.TabControl1.TabPages(e.Index).Text, Me.TabControl1.Font, textBrush, rectLayout, sStringFormat)
+      g.DrawString(Me.TabControl1.TabPages(e.Index).Text, Me.TabControl1.Font, textBrush, rectLayout, oStringFormat)
       textBrush.Dispose()
       backgroundBrush.Dispose()
-      sStringFormat.Dispose()
+      oStringFormat.Dispose()
     Catch ex As Exception
 
     End Try
@@ -385,11 +385,11 @@ Partial Public Class frmMain
   ''' same ID. Any rename or change made there shows without losing the selection.
   ''' </summary>
   Private Sub moCBOQueriesMenu_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles moCBOQueriesMenu.ItemClicked
-    Dim moQS As CQueryServer
+    Dim oQS As CQueryServer
     Dim iSelectedID As Integer
 
-    moQS = New CQueryServer
-    moQS.Init(moSC, 0)
+    oQS = New CQueryServer
+    oQS.Init(moSC, 0)
 
     ' The first true Case wins, so 1099 or purchase-order mode takes precedence over the payment
     ' search radio buttons.
@@ -397,30 +397,30 @@ Partial Public Class frmMain
       Case cEFTCommon.Is1099Forms, cEFTCommon.IsPOForms
         If rdo1099Forms.Checked Then
           iSelectedID = CInt(cboQueriesRecipients.SelectedValue)
-          moQS.OpenQuery(iSelectedID, Nothing, False)
+          oQS.OpenQuery(iSelectedID, Nothing, False)
           cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APVENDORS, Integer.MinValue, False)
           cboQueriesRecipients.SelectedValue = iSelectedID
         Else
           iSelectedID = CInt(cboQueriesRecipients.SelectedValue)
-          moQS.OpenQuery(iSelectedID, Nothing, False)
+          oQS.OpenQuery(iSelectedID, Nothing, False)
           cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesRecipients, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPURCHASEORDER, Integer.MinValue, False)
           cboQueriesRecipients.SelectedValue = iSelectedID
         End If
       Case radSearchByAPQuery.Checked
         iSelectedID = CInt(cboQueriesAPPayments.SelectedValue)
-        moQS.OpenQuery(iSelectedID, Nothing, False)
+        oQS.OpenQuery(iSelectedID, Nothing, False)
         cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPAYMENT, Integer.MinValue, False)
         cboQueriesAPPayments.SelectedValue = iSelectedID
       Case radSearchByPYQuery.Checked
         iSelectedID = CInt(cboQueriesPayrollPayments.SelectedValue)
-        moQS.OpenQuery(iSelectedID, Nothing, False)
+        oQS.OpenQuery(iSelectedID, Nothing, False)
         cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EEltelixSystems.bbEltelix_PY_System, bbQueryTypes.QTYPE_PY7PAYMENT, Integer.MinValue, False)
         cboQueriesPayrollPayments.SelectedValue = iSelectedID
     End Select
 
     ' The query server is closed once per click; a new instance is created for every use.
-    moQS.closeDown()
-    moQS = Nothing
+    oQS.closeDown()
+    oQS = Nothing
   End Sub
 
 #End Region
@@ -442,7 +442,7 @@ Partial Public Class frmMain
   End Sub
 
   Private Sub modgvVendorMenu_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles modgvVendorMenu.ItemClicked
-    Dim c1099 As c1099Recipient
+    Dim oRecip As c1099Recipient
 
     ' The menu is hidden first, so preview or report windows are not covered by it.
     modgvVendorMenu.Hide()
@@ -452,24 +452,24 @@ Partial Public Class frmMain
     If moCurrentGridCell.RowIndex = -1 Then Exit Sub
 
     Try
-      c1099 = CType(dgv1099Vendors.Rows(moCurrentGridCell.RowIndex).DataBoundItem, c1099Recipient)
+      oRecip = CType(dgv1099Vendors.Rows(moCurrentGridCell.RowIndex).DataBoundItem, c1099Recipient)
       Select Case e.ClickedItem.Name
         Case "mnuPreview"
           PreviewEmail(dgv1099Vendors)
         Case "mnuPurchaseOrder"
-          ViewPurchaseOrder(c1099)
+          ViewPurchaseOrder(oRecip)
         Case "mnuPreview1099"
           PreviewReport()
         Case "mnuExport"
           ExportGridToExcel(dgv1099Vendors)
         Case "mnuViewRecipient"
-          ViewRecipient(c1099)
+          ViewRecipient(oRecip)
       End Select
       Hourglass(False)
     Catch ex As Exception
       MsgBox("Error processing command: '" & ex.GetBaseException.Message & "'.", MsgBoxStyle.Exclamation, "Error")
     Finally
-      c1099 = Nothing
+      oRecip = Nothing
     End Try
   End Sub
 

@@ -329,14 +329,14 @@ Partial Public Class frmMain
         ' The selected format is kept so it can be selected again after the lists are reloaded
         ' below.
         lsFormatOptionID = cboReportFormat.SelectedValue
-        Dim moFEServices As New FE_Services
-        moFEServices.Init(moSC)
-        Dim moReports As IBBReportInstances = CType( _
-                                moFEServices.CreateServiceObject(bbUtilityServiceObjects.bbUtilObjReportInstances), _
+        Dim loFEServices As New FE_Services
+        loFEServices.Init(moSC)
+        Dim loReports As IBBReportInstances = CType( _
+                                loFEServices.CreateServiceObject(bbUtilityServiceObjects.bbUtilObjReportInstances), _
                                 IBBReportInstances)
 
-        moReports.Init(moSC, miReportType, False, False)
-        For Each loNewReport In moReports
+        loReports.Init(moSC, miReportType, False, False)
+        For Each loNewReport In loReports
             ' Reports are matched by option name against the combo text. Only the first match is
             ' previewed, and if nothing matches, nothing is shown.
             If loNewReport.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME) = cboReportFormat.Text Then
@@ -347,9 +347,9 @@ Partial Public Class frmMain
         Next
         ' The report collection and the services object are closed after use.
         loNewReport = Nothing
-        cEFTCommon.CloseFEObject(moReports) : moReports = Nothing
+        cEFTCommon.CloseFEObject(loReports) : loReports = Nothing
 
-        moFEServices.CloseDown() : moFEServices = Nothing
+        loFEServices.CloseDown() : loFEServices = Nothing
 
         ' Both lists are reloaded for the current report type, the query and format selected
         ' before. Only the data-forms and PO-forms types reload anything.
