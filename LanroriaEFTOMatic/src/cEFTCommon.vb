@@ -340,7 +340,7 @@ Module cEFTCommon
         ExportReportToPDF = ""
         Dim sPreview As String = ""
         Dim sFileName As String = ""
-        Dim dob As IBBDataObject = Nothing
+        Dim oFilter As IBBDataObject = Nothing
         Dim eFilterType As bbFilterTypes = Nothing
         Dim bIsCorrected As Boolean = False
 
@@ -376,13 +376,13 @@ Module cEFTCommon
                 Else
                     eFilterType = bbFilterTypes.bbftAP7VendorFilter
                 End If
-                dob = oRM.PropertyDataObject(Ebbrep_ParameterTypeOffSets.gartadex_Offset_Filters, 2, 1, CStr(eFilterType), Nothing)
-                With dob
+                oFilter = oRM.PropertyDataObject(Ebbrep_ParameterTypeOffSets.gartadex_Offset_Filters, 2, 1, CStr(eFilterType), Nothing)
+                With oFilter
                     .Fields(EDATAOBJECTFilterFields.eFilterIncludeOptions) = bbFilterIncludeOptions.bbFilterIncludeOption_Selected
                     .Fields(EDATAOBJECTFilterFields.eFilterAttributeActionFieldNumber) = CType(1, bbFilterAttributeActionTypes)
                     .Fields(EDATAOBJECTFilterFields.eCurrentKey) = iRecordsID
                 End With
-                dob = Nothing
+                oFilter = Nothing
                 oRM = Nothing
                 Dim ObjExportOptions As IBBCrystalExportOptions = oRI.ExportOptions
                 sFileName = System.Windows.Forms.Application.CommonAppDataPath & "\" & sPreview & Microsoft.VisualBasic.Right(Now.ToBinary, 4) & ".PDF"

@@ -337,7 +337,7 @@ Public Class cEFTPayment
       Dim sLastRunningTotal As String = ""
       Dim sTransactionNumber As String
       Dim oInv As CAPInvoice
-      Dim oDR As CAPInvoice
+      Dim oParentInvoice As CAPInvoice
       Dim poDist As IBBDistribution
       Dim poMisc As IBBDistribution
       Dim sDescription As String
@@ -393,14 +393,14 @@ Public Class cEFTPayment
           ' Each detail row spans the first four of the six columns. The invoice loaded here is
           ' closed before the next transaction loads its own.
           If bIncludeDistributions OrElse bIncludeMiscEntries Then
-            oDR = New CAPInvoice
-            oDR.Init(cEFTCommon.moSC)
-            oDR.Load(oTrans.ParentID)
-            If bIncludeDistributions AndAlso oDR.Distribution.Count > 0 Then
+            oParentInvoice = New CAPInvoice
+            oParentInvoice.Init(cEFTCommon.moSC)
+            oParentInvoice.Load(oTrans.ParentID)
+            If bIncludeDistributions AndAlso oParentInvoice.Distribution.Count > 0 Then
               sInvoiceDetail.Append("<TR>")
               sInvoiceDetail.Append("<TD colspan=""4"">")
               bHeader = True
-              For Each poDist In oDR.Distribution
+              For Each poDist In oParentInvoice.Distribution
                 If bHeader Then
                   sInvoiceDetail.Append("<U>Details</U><BR>")
                   bHeader = False
@@ -412,21 +412,21 @@ Public Class cEFTPayment
             End If
             bHeader = True
             ' Miscellaneous entries list both the debit and the credit account for each amount.
-            If bIncludeMiscEntries AndAlso oDR.MiscellaneousEntries.Count > 0 Then
+            If bIncludeMiscEntries AndAlso oParentInvoice.MiscellaneousEntries.Count > 0 Then
               sInvoiceDetail.Append("<TR>")
               sInvoiceDetail.Append("<TD colspan=""4"">")
               If bHeader Then
                 sInvoiceDetail.Append("<U>Miscellaneous Entries</U><BR>")
                 bHeader = False
               End If
-              For Each poMisc In oDR.MiscellaneousEntries
+              For Each poMisc In oParentInvoice.MiscellaneousEntries
                 sInvoiceDetail.Append(String.Concat("&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", FormatCurrency(CDec(poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_AMOUNT)), 2, TriState.True, TriState.True, TriState.True), " - ", moGL.GetAccountDescription((poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_DEBITACCTNUM))), " credited to ", moGL.GetAccountDescription((poMisc.get_Fields(EBBDistributionsFields.BBDISTRIBUTIONS_fld_CREDITACCTNUM))), "<BR>"))
               Next
               sInvoiceDetail.Append("</TD>")
               sInvoiceDetail.Append("</TR>")
             End If
-            CloseFEObject(oDR)
-            oDR = Nothing
+            CloseFEObject(oParentInvoice)
+            oParentInvoice = Nothing
           End If
         Else 'Not HTML!
           ' Text rows show the transaction's own InvoiceAmount, DiscountAmount and Amount, with no

@@ -14,7 +14,7 @@ Partial Public Class frmMain
 #End Region
 #Region "Form Loading"
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim liApp As Integer
+        Dim liMRUID As Integer
         Dim liValResult As Integer
         Dim lsDBname As String
 
@@ -25,7 +25,7 @@ Partial Public Class frmMain
                 lblVersion.Text = "Version: " & .FileMajorPart & "." & .FileMinorPart & "." & .FileBuildPart
             End With
 
-            liApp = Integer.MinValue
+            liMRUID = Integer.MinValue
 
 
             'Load the current settings
@@ -48,18 +48,18 @@ Partial Public Class frmMain
             SetCodeTableValues()
 
             'Load EFT Banks
-            liApp = IIf(My.Settings.MRU_BankID > 0, My.Settings.MRU_BankID, Integer.MinValue)
-            cEFTCommonUI.LoadListControlWithFEBanks(cboBanks, liApp, False)
+            liMRUID = IIf(My.Settings.MRU_BankID > 0, My.Settings.MRU_BankID, Integer.MinValue)
+            cEFTCommonUI.LoadListControlWithFEBanks(cboBanks, liMRUID, False)
 
             cEFTCommonUI.LoadListControlWithFESystems(cboSystemForDateRange, My.Settings.MRU_System)
             cEFTCommonUI.LoadListControlWithFESystems(cboSystemForCheckRange, My.Settings.MRU_System)
 
             'Load EFT Queries
-            liApp = IIf(My.Settings.MRU_APQueryID > 0, My.Settings.MRU_APQueryID, Integer.MinValue)
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPAYMENT, liApp, False)
-            ' liApp keeps the payroll MRU query ID until the payroll query list is filled below,
+            liMRUID = IIf(My.Settings.MRU_APQueryID > 0, My.Settings.MRU_APQueryID, Integer.MinValue)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesAPPayments, EEltelixSystems.bbEltelix_AP_System, bbQueryTypes.QTYPE_APPAYMENT, liMRUID, False)
+            ' liMRUID keeps the payroll MRU query ID until the payroll query list is filled below,
             ' so the steps in between must not reassign it.
-            liApp = IIf(My.Settings.MRU_PYQueryID > 0, My.Settings.MRU_PYQueryID, Integer.MinValue)
+            liMRUID = IIf(My.Settings.MRU_PYQueryID > 0, My.Settings.MRU_PYQueryID, Integer.MinValue)
 
             moCBOQueriesMenu = New ContextMenuStrip
             moCBOQueriesMenu.Items.Add("Open Query").Name = "mnuOpenQuery"
@@ -77,7 +77,7 @@ Partial Public Class frmMain
             moCBOFormatMenu.Items.Add("View Report Parameters").Name = "mnuViewParameters"
             cboReportFormat.Enabled = False
 
-            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EEltelixSystems.bbEltelix_PY_System, bbQueryTypes.QTYPE_PY7PAYMENT, liApp, False)
+            cEFTCommonUI.LoadListControlWithFEQueries(cboQueriesPayrollPayments, EEltelixSystems.bbEltelix_PY_System, bbQueryTypes.QTYPE_PY7PAYMENT, liMRUID, False)
             LoadMRUs()
             InitializeCheckGrid()
             InitializeVendorGrid()

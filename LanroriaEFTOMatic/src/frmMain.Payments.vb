@@ -384,22 +384,22 @@ Partial Public Class frmMain
     Dim sCheckTemplate As String = oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKNUMBER) & vbTab & oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKAMOUNT) & vbTab & oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKDATE)
 
     'Get the details for invoices/vouchers
-    Dim oDeet As CAPCheckDetailItem
-    Dim oXD As cEFTTransactionDetail
+    Dim oDetail As CAPCheckDetailItem
+    Dim oNewDetail As cEFTTransactionDetail
     Dim oInv As CAPInvoice
-    For Each oDeet In oCheck.TransactionDetails
-      oXD = New cEFTTransactionDetail
-      Select Case CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTTYPE))
+    For Each oDetail In oCheck.TransactionDetails
+      oNewDetail = New cEFTTransactionDetail
+      Select Case CInt(oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTTYPE))
         Case EAPCHECKDETAILITEM_ParentTypes.EACHKDETAIL_Invoice
           If bFirstInvoice Then
             oInv = New CAPInvoiceClass
             oInv.Init(Me.moSC)
-            oInv.Load(CInt(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTID)), True)
+            oInv.Load(CInt(oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTID)), True)
             tPayment.VendorID = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_AP7VENDORSID)
             tPayment.ContactID = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_AP7VENDORCONTACTSID)
             ' InvoiceAmount is set only for invoice details; voucher details leave it at its
             ' default.
-            oXD.InvoiceAmount = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_INVOICEAMOUNT)
+            oNewDetail.InvoiceAmount = oInv.Fields(EAPINVOICESFields.APINVOICES_fld_INVOICEAMOUNT)
             oInv.CloseDown()
             oInv = Nothing
             tPayment.ContactEmail = cEFTCommon.GetContactEmails(tPayment.VendorID, tPayment.ContactID, tPayment.ContactName, tPayment.EFTBankName, tPayment.EFTBankAccountType, tPayment.EFTBankAccountNumber, tPayment.AddressBlock, tPayment.AddressCity, tPayment.AddressState, tPayment.AddressZIP, False, tPayment.PayeeLastName)
@@ -408,27 +408,27 @@ Partial Public Class frmMain
         Case Else
           ' An unknown parent type stops the loop, so this detail and all later ones are left out,
           ' but the payment is still returned.
-          MsgBox("Unhandled check parent type. Type = '" & CStr(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTTYPE)) & "'.")
+          MsgBox("Unhandled check parent type. Type = '" & CStr(oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTTYPE)) & "'.")
           Exit For
       End Select
 
-      oXD.Amount = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_AMOUNT)
-      oXD.Description = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DESCRIPTION), True)
-      oXD.DetailDate = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DATE)
-      oXD.DiscountAmount = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DISCOUNTAMOUNT)
-      oXD.ID = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_APCHECKDETAILITEMSID)
-      oXD.TransactionNumber = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_TRANSACTIONNUMBER), True)
-      oXD.TransactionType = cEFTCommon.CNTS(oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_TRANSACTIONTYPE), True)
-      oXD.ParentID = oDeet.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTID)
+      oNewDetail.Amount = oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_AMOUNT)
+      oNewDetail.Description = cEFTCommon.CNTS(oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DESCRIPTION), True)
+      oNewDetail.DetailDate = oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DATE)
+      oNewDetail.DiscountAmount = oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_DISCOUNTAMOUNT)
+      oNewDetail.ID = oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_APCHECKDETAILITEMSID)
+      oNewDetail.TransactionNumber = cEFTCommon.CNTS(oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_TRANSACTIONNUMBER), True)
+      oNewDetail.TransactionType = cEFTCommon.CNTS(oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_TRANSACTIONTYPE), True)
+      oNewDetail.ParentID = oDetail.Fields(EAPCHECKDETAILITEMFields.APCHECKDETAILITEMS_fld_PARENTID)
       ' The list is created on first use, so a check with no detail items leaves
       ' TransactionDetails as Nothing.
       If tPayment.TransactionDetails Is Nothing Then tPayment.TransactionDetails = New ArrayList
-      tPayment.TransactionDetails.Add(oXD)
+      tPayment.TransactionDetails.Add(oNewDetail)
 
       ' Releases each detail's COM wrapper as soon as it has been copied rather than waiting for
       ' garbage collection.
-      cEFTCommon.CloseFEObject(oDeet)
-      oDeet = Nothing
+      cEFTCommon.CloseFEObject(oDetail)
+      oDetail = Nothing
     Next
     ' When no contact name was found, for example a check with only voucher details, the payee
     ' name is shown instead.

@@ -59,7 +59,7 @@ Public Class frmVendorPreNotes
     ''' rethrown with the vendor and the last step reached.
     ''' </summary>
     Private Sub LoadGrid(ByVal iVendorQueryID As Integer)
-        Dim arr As New ArrayList
+        Dim aExcludedVendors As New ArrayList
         Dim oP As cPreNoteVendor
         Dim aVendors As List(Of cPreNoteVendor)
         Dim qsVendors As CQuerySet = Nothing
@@ -148,7 +148,7 @@ Public Class frmVendorPreNotes
                     If oP.BankID < 1 Then
                         'no valid bank for pre-note
                         sLastSQL = "VPN_LG_22"
-                        arr.Add(oP.VendorName)
+                        aExcludedVendors.Add(oP.VendorName)
                     Else
                         'valid bank for pre-note; add to vendor list
 
@@ -180,10 +180,10 @@ Public Class frmVendorPreNotes
             qsVendors.CloseDown()
 
             sLastSQL = "VPN_LG_31"
-            If arr.Count > 0 Then
+            If aExcludedVendors.Count > 0 Then
                 sLastSQL = "VPN_LG_32"
                 sMsg = "The following vendors did not have an EFT bank record with a Pre-note status:"
-                For Each sVendor In arr
+                For Each sVendor In aExcludedVendors
                     sMsg &= vbCrLf & sVendor
                 Next
                 MsgBox(sMsg, MsgBoxStyle.Information, "Excluded Vendors")
