@@ -347,7 +347,7 @@ Module cEFTCommon
         Dim oRI As IBBReportInstance
         Dim oRM As IBBReportMetaData
         Dim sFiscalYear As String = ""
-        Dim sGroupType As String = ""
+        Dim sPOFormat As String = ""
 
         Dim FES As New FE_Services
         FES.Init(moSC)
@@ -396,7 +396,7 @@ Module cEFTCommon
                     sFiscalYear = oRI.get_ParametersReportSpecific(1)
                     bIsCorrected = oRI.get_ParametersReportSpecific(2)
                 ElseIf iReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
-                    sGroupType = oRI.get_ParametersReportSpecific(12)
+                    sPOFormat = oRI.get_ParametersReportSpecific(12)
                 End If
 
 
@@ -421,7 +421,7 @@ Module cEFTCommon
             AddFiscalYearText(sFileName, sFiscalYear, bIsCorrected)
             AddPDFBackground(EST_PaymentFormat.ePay1099_Misc, sFileName, "", False)
         ElseIf iReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
-            AddPDFBackground(EST_PaymentFormat.ePayBlankCheckVoucher89316, sFileName, "", False, sGroupType)
+            AddPDFBackground(EST_PaymentFormat.ePayBlankCheckVoucher89316, sFileName, "", False, sPOFormat)
         End If
 
         Return sFileName

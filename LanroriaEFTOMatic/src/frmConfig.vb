@@ -479,7 +479,7 @@ Public Class frmConfig
     End Sub
 
     Private Sub cmdVendorPreNote_EditTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVendorPreNote_EditTemplate.Click
-        Dim frmTemplate As New Lanroria.EFTOMatic.frmTemplate
+        Dim frmEdit As New Lanroria.EFTOMatic.frmTemplate
         ' The pre-note template is created only the first time, with a fixed TextStreamID. It is
         ' assigned into cEFTSettings before the editor opens, so it stays there even if the editor
         ' is cancelled. Unlike the AP and PY templates, the editor's DialogResult is not checked
@@ -492,9 +492,9 @@ Public Class frmConfig
             oTemplate.System = EEltelixSystems.bbEltelix_FAWEBAO_System
             cEFTSettings.EMAIL_PreNoteTemplate = oTemplate
         End If
-        frmTemplate.Init(cEFTSettings.EMAIL_PreNoteTemplate)
-        frmTemplate.ShowDialog(Me)
-        frmTemplate = Nothing
+        frmEdit.Init(cEFTSettings.EMAIL_PreNoteTemplate)
+        frmEdit.ShowDialog(Me)
+        frmEdit = Nothing
     End Sub
 
     Private Sub cmdPYSendTestEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPYSendTestEmail.Click

@@ -6,9 +6,9 @@ Partial Public Class frmMain
 #Region " 1099 Forms "
     Private Sub Send1099Forms()
 
-        Dim dgvPOs As DataGridView = Nothing
+        Dim dgvRecips As DataGridView = Nothing
 
-        dgvPOs = dgv1099Vendors
+        dgvRecips = dgv1099Vendors
 
         Dim sMsg As String
         Dim iRecipientCount As Integer
@@ -69,7 +69,7 @@ Partial Public Class frmMain
 
             Dim row As DataGridViewRow
 
-            dgvPOs.Refresh()
+            dgvRecips.Refresh()
 
 
             iEmailCount = 0
@@ -101,11 +101,11 @@ Partial Public Class frmMain
             ' Every grid row is visited, but only checked rows that still carry the normal cell
             ' style object are sent. The style test compares object references, so a row given an
             ' equal-looking but separate style object is skipped.
-            For iEmailCounter = 0 To dgvPOs.Rows.Count - 1
+            For iEmailCounter = 0 To dgvRecips.Rows.Count - 1
 
                 bEmailFailed = False
 
-                row = dgvPOs.Rows(iEmailCounter)
+                row = dgvRecips.Rows(iEmailCounter)
 
                 'Am I located on a row that is checked AND not filtered?
                 If Not CBool(row.Cells(0).Value) OrElse Not (row.DefaultCellStyle Is moDGVNormalCellStyle) Then
@@ -227,7 +227,7 @@ Partial Public Class frmMain
             MsgBox(sResult, MsgBoxStyle.Information, "Sending Complete")
             ' The grid is emptied after a batch, so the query must be run again before another
             ' send.
-            dgvPOs.DataSource = New List(Of c1099Recipient)
+            dgvRecips.DataSource = New List(Of c1099Recipient)
         End If
         mbGridLoaded = False
 
@@ -337,16 +337,16 @@ Partial Public Class frmMain
 
     Private Sub Load1099Recipients(oQ As CQuerySet, ByRef oRecipients As List(Of c1099Recipient))
 
-        Dim iVendID As Integer = 0
+        Dim iRecordID As Integer = 0
         With oQ
             ' QRECID is read as a vendor ID for 1099 forms and as a purchase order ID for purchase
             ' orders. Zero IDs are skipped, and any other report type adds no rows.
             For iRow As Integer = 1 To .NumberOfRecords
-                iVendID = .FieldValue("QRECID")
+                iRecordID = .FieldValue("QRECID")
                 If miReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
-                    If iVendID <> 0 Then oRecipients.Add(Get1099Recipient(iVendID))
+                    If iRecordID <> 0 Then oRecipients.Add(Get1099Recipient(iRecordID))
                 ElseIf miReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
-                    If iVendID <> 0 Then oRecipients.Add(GetPORecipient(iVendID))
+                    If iRecordID <> 0 Then oRecipients.Add(GetPORecipient(iRecordID))
                 End If
                 .MoveNext()
             Next
@@ -356,23 +356,23 @@ Partial Public Class frmMain
 
     Private Function GetPORecipient(ByVal iPurchaseOrderID As Integer) As c1099Recipient
         Dim iVendID As Integer
-        Dim oPOs As CAPPurchaseOrder
+        Dim oPO As CAPPurchaseOrder
         Dim oVend As cAPVendor
         Dim oContacts As cAPVendorContacts
         Dim oRecip As c1099Recipient = Nothing
 
         Dim sPONumber As String
-        oPOs = New CAPPurchaseOrderClass()
+        oPO = New CAPPurchaseOrderClass()
         ' Init and Load run outside the Try, so a load failure reaches the caller and ends the
         ' loading of the whole query.
-        oPOs.Init(moSC)
-        oPOs.Load(iPurchaseOrderID, True)
-        iVendID = CInt(oPOs.Fields(EAPPURCHASEORDERSFields.APPURCHASEORDERS_fld_AP7VENDORSID))
-        sPONumber = CStr(oPOs.Fields(EAPPURCHASEORDERSFields.APPURCHASEORDERS_fld_PURCHASEORDERNUMBER))
+        oPO.Init(moSC)
+        oPO.Load(iPurchaseOrderID, True)
+        iVendID = CInt(oPO.Fields(EAPPURCHASEORDERSFields.APPURCHASEORDERS_fld_AP7VENDORSID))
+        sPONumber = CStr(oPO.Fields(EAPPURCHASEORDERSFields.APPURCHASEORDERS_fld_PURCHASEORDERNUMBER))
         ' The purchase order is closed before the vendor is loaded. Only its vendor ID and number
         ' are kept.
-        cEFTCommon.CloseFEObject(oPOs)
-        oPOs = Nothing
+        cEFTCommon.CloseFEObject(oPO)
+        oPO = Nothing
 
 
         oVend = New cAPVendorClass

@@ -111,11 +111,11 @@ Partial Public Class frmMain
       ' AP templates are searched first, by the name selected in the e-mail template list. The
       ' payroll list is tried only when no AP template matches. If neither matches, the method
       ' returns before any payment is marked or emailed.
-      oTemplate = cEFTSettings.EMAIL_AP_Templates.Find(Function(System_Default As cEmailTemplate) _
-                                                      System_Default.Name = cboEmailTemplates.Text)
+      oTemplate = cEFTSettings.EMAIL_AP_Templates.Find(Function(oItem As cEmailTemplate) _
+                                                      oItem.Name = cboEmailTemplates.Text)
       If oTemplate Is Nothing Then
-        oTemplate = cEFTSettings.EMAIL_PY_Templates.Find(Function(System_Default As cEmailTemplate) _
-                                                      System_Default.Name = cboEmailTemplates.Text)
+        oTemplate = cEFTSettings.EMAIL_PY_Templates.Find(Function(oItem As cEmailTemplate) _
+                                                      oItem.Name = cboEmailTemplates.Text)
       End If
       If oTemplate Is Nothing Then
         MsgBox("Please select a valid email template.", MsgBoxStyle.Information, "Select an Email Template")

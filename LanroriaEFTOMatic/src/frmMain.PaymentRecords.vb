@@ -167,11 +167,11 @@ Partial Public Class frmMain
                 'The email has changed
                 If lsNewEmail <> oPayment.ContactEmail Then
 
-                    Dim lbNoOldEmail As Boolean = False
+                    Dim lbEmailGainedOrLost As Boolean = False
 
                     ' If either the old or the new email is empty, a payment gains or loses an
                     ' address. The rows are then re-evaluated after the update.
-                    If String.IsNullOrEmpty(lsNewEmail) Or String.IsNullOrEmpty(oPayment.ContactEmail) Then lbNoOldEmail = True
+                    If String.IsNullOrEmpty(lsNewEmail) Or String.IsNullOrEmpty(oPayment.ContactEmail) Then lbEmailGainedOrLost = True
 
                     'Change it
                     ChangeContactEmail(oPayment.VendorID, oPayment.ContactID, lsNewEmail)
@@ -186,7 +186,7 @@ Partial Public Class frmMain
                         End If
                     Next
 
-                    If lbNoOldEmail Then DisEnableRowsForEmail()
+                    If lbEmailGainedOrLost Then DisEnableRowsForEmail()
 
                 End If
             End If

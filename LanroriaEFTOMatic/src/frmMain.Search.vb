@@ -320,7 +320,7 @@ Partial Public Class frmMain
         Dim lsReportInstanceKey As String = ""
         Dim laDeleteThese As New ArrayList
         Dim liQueryID As Integer
-        Dim loNewReport As IBBReportInstance
+        Dim loReport As IBBReportInstance
         Dim lsFormatOptionID As String
 
         If cboReportFormat.SelectedIndex = -1 Then Exit Sub
@@ -336,17 +336,17 @@ Partial Public Class frmMain
                                 IBBReportInstances)
 
         loReports.Init(moSC, miReportType, False, False)
-        For Each loNewReport In loReports
+        For Each loReport In loReports
             ' Reports are matched by option name against the combo text. Only the first match is
             ' previewed, and if nothing matches, nothing is shown.
-            If loNewReport.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME) = cboReportFormat.Text Then
-                loNewReport.Process(Ebbrep_ProcessOptions.gartadex_ProcessOption_ShowParameterForm, True, Nothing)
-                loNewReport.CloseDown()
+            If loReport.get_Property(EREPORTPARAMETERNAMES7Fields.REPORTPARAMETERNAMES_fld_NAME) = cboReportFormat.Text Then
+                loReport.Process(Ebbrep_ProcessOptions.gartadex_ProcessOption_ShowParameterForm, True, Nothing)
+                loReport.CloseDown()
                 Exit For
             End If
         Next
         ' The report collection and the services object are closed after use.
-        loNewReport = Nothing
+        loReport = Nothing
         cEFTCommon.CloseFEObject(loReports) : loReports = Nothing
 
         loFEServices.CloseDown() : loFEServices = Nothing

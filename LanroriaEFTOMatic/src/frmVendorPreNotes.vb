@@ -68,7 +68,7 @@ Public Class frmVendorPreNotes
         Dim sMsg As String
         Dim sVendor As String
         Dim sError As String
-        Dim sLastSQL As String
+        Dim sAreaCode As String
 
         '---------------------------------------------------
         oP = Nothing
@@ -77,111 +77,111 @@ Public Class frmVendorPreNotes
         oV = Nothing
         '---------------------------------------------------
 
-        sLastSQL = "VPN_LG_01"
+        sAreaCode = "VPN_LG_01"
 
         Try
             qsVendors = New CQuerySet
 
-            ' sLastSQL is a step marker only. It is written into the error text so a failure can
+            ' sAreaCode is a step marker only. It is written into the error text so a failure can
             ' be traced to one call.
-            sLastSQL = "VPN_LG_02"
+            sAreaCode = "VPN_LG_02"
             qsVendors.Init(cEFTCommon.moSC)
 
-            sLastSQL = "VPN_LG_03"
+            sAreaCode = "VPN_LG_03"
             qsVendors.QueryID = iVendorQueryID
 
-            sLastSQL = "VPN_LG_04"
+            sAreaCode = "VPN_LG_04"
             qsVendors.OpenQuerySet()
 
-            sLastSQL = "VPN_LG_05"
+            sAreaCode = "VPN_LG_05"
             Do While qsVendors.EOF = False
-                sLastSQL = "VPN_LG_06"
+                sAreaCode = "VPN_LG_06"
                 oP = New cPreNoteVendor
 
-                sLastSQL = "VPN_LG_07"
+                sAreaCode = "VPN_LG_07"
                 oP.VendorID = qsVendors.FieldValue("QRECID")
 
-                sLastSQL = "VPN_LG_08"
+                sAreaCode = "VPN_LG_08"
                 oV = New cAPVendor
 
-                sLastSQL = "VPN_LG_09"
+                sAreaCode = "VPN_LG_09"
                 With oV
                     .Init(cEFTCommon.moSC)
 
-                    sLastSQL = "VPN_LG_10"
+                    sAreaCode = "VPN_LG_10"
                     .Load(oP.VendorID, True)
 
                     'Must be loaded so we can check it
-                    sLastSQL = "VPN_LG_11"
+                    sAreaCode = "VPN_LG_11"
                     oP.VendorName = cEFTCommon.CNTS(.Fields(EAPVENDORSFields.APVENDORS_fld_VENDORNAME), True)
 
-                    sLastSQL = "VPN_LG_12"
+                    sAreaCode = "VPN_LG_12"
                     oP.VendorCode = cEFTCommon.CNTS(.Fields(EAPVENDORSFields.APVENDORS_fld_USERDEFINEDID), True)
 
                     'find if vendor has an EFT bank record for pre-note
-                    sLastSQL = "VPN_LG_13"
+                    sAreaCode = "VPN_LG_13"
                     For Each voBank In .EFTBanks
-                        sLastSQL = "VPN_LG_14"
+                        sAreaCode = "VPN_LG_14"
                         ' Compared upper-cased, so the case of the status text does not matter.
                         If voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_EFTSTATUS).ToString.ToUpper = "PRE-NOTE" Then
 
-                            sLastSQL = "VPN_LG_15"
+                            sAreaCode = "VPN_LG_15"
                             oP.BankID = voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_EFTBANKSID)
 
-                            sLastSQL = "VPN_LG_16"
+                            sAreaCode = "VPN_LG_16"
                             oP.BankName = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_BANKNAME), True)
-                            sLastSQL = "VPN_LG_17"
+                            sAreaCode = "VPN_LG_17"
                             oP.AccountNumber = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTNUMBER), True)
 
-                            sLastSQL = "VPN_LG_18"
+                            sAreaCode = "VPN_LG_18"
                             oP.AccountType = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ACCOUNTTYPE), True)
 
-                            sLastSQL = "VPN_LG_19"
+                            sAreaCode = "VPN_LG_19"
                             oP.RoutingNumber = cEFTCommon.CNTS(voBank.Fields(EEFTBANKSFields.EFTBANKS_fld_ROUTINGNUMBER), True)
 
-                            sLastSQL = "VPN_LG_20"
+                            sAreaCode = "VPN_LG_20"
                             Exit For    'only one bank per vendor for pre-note
                         End If
                     Next
 
-                    sLastSQL = "VPN_LG_21"
+                    sAreaCode = "VPN_LG_21"
                     If oP.BankID < 1 Then
                         'no valid bank for pre-note
-                        sLastSQL = "VPN_LG_22"
+                        sAreaCode = "VPN_LG_22"
                         aExcludedVendors.Add(oP.VendorName)
                     Else
                         'valid bank for pre-note; add to vendor list
 
-                        sLastSQL = "VPN_LG_23"
+                        sAreaCode = "VPN_LG_23"
                         oP.VendorCode = .Fields(EAPVENDORSFields.APVENDORS_fld_USERDEFINEDID)
 
-                        sLastSQL = "VPN_LG_24"
+                        sAreaCode = "VPN_LG_24"
                         oP.ContactEmail = cEFTCommon.GetContactEmails(oV, CInt(oV.Contacts.PrimaryContact.Fields(EAPVENDORCONTACTSFields.APVENDORCONTACTS_fld_AP7VENDORCONTACTSID)), oP.ContactName, _
                                                                         "", "", "", oP.AddressBlock, oP.AddressCity, oP.AddressState, _
                                                                         oP.AddressZIP, True, "")
-                        sLastSQL = "VPN_LG_25"
+                        sAreaCode = "VPN_LG_25"
                         aVendors.Add(oP)
                     End If
-                    sLastSQL = "VPN_LG_26"
+                    sAreaCode = "VPN_LG_26"
                 End With
 
-                sLastSQL = "VPN_LG_27"
+                sAreaCode = "VPN_LG_27"
                 ' Each vendor object is closed inside the loop so only one stays open. It is reset
                 ' to Nothing so the Finally block does not get an object that is already closed.
                 cEFTCommon.CloseFEObject(oV)
                 oV = Nothing
 
-                sLastSQL = "VPN_LG_28"
+                sAreaCode = "VPN_LG_28"
                 qsVendors.MoveNext()
-                sLastSQL = "VPN_LG_29"
+                sAreaCode = "VPN_LG_29"
             Loop
 
-            sLastSQL = "VPN_LG_30"
+            sAreaCode = "VPN_LG_30"
             qsVendors.CloseDown()
 
-            sLastSQL = "VPN_LG_31"
+            sAreaCode = "VPN_LG_31"
             If aExcludedVendors.Count > 0 Then
-                sLastSQL = "VPN_LG_32"
+                sAreaCode = "VPN_LG_32"
                 sMsg = "The following vendors did not have an EFT bank record with a Pre-note status:"
                 For Each sVendor In aExcludedVendors
                     sMsg &= vbCrLf & sVendor
@@ -193,7 +193,7 @@ Public Class frmVendorPreNotes
             If oP IsNot Nothing Then
                 ' oP still holds the vendor being loaded when the error happened. Its ID and code
                 ' identify it in the message.
-                sError &= " [ID='" & oP.VendorID & "', Code='" & oP.VendorCode & "', Area='" & sLastSQL & "']"
+                sError &= " [ID='" & oP.VendorID & "', Code='" & oP.VendorCode & "', Area='" & sAreaCode & "']"
             End If
             ' Only the message text is passed on. The Load handler shows it and disables sending.
             Throw New Exception(sError)
