@@ -412,10 +412,8 @@ Partial Public Class frmMain
 
 #Region "PAY STUB METHODS"
     Public Sub ViewPayStub(ByVal oPayment As cEFTPayment)
-        Dim sPDFPath As String = CreatePayStub(oPayment, False)
-
         ' The path is opened with whatever program the shell associates with it.
-        Process.Start(sPDFPath)
+        Process.Start(CreatePayStub(oPayment, False))
     End Sub
 #End Region
 

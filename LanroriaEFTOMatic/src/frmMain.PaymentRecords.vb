@@ -83,11 +83,8 @@ Partial Public Class frmMain
         Next
 
         'Use CalcID associated to CheckID to get EEID to get Contact.
-        Dim liChecksID As Integer
-
-        liChecksID = CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKS7ID))
         'Get the CalcID from the CalcChecksTable.
-        Dim liCalcID As Integer = moPY.GetCalcIDFromChecksID(liChecksID)
+        Dim liCalcID As Integer = moPY.GetCalcIDFromChecksID(CInt(oCheck.Fields(ECHECKSFields.CHECKS_fld_CHECKS7ID)))
 
         ' A CalcID of zero or less means no calculation was found for this check, so the
         ' placeholder email is used.

@@ -127,10 +127,9 @@ Public Class frmTemplateHelp
         ' The clipboard and status label change only when a placeholder was parsed, so clicking a
         ' blank item leaves the last status as it was.
         If sPlaceholder.Trim.Length > 0 Then
-            Dim sStatus As String = "Placeholder name '" & sPlaceholder & "' has been copied to the clipboard."
             Clipboard.SetText(sPlaceholder)
             Me.lblStatus.Visible = True
-            Me.lblStatus.Text = sStatus
+            Me.lblStatus.Text = "Placeholder name '" & sPlaceholder & "' has been copied to the clipboard."
         End If
     End Sub
 
