@@ -390,13 +390,13 @@ Module cEFTCommon
                 ObjExportOptions.ExportFormat = CrystalExportFormat.PDFFormat
 
                 If iReportType = Ebbrep_ReportTypes.gartadex_AP_1099Forms Then
-                    oRI.set_ParametersReportSpecific(14, 3)
-                    oRI.set_ParametersReportSpecific(19, 3)
-                    oRI.set_ParametersReportSpecific(13, "Do not print")
-                    sFiscalYear = oRI.get_ParametersReportSpecific(1)
-                    bIsCorrected = oRI.get_ParametersReportSpecific(2)
+                    oRI.set_ParametersReportSpecific(Ebbrep_1099Form_SpecificParams.gartadex_1099Form_NumCopies, 3)
+                    oRI.set_ParametersReportSpecific(Ebbrep_1099Form_SpecificParams.gartadex_1099Form_1096summary, 3)
+                    oRI.set_ParametersReportSpecific(Ebbrep_1099Form_SpecificParams.gartadex_1099Form_Print1096, "Do not print")
+                    sFiscalYear = oRI.get_ParametersReportSpecific(Ebbrep_1099Form_SpecificParams.gartadex_1099Form_FiscalYear)
+                    bIsCorrected = oRI.get_ParametersReportSpecific(Ebbrep_1099Form_SpecificParams.gartadex_1099Form_Return)
                 ElseIf iReportType = Ebbrep_ReportTypes.gartadex_AP_PurchaseOrders Then
-                    sPOFormat = oRI.get_ParametersReportSpecific(12)
+                    sPOFormat = oRI.get_ParametersReportSpecific(Ebbrep_PurchaseOrders_SpecificParams.gartadex_PurchaseOrders_Format)
                 End If
 
 
