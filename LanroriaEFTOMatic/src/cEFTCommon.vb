@@ -1006,7 +1006,7 @@ Module cEFTCommon
             End If
             sAreaCode = "CPS 01.3"
             Try
-                With Bank.PaymentInfobyTransactionType(64, 9).PaymentOption
+                With Bank.PaymentInfobyTransactionType(EEltelixSystems.bbEltelix_PY_System, EST_BankPYTransactionTypes.staticentry_BankPYTranType_EFT).PaymentOption
                     .CopyFieldsToPaymentOption(oPayCheck.PaymentOptions)
                 End With
             Catch ex As Exception
