@@ -1065,7 +1065,7 @@ Module cEFTCommon
                 sAreaCode = "CPS 10.1"
                 .PeriodEndDate = oPayCheck.Fields(ECHECKSFields.CHECKS_fld_PERIODENDDATE)
                 sAreaCode = "CPS 10.2"
-                .PrepareForCheckProcessing(ePrintFormat, CType(4, Ebbrep_ProcessOptions))
+                .PrepareForCheckProcessing(ePrintFormat, Ebbrep_ProcessOptions.gartadex_ProcessOption_Mail)
                 sAreaCode = "CPS 10.3"
                 .AddCheck(oPayCheck, oPayCheck.PaymentOptions, "", "", "")
             End With
