@@ -486,7 +486,7 @@ Public Class frmConfig
         ' and no list is reloaded.
         If cEFTSettings.EMAIL_PreNoteTemplate Is Nothing Then
             Dim oTemplate As New cEmailTemplate
-            oTemplate.TextStreamID = "EFT_EmailTemplate_VendorPreNote"
+            oTemplate.TextStreamID = cEmailTemplate.EMAIL_TEMPLATE_VendorPreNote
             oTemplate.HTMLFormat = True
             oTemplate.Name = "Vendor Pre-notification"
             oTemplate.System = EEltelixSystems.bbEltelix_FAWEBAO_System

@@ -135,7 +135,7 @@ Public Class frmTemplate
 
         ' The vendor pre-note template lives in the add-on settings rather than in a database text
         ' stream, so it is saved with the other settings.
-        If moEmailTemplate.TextStreamID = "EFT_EmailTemplate_VendorPreNote" Then
+        If moEmailTemplate.TextStreamID = cEmailTemplate.EMAIL_TEMPLATE_VendorPreNote Then
             cEFTSettings.EMAIL_PreNoteTemplate = moEmailTemplate
             Call cEFTCommon.SaveSettings()
         Else
