@@ -161,7 +161,7 @@ Public Module cEFTCommonUI
 
     Public Sub LoadListControlWithFEContactPhoneTypes(ByVal oListControl As System.Windows.Forms.ListControl, Optional ByVal iSelectedValue As Integer = Integer.MinValue, Optional ByVal bAddBlank As Boolean = False)
         'code to load \ bind values to a list '
-        Dim aList As ArrayList = GetBanksList()
+        Dim aList As ArrayList = GetFETableValues(ECodeTableNumbers.ctnumPhoneType)
 
         'populate the list control and bind '
         With oListControl
@@ -172,8 +172,9 @@ Public Module cEFTCommonUI
                 'default selection should be top of list '
                 .SelectedValue = -1
 
+                ' Phone type keys are strings, so the ID is converted to match one.
                 If iSelectedValue <> Integer.MinValue Then
-                    .SelectedValue = iSelectedValue
+                    .SelectedValue = iSelectedValue.ToString
                 Else
                     If Not bAddBlank Then
                         .SelectedIndex = 0

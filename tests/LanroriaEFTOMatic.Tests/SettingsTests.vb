@@ -95,6 +95,14 @@ Public Class SettingsTests
         Assert.Equal("Email|True|127.0.0.1|s3cret|payroll@example.org", shown)
         Assert.Equal("127.0.0.1", cEFTSettings.EMAIL_SMTPServer)
         Assert.Equal(sSaved, CStr(InFile("TextStreams", "NAME", cEFTSettings.TEXTSTREAM_SETTINGS_KEY, "TEXT")))
+
+        ' The contact phone type list holds the phone types, the given one chosen.
+        Using oForm As New Form(), oCombo As New ComboBox()
+            oForm.Controls.Add(oCombo)
+            cEFTCommonUI.LoadListControlWithFEContactPhoneTypes(oCombo, 3)
+            Assert.Equal({"Phone", "Email"}, oCombo.Items.Cast(Of KeyValuePair(Of String, String)).Select(Function(p) p.Value))
+            Assert.Equal("Email", oCombo.Text)
+        End Using
     End Sub
 
     <Fact>
