@@ -278,7 +278,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub DeleteAllPhonesByType(ByVal oPhones As IBBPhonesAPI, ByVal sPhoneType As String)
-        For Each p As IBBPhone In oPhones
+        ' Walked by index from the last phone back, so a removal leaves the phones still to be read in place.
+        For i As Integer = oPhones.Count() To 1 Step -1
+            Dim p As IBBPhone = oPhones.Item(i)
             If p.Fields(EPhonesFields.Phone_fld_PhoneType) = sPhoneType Then oPhones.Remove(p)
         Next
     End Sub

@@ -207,12 +207,14 @@ Public Class SearchTests
     <Fact>
     Public Sub SetEmailReplacesTheContactsEmailPhones()
         Dim oMain As frmMain = Open("radSearchByNumber", False, False)
+        ' A second e-mail phone, so the old ones are removed one after another.
+        TestData.AddRow(HostData.Set, "Phones", "PHONESID", 3, "PARENTID", 41, "PHONETYPE", "Email", "NUM", "accounts@acme.example")
         SearchByNumbers(oMain, "1001", "1003")
 
         Using answers As New DialogAnswerer()
             answers.Acting(Of frmSetEmail)(
                 Sub(f)
-                    Assert.Equal("ann@acme.example", Find(Of TextBox)(f, "txtEmail").Text)
+                    Assert.Equal("ann@acme.example, accounts@acme.example", Find(Of TextBox)(f, "txtEmail").Text)
                     Find(Of TextBox)(f, "txtEmail").Text = "ann@new.example, ,billing@acme.example"
                     f.DialogResult = DialogResult.OK
                 End Sub)

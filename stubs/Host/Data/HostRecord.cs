@@ -118,7 +118,7 @@ namespace NORLETEC
         public T Item(object vIndex) => Items[Convert.ToInt32(vIndex) - 1];
         public void CloseDown() { }
 
-        // Walks a copy, so a record may be removed while the caller walks the collection.
-        public IEnumerator GetEnumerator() => Items.ToArray().GetEnumerator();
+        // Walks the live list, so removing a record while the caller walks the collection ends the walk with an error.
+        public IEnumerator GetEnumerator() => Items.GetEnumerator();
     }
 }
